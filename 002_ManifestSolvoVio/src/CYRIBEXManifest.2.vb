@@ -1,0 +1,534 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class CYRIBEXManifest
+    Implements System.ICloneable
+
+
+#Region "構造体定義 - A:産廃 伝票"
+    Partial Public Class CYRIBEXManifest_IndustrialWaste_A_Nonstop
+        Implements IDisposable
+
+
+        ''' <summary>
+        ''' 印字状態列挙定数（ステートインデックス定数）
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Enum CYRIBEX_IndustrialWaste_A_Nonstop_Data_PrintState_Index As Integer
+            ''' <summary>交付情報</summary>
+            Grant_Info
+            ''' <summary>交付情報（年）</summary>
+            Grant_Info_Year
+            ''' <summary>交付情報（月）</summary>
+            Grant_Info_Month
+            ''' <summary>交付情報（日）</summary>
+            Grant_Info_Day
+            ''' <summary>交付情報（交付番号）</summary>
+            Grant_Info_No
+            ''' <summary>交付情報（参照番号）</summary>
+            Grant_Info_ReferenceNo
+            ''' <summary>交付情報（担当者）</summary>
+            Grant_Info_Tantousya
+
+            ''' <summary>事業者</summary>
+            Entrepreneur_Info
+            ''' <summary>事業者（事業者名）</summary>
+            Entrepreneur_Name
+            ''' <summary>事業者（郵便番号－－）</summary>
+            Entrepreneur_ZipCode
+            ''' <summary>事業者（電話番号）</summary>
+            Entrepreneur_TelNo
+            ''' <summary>事業者（住所１）</summary>
+            Entrepreneur_Address1
+            ''' <summary>事業者（住所２）</summary>
+            Entrepreneur_Address2
+
+            ''' <summary>事業場</summary>
+            Office_Info
+            ''' <summary>事業場（事業場）</summary>
+            Office_Name
+            ''' <summary>事業場（郵便番号－－）</summary>
+            Office_ZipCode
+            ''' <summary>事業場（電話番号）</summary>
+            Office_TelNo
+            ''' <summary>事業場（住所１）</summary>
+            Office_Address1
+            ''' <summary>事業場（住所２）</summary>
+            Office_Address2
+
+            ''' <summary>産廃情報</summary>
+            IndustrialWaste_Info
+            ''' <summary>産廃情報（（１）燃え殻--）</summary>
+            IndustrialWaste_Kind_ALL_1
+            ''' <summary>産廃情報（（１）燃え殻</summary>
+            IndustrialWaste_Kind1_0100
+            ''' <summary>産廃情報（（１）ばいじん</summary>
+            IndustrialWaste_Kind1_0200
+            ''' <summary>産廃情報（（１）鉱さい</summary>
+            IndustrialWaste_Kind1_0300
+            ''' <summary>産廃情報（（１）廃プラスチック類</summary>
+            IndustrialWaste_Kind1_0400
+            ''' <summary>産廃情報（（１）紙くず</summary>
+            IndustrialWaste_Kind1_0500
+            ''' <summary>産廃情報（（１）木くず</summary>
+            IndustrialWaste_Kind1_0600
+            ''' <summary>産廃情報（（１）繊維くず</summary>
+            IndustrialWaste_Kind1_0700
+            ''' <summary>産廃情報（（１）動植物性残さ</summary>
+            IndustrialWaste_Kind1_0800
+            ''' <summary>産廃情報（（１）動物系固形不要物</summary>
+            IndustrialWaste_Kind1_0900
+            ''' <summary>産廃情報（（１）ゴムくず</summary>
+            IndustrialWaste_Kind1_1000
+            ''' <summary>産廃情報（（１）金属くず</summary>
+            IndustrialWaste_Kind1_1100
+            ''' <summary>産廃情報（（１）ガラス・コンクリート・陶磁器くず</summary>
+            IndustrialWaste_Kind1_1200
+            ''' <summary>産廃情報（（１）鉱さい</summary>
+            IndustrialWaste_Kind1_1300
+            ''' <summary>産廃情報（（１）がれき類</summary>
+            IndustrialWaste_Kind1_1400
+            ''' <summary>産廃情報（（１）家畜ふん尿</summary>
+            IndustrialWaste_Kind1_1500
+            ''' <summary>産廃情報（（１）家畜の死体</summary>
+            IndustrialWaste_Kind1_1600
+            ''' <summary>産廃情報（（１）汚泥</summary>
+            IndustrialWaste_Kind1_1700
+            ''' <summary>産廃情報（（１）汚水処理施設より発生した汚泥</summary>
+            IndustrialWaste_Kind1_1800
+            ''' <summary>産廃情報（（１）処理水</summary>
+            IndustrialWaste_Kind1_1900
+            ''' <summary>産廃情報（（１）上記の産廃を処分するために処理したもの</summary>
+            IndustrialWaste_Kind1_4000
+            ''' <summary>産廃情報（（１）括弧スペース１</summary>
+            IndustrialWaste_Kind1_Space1
+            ''' <summary>産廃情報（（１）括弧スペース１個参照</summary>
+            IndustrialWaste_Kind1_Space1_Name
+            ''' <summary>産廃情報（（１）括弧スペース２</summary>
+            IndustrialWaste_Kind1_Space2
+            ''' <summary>産廃情報（（１）括弧スペース２個参照</summary>
+            IndustrialWaste_Kind1_Space2_Name
+
+            ''' <summary>産廃情報（（２）廃油--）</summary>
+            IndustrialWaste_Kind_ALL_2
+            ''' <summary>産廃情報（（２）廃油</summary>
+            IndustrialWaste_Kind2_7000
+            ''' <summary>産廃情報（（２）廃酸</summary>
+            IndustrialWaste_Kind2_7010
+            ''' <summary>産廃情報（（２）廃アルカリ</summary>
+            IndustrialWaste_Kind2_7100
+            ''' <summary>産廃情報（（２）廃PCB</summary>
+            IndustrialWaste_Kind2_7110
+            ''' <summary>産廃情報（（２）廃PCB</summary>
+            IndustrialWaste_Kind2_7200
+            ''' <summary>産廃情報（（２）廃石綿等</summary>
+            IndustrialWaste_Kind2_7210
+            ''' <summary>産廃情報（（２）廃タール</summary>
+            IndustrialWaste_Kind2_7300
+            ''' <summary>産廃情報（（２）紙くず</summary>
+            IndustrialWaste_Kind2_7410
+            ''' <summary>産廃情報（（２）木くず</summary>
+            IndustrialWaste_Kind2_7421
+            ''' <summary>産廃情報（（２）繊維くず</summary>
+            IndustrialWaste_Kind2_7422
+            ''' <summary>産廃情報（（２）動植物性残さ</summary>
+            IndustrialWaste_Kind2_7423
+            ''' <summary>産廃情報（（２）動物系固形不要物</summary>
+            IndustrialWaste_Kind2_7424
+            ''' <summary>産廃情報（（２）動物のふん尿</summary>
+            IndustrialWaste_Kind2_7425
+            ''' <summary>産廃情報（（２）動物の死体</summary>
+            IndustrialWaste_Kind2_7426
+            ''' <summary>産廃情報（（２）ゴムくず</summary>
+            IndustrialWaste_Kind2_7427
+            ''' <summary>産廃情報（（２）金属くず</summary>
+            IndustrialWaste_Kind2_7428
+            ''' <summary>産廃情報（（２）ガラスくず、コンクリートくず及び陶磁器くず</summary>
+            IndustrialWaste_Kind2_7429
+            ''' <summary>産廃情報（（２）がれき類</summary>
+            IndustrialWaste_Kind2_7430
+            ''' <summary>産廃情報（（２）括弧スペース１</summary>
+            IndustrialWaste_Kind2_Space1
+            ''' <summary>産廃情報（（２）括弧スペース１個参照</summary>
+            IndustrialWaste_Kind2_Space1_Name
+            ''' <summary>産廃情報（（２）括弧スペース２</summary>
+            IndustrialWaste_Kind2_Space2
+            ''' <summary>産廃情報（（２）括弧スペース２個参照</summary>
+            IndustrialWaste_Kind2_Space2_Name
+            ''' <summary>産廃情報（（２）括弧スペース１</summary>
+            IndustrialWaste_Kind2_Space3
+            ''' <summary>産廃情報（（２）括弧スペース１個参照</summary>
+            IndustrialWaste_Kind2_Space3_Name
+            ''' <summary>産廃情報（（２）括弧スペース２</summary>
+            IndustrialWaste_Kind2_Space4
+            ''' <summary>産廃情報（（２）括弧スペース２個参照</summary>
+            IndustrialWaste_Kind2_Space4_Name
+
+            ''' <summary>産廃情報（数量）</summary>
+            IndustrialWaste_Suu1
+            ''' <summary>産廃情報（数量）</summary>
+            IndustrialWaste_Suu2
+
+            ''' <summary>産廃情報（荷姿）</summary>
+            IndustrialWaste_Nisugata1
+            ''' <summary>産廃情報（荷姿）</summary>
+            IndustrialWaste_Nisugata2
+
+            ''' <summary>産廃情報（産廃名称・種類）</summary>
+            IndustrialWaste_SangyouHaikibutu_Name
+            ''' <summary>産廃情報（有害物質（車線））</summary>
+            IndustrialWaste_YuugaiBussitu_Syasen
+            ''' <summary>産廃情報（有害物質）</summary>
+            IndustrialWaste_YuugaiBussitu1
+            ''' <summary>産廃情報（有害物質）</summary>
+            IndustrialWaste_YuugaiBussitu2
+            ''' <summary>産廃情報（処分方法）</summary>
+            IndustrialWaste_SyobunHouhou1
+            ''' <summary>産廃情報（処分方法）</summary>
+            IndustrialWaste_SyobunHouhou2
+
+            ''' <summary>産廃情報（備考（車線））</summary>
+            IndustrialWaste_Bikou_Syasen
+            ''' <summary>産廃情報（備考）</summary>
+            IndustrialWaste_Bikou1
+            ''' <summary>産廃情報（備考）</summary>
+            IndustrialWaste_Bikou2
+            ''' <summary>産廃情報（備考）</summary>
+            IndustrialWaste_Bikou3
+
+            ''' <summary>産業廃棄物処分方法（中間処理産業廃棄物情報）</summary>
+            IntermediateTreatmentIndustrialWaste_Info
+            ''' <summary>産業廃棄物処分方法（中間処理産業廃棄物情報（１））</summary>
+            IntermediateTreatmentIndustrialWaste_Check1
+            ''' <summary>産業廃棄物処分方法（中間処理産業廃棄物情報（２））</summary>
+            IntermediateTreatmentIndustrialWaste_Check2
+            ''' <summary>産業廃棄物処分方法（中間処理産業廃棄物情報（車線））</summary>
+            IntermediateTreatmentIndustrialWaste_Syasen
+            ''' <summary>産業廃棄物処分方法（中間処理産業廃棄物名称１）</summary>
+            IntermediateTreatmentIndustrialWaste_Name1
+            ''' <summary>産業廃棄物処分方法（中間処理産業廃棄物名称２）</summary>
+            IntermediateTreatmentIndustrialWaste_Name2
+
+            ''' <summary>産業廃棄物処分方法（最終処分の場所情報）</summary>
+            PlaceFinalDisposal_Info
+            ''' <summary>産業廃棄物処分方法（最終処分の場所情報（１））</summary>
+            PlaceFinalDisposal_Check1
+            ''' <summary>産業廃棄物処分方法（最終処分の場所情報（２））</summary>
+            PlaceFinalDisposal_Check2
+            ''' <summary>産業廃棄物処分方法（最終処分の場所名）</summary>
+            PlaceFinalDisposal_Name
+            ''' <summary>産業廃棄物処分方法（最終処分の場所所在地）</summary>
+            PlaceFinalDisposal_Address
+            ''' <summary>産業廃棄物処分方法（最終処分の場所電話番号）</summary>
+            PlaceFinalDisposal_Tel
+
+            ''' <summary>運搬受託者</summary>
+            ConveyanceTrustee_Info
+            ''' <summary>運搬受託者（運搬受託者（車線））</summary>
+            ConveyanceTrustee_Syasen
+            ''' <summary>運搬受託者（運搬受託者）</summary>
+            ConveyanceTrustee_Name
+            ''' <summary>運搬受託者（運搬受託者（郵便番号－－）</summary>
+            ConveyanceTrustee_ZipCode
+            ''' <summary>運搬受託者（運搬受託者（電話番号）</summary>
+            ConveyanceTrustee_Tel
+            ''' <summary>運搬受託者（運搬受託者（住所１））</summary>
+            ConveyanceTrustee_Address1
+            ''' <summary>運搬受託者（運搬受託者（住所２））</summary>
+            ConveyanceTrustee_Address2
+
+            ''' <summary>運搬事業場</summary>
+            ConveyanceTrustee_Office_Info
+            ''' <summary>運搬事業場（運搬受託者（運搬事業場（車線））</summary>
+            ConveyanceTrustee_Office_Syasen
+            ''' <summary>運搬事業場（運搬受託者（運搬事業場）</summary>
+            ConveyanceTrustee_Office_Name
+            ''' <summary>運搬事業場（運搬受託者（運搬事業場（郵便番号－－）</summary>
+            ConveyanceTrustee_Office_ZipCode
+            ''' <summary>運搬事業場（運搬受託者（運搬事業場（電話番号）</summary>
+            ConveyanceTrustee_Office_Tel
+            ''' <summary>運搬事業場（運搬受託者（運搬事業場（住所１））</summary>
+            ConveyanceTrustee_Office_Address1
+            ''' <summary>運搬事業場（運搬受託者（運搬事業場（住所２））</summary>
+            ConveyanceTrustee_Office_Address2
+
+            ''' <summary>処分受託者</summary>
+            DisposalTrustee_Info
+            ''' <summary>処分受託者（処分受託者（車線））</summary>
+            DisposalTrustee_Syasen
+            ''' <summary>処分受託者（処分受託者）</summary>
+            DisposalTrustee_Name
+            ''' <summary>処分受託者（処分受託者（郵便番号－－）</summary>
+            DisposalTrustee_ZipCode
+            ''' <summary>処分受託者（処分受託者（電話番号）</summary>
+            DisposalTrustee_Tel
+            ''' <summary>処分受託者（処分受託者（住所１））</summary>
+            DisposalTrustee_Address1
+            ''' <summary>処分受託者（処分受託者（住所２））</summary>
+            DisposalTrustee_Address2
+
+            ''' <summary>処分受託者（積替場所）</summary>
+            DisposalTrustee_Transshipment_Info
+            ''' <summary>処分受託者（積替場所（車線））</summary>
+            DisposalTrustee_Transshipment_Syasen
+            ''' <summary>処分受託者（積替場所名称等）</summary>
+            DisposalTrustee_Transshipment_Name
+            ''' <summary>処分受託者（積替場所（郵便番号－－））</summary>
+            DisposalTrustee_Transshipment_ZipCode
+            ''' <summary>処分受託者（積替場所（電話番号））</summary>
+            DisposalTrustee_Transshipment_Tel
+            ''' <summary>処分受託者（積替場所（住所１））</summary>
+            DisposalTrustee_Transshipment_Address1
+            ''' <summary>処分受託者（積替場所（住所２））</summary>
+            DisposalTrustee_Transshipment_Address2
+
+            ''' <summary>運搬委託契約</summary>
+            TrustOfConveyance_Info
+            ''' <summary>運搬委託契約（処）</summary>
+            TrustOfConveyance_Syasen
+            ''' <summary>運搬委託契約（運搬受託者名１）</summary>
+            TrustOfConveyance_Name1
+            ''' <summary>運搬委託契約（運搬受託者名２（(株).担当営業所））</summary>
+            TrustOfConveyance_Name2
+            ''' <summary>運搬委託契約（委託期間（）)（年）</summary>
+            TrustOfConveyance_Date_Year
+            ''' <summary>運搬委託契約（委託期間（）)（月）</summary>
+            TrustOfConveyance_Date_Month
+            ''' <summary>運搬委託契約（委託期間（）)（日）</summary>
+            TrustOfConveyance_Date_Day
+            ''' <summary>運搬委託契約（契約回数（第　　回契約）)</summary>
+            TrustOfConveyance_Suu
+
+            ''' <summary>処分委託契約</summary>
+            CommissionOfDisposal_Info
+            ''' <summary>処分委託契約（処）</summary>
+            CommissionOfDisposal_Syasen
+            ''' <summary>処分委託契約（処分受託者名１）</summary>
+            CommissionOfDisposal_Name1
+            ''' <summary>処分委託契約（処分受託者名２（(株).担当営業所））</summary>
+            CommissionOfDisposal_Name2
+            ''' <summary>処分委託契約（委託期間（１年間）)（年）</summary>
+            CommissionOfDisposal_Date1_Year
+            ''' <summary>処分委託契約（委託期間（１年間）)（月）</summary>
+            CommissionOfDisposal_Date1_Month
+            ''' <summary>処分委託契約（委託期間（１年間）)（日）</summary>
+            CommissionOfDisposal_Date1_Day
+            ''' <summary>処分委託契約（委託期間（上記処分受託業者へ返還する期日）)（年）</summary>
+            CommissionOfDisposal_Date2_Year
+            ''' <summary>処分委託契約（委託期間（上記処分受託業者へ返還する期日）)（月）</summary>
+            CommissionOfDisposal_Date2_Month
+            ''' <summary>処分委託契約（委託期間（上記処分受託業者へ返還する期日）)（日）</summary>
+            CommissionOfDisposal_Date2_Day
+
+            ''' <summary>最終処分を行なった場所</summary>
+            PlaceWhichPerformedFinalDisposal_Info
+            ''' <summary>最終処分を行なった場所（最終処分を行なった場所名）</summary>
+            PlaceWhichPerformedFinalDisposal_Name
+            ''' <summary>最終処分を行なった場所（最終処分を行なった場所所在地）</summary>
+            PlaceWhichPerformedFinalDisposal_Address
+            ''' <summary>最終処分を行なった場所（最終処分を行なった場所ＴＥＬ）</summary>
+            PlaceWhichPerformedFinalDisposal_Tel
+
+            ''' <summary>照合確認</summary>
+            CollationCheck_Info
+            ''' <summary>照合確認（Ｂ（年））</summary>
+            CollationCheck_Date_B_Year
+            ''' <summary>照合確認（Ｂ（月））</summary>
+            CollationCheck_Date_B_Month
+            ''' <summary>照合確認（Ｂ（日））</summary>
+            CollationCheck_Date_B_Day
+            ''' <summary>照合確認（Ｄ（年））</summary>
+            CollationCheck_Date_D_Year
+            ''' <summary>照合確認（Ｄ（月））</summary>
+            CollationCheck_Date_D_Month
+            ''' <summary>照合確認（Ｄ（日））</summary>
+            CollationCheck_Date_D_Day
+            ''' <summary>照合確認（Ｅ（年））</summary>
+            CollationCheck_Date_E_Year
+            ''' <summary>照合確認（Ｅ（月））</summary>
+            CollationCheck_Date_E_Month
+            ''' <summary>照合確認（Ｅ（日））</summary>
+            CollationCheck_Date_E_Day
+
+            '' ######## 以下印字項目は、産廃８号様式Ａ・連続用紙[A.12/16]にのみ表示される
+            ''' <summary>産業廃棄物処分方法（中間処理産業廃棄物情報（１）車線：中間処分終了確認）</summary>
+            IntermediateTreatmentIndustrialWaste_Syasen2
+            ''' <summary>産業廃棄物情報（種類（２）７４．石綿含有産業廃棄物）</summary>
+            IndustrialWaste_Kind2_7440
+            ''' <summary>産業廃棄物情報（種類（３）１．１</summary>
+            IndustrialWaste_Kind3_1
+            ''' <summary>産業廃棄物情報（種類（３）２．コンクリート固型化物</summary>
+            IndustrialWaste_Kind3_2
+            ''' <summary>産業廃棄物情報（種類（３）３．焼却灰</summary>
+            IndustrialWaste_Kind3_3
+            ''' <summary>産業廃棄物情報（種類（３）４．不燃物</summary>
+            IndustrialWaste_Kind3_4
+            ''' <summary>産業廃棄物情報（備考車線：混合物等を構成する区分）</summary>
+            IndustrialWaste_Bikou_Syasen2
+            ''' <summary>産業廃棄物情報（備考／種類（３））</summary>
+            IndustrialWaste_Kind3_Bikou1
+            ''' <summary>産業廃棄物情報（備考／種類（３））</summary>
+            IndustrialWaste_Kind3_Bikou2
+            ''' <summary>産業廃棄物情報（備考／種類（３））</summary>
+            IndustrialWaste_Kind3_Bikou3
+
+            ''' <summary>
+            ''' The members above carry no explicit values, so they are numbered from 0 in
+            ''' declaration order: Grant_Info is 0, Kind1_0100 is 21, and
+            ''' IndustrialWaste_Kind3_Bikou3 is 167, for 168 print fields in all. The digits in
+            ''' names such as Kind1_0100 or Kind2_7440 are part of the name and are not the member's
+            ''' value. StartIndex is an alias of Grant_Info and adds no field. Because aliases share
+            ''' a value, ToString on 0 may return either name.
+            ''' </summary>
+            StartIndex = 0
+            ''' <summary>
+            ''' MaxIndex is an alias of the last field, so a loop from StartIndex to MaxIndex
+            ''' inclusive visits every field once (0 to 167). A new field must go above StartIndex,
+            ''' and MaxIndex must then point to it. Inserting a member in the middle moves the
+            ''' number of every member after it. The block used only on the A.12/16 form starts at
+            ''' 158, after all the shared fields, so those shared fields keep their numbers.
+            ''' </summary>
+            MaxIndex = IndustrialWaste_Kind3_Bikou3
+        End Enum
+
+        ''' <summary>
+        ''' スタイル列挙定数
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Enum CYRIBEX_IndustrialWaste_A_Nonstop_Denpyou_Style As Integer
+            ''' <summary>スタイル(旧)</summary>
+            Style_Old
+            ''' <summary>スタイル(新-R520301)</summary>
+            Style_New
+        End Enum
+    End Class
+#End Region
+
+#Region "構造体定義 - A:産廃（積替）伝票"
+    Partial Public Class CYRIBEXManifest_IndustrialWaste_A_Transshipment
+        Implements IDisposable
+
+        ''' <summary>マイネーム</summary>
+        Private Const StrCstCls_MyName As String = "ManifestIndustrialWaste_A_Transshipment"
+
+        ''' <summary>プリンタ情報クラス</summary>
+        Private Cls_PrinterInfo As CYRIBEXClass.CYRIBEX_PrinterInfo
+
+        ''' <summary>伝票読取構造体情報クラス</summary>
+        Private Cls_DenpyoReadStructureInfo As CYRIBEXClass.CYRIBEX_DenpyoReadStructureInfo
+
+        ''' <summary>
+        '''　コンストラクタ
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Sub New()
+            ' The steps run in order: printer info, then the shared style entry, then the
+            ' slip-reading structure. If one step throws, the later steps are skipped and
+            ' construction still completes. A field left as Nothing then makes the folder
+            ' properties throw NullReferenceException.
+            Try
+                '//初期処理
+
+                If Cls_PrinterInfo Is Nothing Then
+                    ' Instance fields start as Nothing, so in a new object this branch always
+                    ' runs.
+                    Me.Cls_PrinterInfo = New CYRIBEXClass.CYRIBEX_PrinterInfo
+                End If
+                ' The info object is keyed by StrCstCls_MyName. Every SetInfomation and AddItem
+                ' call in this class passes the same constant.
+                Me.Cls_PrinterInfo.SetInfomation(StrCstCls_MyName, True)
+
+                ' ClsPub_DenpyouStyleInfo belongs to Mdl_Common, so every instance sees the same
+                ' registry. The check stops a second construction from adding Style_New again. It
+                ' tests only the style number and not the name, so if any caller has already
+                ' registered Style_New, no entry is added under this class's name. The style enum
+                ' here comes from Mdl_Common, not from the nested A_Nonstop style enum.
+                If Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(Mdl_Common.CYRIBEX_Denpyou_Style.Style_New) = False Then
+                    ' The entry is added here and never removed by Dispose, so it lasts as long as
+                    ' the shared registry.
+                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, Mdl_Common.CYRIBEX_Denpyou_Style.Style_New, True)
+                End If
+
+                ' Same pattern as the printer info. It is reached only if the printer info and
+                ' style steps did not throw.
+                If Cls_DenpyoReadStructureInfo Is Nothing Then
+                    Me.Cls_DenpyoReadStructureInfo = New CYRIBEXClass.CYRIBEX_DenpyoReadStructureInfo
+                End If
+                ' This uses the same name key as the printer info, so both settings objects refer
+                ' to the same slip type.
+                Me.Cls_DenpyoReadStructureInfo.SetInfomation(StrCstCls_MyName, True)
+
+            Catch ex As System.Exception
+                '例外らん
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' デストラクタ
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Overridable Sub Dispose() Implements System.IDisposable.Dispose
+            ' Dispose only drops the two references. It calls nothing on the objects and leaves
+            ' the Style_New registration in place. After Dispose, both folder properties throw
+            ' NullReferenceException, because their fields are Nothing.
+            Try
+                '//メモリの開放
+                If Cls_PrinterInfo IsNot Nothing Then
+                    Cls_PrinterInfo = Nothing
+                End If
+
+                ' Each field is cleared on its own, so a partly built instance, with only the
+                ' printer info set, can still be disposed.
+                If Cls_DenpyoReadStructureInfo IsNot Nothing Then
+                    Cls_DenpyoReadStructureInfo = Nothing
+                End If
+
+            Catch ex As System.Exception
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' 電子帳票保存時の基底アドレス[プロパティ]
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks>プリンタ情報</remarks>
+        Public Property PrinterInformationFolder() As String
+            Get
+                ' This is a pass-through with no storage of its own. The folder lives in
+                ' Cls_PrinterInfo, so it is valid only between a successful New and Dispose.
+                Return Me.Cls_PrinterInfo.InformationFolder
+            End Get
+            Set(ByVal Value As String)
+                ' The value is passed on as given. This class does no check for Nothing, empty or
+                ' a missing folder.
+                Me.Cls_PrinterInfo.InformationFolder = Value
+
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' 電子帳票保存時の基底アドレス[プロパティ]
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks>産廃　伝票読取用構造体情報</remarks>
+        Public Property DenpyoReadStructureInfoInformationFolder() As String
+            Get
+                ' This maps to StdInformationFolder, not InformationFolder. The two properties
+                ' point at different settings objects, and each can hold a different folder.
+                Return Me.Cls_DenpyoReadStructureInfo.StdInformationFolder
+            End Get
+            Set(ByVal Value As String)
+                ' As with the printer folder, the value is stored only in the reading-structure
+                ' object. Setting it after Dispose throws NullReferenceException.
+                Me.Cls_DenpyoReadStructureInfo.StdInformationFolder = Value
+
+            End Set
+        End Property
+
+    End Class
+#End Region
+
+
+End Class

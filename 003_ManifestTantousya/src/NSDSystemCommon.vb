@@ -1,0 +1,9 @@
+''' <summary>
+''' Every field starts as Nothing; version parts are strings, not numbers.
+''' </summary>
+Public Class NSDSystemCommon
+    Public SystemName As String = Nothing
+    Public VersionMajorNo As String = Nothing
+    Public VersionMinorNo As String = Nothing
+    Public VersionRevisionNo As String = Nothing
+End Class
