@@ -1,19 +1,19 @@
 Partial Public Class SFrm_Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub InitControl_ManifestWastes(ByRef ClsRef_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo)
+    Private Sub InitControl_ManifestWastes(ByRef ClsRef_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
         Try
-            Dim ItmBuff As CYRIBEX_PG_DenpyouCtrlSettingInfo
-            Dim CtrlMI_List As CYRIBEXControlMove.CYRIBEX_CM_MoveInfo_List
-            Dim TCtrlList As CYRIBEXSystemTableWrite.CYRIBEXTableItemIndexInfo
+            Dim ItmBuff As NSD_PG_DenpyouCtrlSettingInfo
+            Dim CtrlMI_List As NSDControlMove.NSD_CM_MoveInfo_List
+            Dim TCtrlList As NSDSystemTableWrite.NSDTableItemIndexInfo
 
-            Dim TInputList As CYRIBEXSystemTableWrite.CYRIBEXTableItemInputInfo
+            Dim TInputList As NSDSystemTableWrite.NSDTableItemInputInfo
 
             ' Every table read below uses this same start index, so row numbers here and IndexNo
             ' in the move info refer to the same rows.
             Dim InitStartIndex As Integer = 1
 
-            Dim TableNo As CYRIBEXSystemTable.TableNo = IntCls_MainTableNo
+            Dim TableNo As NSDSystemTable.TableNo = IntCls_MainTableNo
 
             InitCtrol_SetForeColorBlack(Me.GB_Manifest_Wastes)
             InitCtrol_SetForeColorBlack(Me.GB_Create)
@@ -32,9 +32,9 @@ Partial Public Class SFrm_Main
             ' is the starting choice.
             With Me.Cmb_TransshipmentNo 'ComboBox
                 .Items.Clear()
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("印刷なし", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_UNKNOWN)) 'USE_UNKNOWN = 0,
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("有", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_EXIST)) 'USE_EXIST = 1,
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("無", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_NOT_EXIST)) 'USE_NOT_EXIST = 2,
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("印刷なし", NSDDataFile.NSD_DATA_USE_KIND.USE_UNKNOWN)) 'USE_UNKNOWN = 0,
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("有", NSDDataFile.NSD_DATA_USE_KIND.USE_EXIST)) 'USE_EXIST = 1,
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("無", NSDDataFile.NSD_DATA_USE_KIND.USE_NOT_EXIST)) 'USE_NOT_EXIST = 2,
                 .SelectedIndex = 0
             End With
             InitControl_ComboBox(Me.Cmb_TransshipmentNo, Me.GB_CTIC, Nothing)
@@ -42,14 +42,14 @@ Partial Public Class SFrm_Main
             ' Items are added in value order, 0 to 5, and index 0 is selected.
             With Me.Cmb_CarStyle 'ComboBox
                 .Items.Clear()
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("印刷なし", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_UNKNOWN)) 'USE_UNKNOWN = 0,
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("ダンプ", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_EXIST)) 'USE_EXIST = 1,
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("平ボデー", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_NOT_EXIST)) 'USE_NOT_EXIST = 2,
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("パッカー", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_LOCK_ONLY)) 'USE_LOCK_ONLY = 3,
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("コンテナ", CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_EXIST_NOT_SET)) 'USE_EXIST_NOT_SET = 4
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("印刷なし", NSDDataFile.NSD_DATA_USE_KIND.USE_UNKNOWN)) 'USE_UNKNOWN = 0,
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("ダンプ", NSDDataFile.NSD_DATA_USE_KIND.USE_EXIST)) 'USE_EXIST = 1,
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("平ボデー", NSDDataFile.NSD_DATA_USE_KIND.USE_NOT_EXIST)) 'USE_NOT_EXIST = 2,
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("パッカー", NSDDataFile.NSD_DATA_USE_KIND.USE_LOCK_ONLY)) 'USE_LOCK_ONLY = 3,
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("コンテナ", NSDDataFile.NSD_DATA_USE_KIND.USE_EXIST_NOT_SET)) 'USE_EXIST_NOT_SET = 4
                 ' No named member is used for 5; the cast keeps item position equal to value, 0 to
                 ' 5.
-                .Items.Add(New CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_HelpList_UseKindInfo("その他", CType(5, CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND)))
+                .Items.Add(New NSD_PG_CtrlInfo.NSD_PG_HelpList_UseKindInfo("その他", CType(5, NSDDataFile.NSD_DATA_USE_KIND)))
                 .SelectedIndex = 0
             End With
             InitControl_ComboBox(Me.Cmb_CarStyle, Me.GB_CTIC, Nothing)
@@ -57,8 +57,8 @@ Partial Public Class SFrm_Main
             ' Upper bound 47 gives 48 slots, rows 0 to 47, matching the case values below; rows
             ' that are not text boxes stay Nothing.
             Dim BytBuff(47) As ArrayList
-            Dim TextBoxMaxCount As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(TableNo, InitStartIndex, CYRIBEXSystemTableWrite.CYRIBEX_MAX_INDEX_STYLE.Style_TextBoxCount)
-            Dim ItemMaxCount As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(TableNo, InitStartIndex, CYRIBEXSystemTableWrite.CYRIBEX_MAX_INDEX_STYLE.Style_All)
+            Dim TextBoxMaxCount As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(TableNo, InitStartIndex, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_TextBoxCount)
+            Dim ItemMaxCount As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(TableNo, InitStartIndex, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_All)
 
             TInputList = ClsPub_SystemTableWrite(TableNo, InitStartIndex)
 
@@ -81,7 +81,7 @@ Partial Public Class SFrm_Main
             Do Until fCnt > ItemMaxCount
                 ' Non-text-box rows are skipped here but still counted, keeping fCnt equal to the
                 ' row number.
-                If TInputList.Items(fCnt).Int_ControlKind <> CYRIBEXSystemTableWrite.CYRIBEX_INPUT_CONTROL_KIND.Kind_TextBox Then
+                If TInputList.Items(fCnt).Int_ControlKind <> NSDSystemTableWrite.NSD_INPUT_CONTROL_KIND.Kind_TextBox Then
                     fCnt = fCnt + 1
                     Continue Do
                 End If
@@ -91,12 +91,12 @@ Partial Public Class SFrm_Main
 
                 Dim GetCtrlIndex As Integer = TCtrlList.Items(fCnt)
                 Dim OneSkip As Integer = 0
-                Dim OneInputStyle As CYRIBEXTextBox.CYRIBEX_TEXT_INPUT_STYLE = CYRIBEXTextBox.CYRIBEX_TEXT_INPUT_STYLE.INPUT_NORMAL
+                Dim OneInputStyle As NSDTextBox.NSD_TEXT_INPUT_STYLE = NSDTextBox.NSD_TEXT_INPUT_STYLE.INPUT_NORMAL
                 Dim BlnCheckZeroGet As Boolean = False
 
                 ' Stored by the slot from TCtrlList, not by row number; the slot must lie in 0 to
                 ' TextBoxMaxCount - 1.
-                ClsRef_DKind.Cls_TextBox(GetCtrlIndex) = New CYRIBEXTextBox
+                ClsRef_DKind.Cls_TextBox(GetCtrlIndex) = New NSDTextBox
                 InitControl_OneTextBox(ClsRef_DKind, GetCtrlIndex, fCnt, InitStartIndex)
                 ' Cases match by value, not position, so 34, 40 and 44 to 46 sitting out of
                 ' numeric order changes nothing.
@@ -136,7 +136,7 @@ Partial Public Class SFrm_Main
                             .SetTextBox = Me.Txt_DOP_J_No01
                             .SetLabel = Me.LB_DOP_01
                             SetObjCtrol(OnFocusObj, Me.GB_JGyousya)
-                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, CYRIBEXSystemTable.TableNo.Tbl_PBInfo, Me.Btn_DOP_J_No01, Me.Btn_DOP_J_No01_Write, True, True)
+                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, NSDSystemTable.TableNo.Tbl_PBInfo, Me.Btn_DOP_J_No01, Me.Btn_DOP_J_No01_Write, True, True)
                         End With
                     Case 5 '	〒	Txt_DOP_Zip	Lbl_DOP_01_Zip
                         With ClsRef_DKind.Cls_TextBox(GetCtrlIndex)
@@ -173,7 +173,7 @@ Partial Public Class SFrm_Main
                             .SetTextBox = Me.Txt_DOP_J_No02
                             .SetLabel = Me.LB_DOP_06
                             SetObjCtrol(OnFocusObj, Me.GB_DOP_2)
-                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, CYRIBEXSystemTable.TableNo.Tbl_PBInfo, Me.Btn_DOP_J_No02, Me.Btn_DOP_J_No02_Write, True, True)
+                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, NSDSystemTable.TableNo.Tbl_PBInfo, Me.Btn_DOP_J_No02, Me.Btn_DOP_J_No02_Write, True, True)
                         End With
                     Case 11 '	〒	Txt_DOP_DPNo	LB_DOP_07
                         With ClsRef_DKind.Cls_TextBox(GetCtrlIndex)
@@ -212,7 +212,7 @@ Partial Public Class SFrm_Main
                             .SetTextBox = Me.Txt_C_No
                             .SetLabel = Me.Lbl_DC_01
                             SetObjCtrol(OnFocusObj, Me.GB_DenpyouCreater)
-                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, CYRIBEXSystemTable.TableNo.Tbl_Tantousya, Me.Btn_C_No, Me.Btn_C_No_Write, True, True)
+                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, NSDSystemTable.TableNo.Tbl_Tantousya, Me.Btn_C_No, Me.Btn_C_No_Write, True, True)
                         End With
                     Case 17 '	　所属	Txt_C_Affiliation	Lbl_DC_02
                         With ClsRef_DKind.Cls_TextBox(GetCtrlIndex)
@@ -345,7 +345,7 @@ Partial Public Class SFrm_Main
                             .SetTextBox = Me.Txt_CTIC_05
                             .SetLabel = Me.Lbl_CTIC_05
                             SetObjCtrol(OnFocusObj, Me.GB_CTIC)
-                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, CYRIBEXSystemTable.TableNo.Tbl_PBInfo, Me.Btn_CTIC_05, Me.Btn_CTIC_05_Write, True, True)
+                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, NSDSystemTable.TableNo.Tbl_PBInfo, Me.Btn_CTIC_05, Me.Btn_CTIC_05_Write, True, True)
                         End With
                     Case 36 '	〒	Txt_CTIC_06	Lbl_CTIC_06_Zip
                         With ClsRef_DKind.Cls_TextBox(GetCtrlIndex)
@@ -381,13 +381,13 @@ Partial Public Class SFrm_Main
                         With ClsRef_DKind.Cls_TextBox(GetCtrlIndex)
                             .SetTextBox = Me.Txt_CTIC_02
                             .SetLabel = Me.Lbl_CTIC_02
-                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, CYRIBEXSystemTable.TableNo.Tbl_Tantousya, Me.Btn_CTIC_02, Me.Btn_CTIC_02_Write, False, False)
+                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, NSDSystemTable.TableNo.Tbl_Tantousya, Me.Btn_CTIC_02, Me.Btn_CTIC_02_Write, False, False)
                         End With
                     Case 43 '	　車両番号	Txt_CTIC_03	Lbl_CTIC_03				Btn_CTIC_03	Btn_CTIC_03_Write
                         With ClsRef_DKind.Cls_TextBox(GetCtrlIndex)
                             .SetTextBox = Me.Txt_CTIC_03
                             .SetLabel = Me.Lbl_CTIC_03
-                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, CYRIBEXSystemTable.TableNo.Tbl_Syaryou, Me.Btn_CTIC_03, Me.Btn_CTIC_03_Write, False, False)
+                            Set_HelpList(ClsRef_DKind, GetCtrlIndex, NSDSystemTable.TableNo.Tbl_Syaryou, Me.Btn_CTIC_03, Me.Btn_CTIC_03_Write, False, False)
                         End With
                     Case 40 '	　運搬処分期間	Txt_CTIC_04	Lbl_CTIC_04
                         With ClsRef_DKind.Cls_TextBox(GetCtrlIndex)
@@ -455,7 +455,7 @@ Partial Public Class SFrm_Main
             ' The handler is attached only when the move info is first created, so calling this
             ' method again does not attach it a second time.
             If ClsRef_DKind.Cls_CtrlMoveInfo Is Nothing Then
-                ClsRef_DKind.Cls_CtrlMoveInfo = New CYRIBEXControlMove.CYRIBEX_C_MoveInfo
+                ClsRef_DKind.Cls_CtrlMoveInfo = New NSDControlMove.NSD_C_MoveInfo
 
                 AddHandler ClsRef_DKind.Cls_CtrlMoveInfo.Event_GetAfterMoveCount, AddressOf GetAfterMoveCountEventHandler
             End If
@@ -468,28 +468,28 @@ Partial Public Class SFrm_Main
             ' previous entry's values: a check-box entry leaves Int_TxtBoxIndex as it was, and a
             ' kind that is neither text nor check box leaves Int_CStyle and both indexes
             ' unchanged.
-            ItmBuff = New CYRIBEX_PG_DenpyouCtrlSettingInfo
+            ItmBuff = New NSD_PG_DenpyouCtrlSettingInfo
 
             ItmBuff.Cls_DKind = ClsRef_DKind
 
             CtrlMI_List = ClsPub_SystemTableWrite.DenpyouMoveInfo(InitStartIndex)
 
             For mCnt As Integer = 0 To CtrlMI_List.List.Length - 1
-                Dim TCIptFld As CYRIBEXSystemTableWrite.CYRIBEX_PG_TableFieldInfo = Nothing
+                Dim TCIptFld As NSDSystemTableWrite.NSD_PG_TableFieldInfo = Nothing
                 ClsPub_SystemTableWrite.GetTableFieldName(TableNo, CtrlMI_List.List(mCnt).IntCls_IndexNo, TCIptFld, InitStartIndex)
 
                 With ItmBuff
 
                     Select Case TCIptFld.Int_ControlKind
-                        Case CYRIBEXSystemTableWrite.CYRIBEX_INPUT_CONTROL_KIND.Kind_TextBox
-                            .Int_CStyle = CYRIBEXControlMove.CYRIBEX_CM_Ctrl_Style.Style_TextBox
+                        Case NSDSystemTableWrite.NSD_INPUT_CONTROL_KIND.Kind_TextBox
+                            .Int_CStyle = NSDControlMove.NSD_CM_Ctrl_Style.Style_TextBox
                             ' IndexNo is a table row, mapped through the same TCtrlList as
                             ' GetCtrlIndex in the loop, so the movement order reaches the same
-                            ' CYRIBEXTextBox slots wired above.
+                            ' NSDTextBox slots wired above.
                             .Int_TxtBoxIndex = TCtrlList.Items(CtrlMI_List.List(mCnt).IntCls_IndexNo)
 
-                        Case CYRIBEXSystemTableWrite.CYRIBEX_INPUT_CONTROL_KIND.Kind_CheckBox
-                            .Int_CStyle = CYRIBEXControlMove.CYRIBEX_CM_Ctrl_Style.Style_CheckBox
+                        Case NSDSystemTableWrite.NSD_INPUT_CONTROL_KIND.Kind_CheckBox
+                            .Int_CStyle = NSDControlMove.NSD_CM_Ctrl_Style.Style_CheckBox
                             .Int_CheckBoxIndex = TCtrlList.Items(CtrlMI_List.List(mCnt).IntCls_IndexNo)
 
                     End Select

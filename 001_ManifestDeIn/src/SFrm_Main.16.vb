@@ -485,10 +485,10 @@ Partial Public Class SFrm_Main
             Call ClsPub_DenpyouPrint.PrintPage_Start(sender, e, ClsWk_DKind, BlnWk_PgChk, BlnWk_EmptyDataChk)
 
             '画面から印刷用テーブルへデータ移行_______________________
-            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestWastes_DataInfo, ClsWk_DKind, 1)
+            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestWastes_Data, ClsWk_DKind, 1)
             '__________________________________________________________
 
-            Call ClsPub_ManifestWastes.SetReadDataToPrintData(ClsPub_ManifestWastes_DataInfo, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
+            Call ClsPub_ManifestWastes.SetReadDataToPrintData(ClsPub_ManifestWastes_Data, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
 
             ' PrintPage_End runs after the print data is filled. The copy check comes last, once
             ' this page is complete.
@@ -522,9 +522,9 @@ Partial Public Class SFrm_Main
             Call ClsPub_DenpyouPrint.PrintPage_Start(sender, e, ClsWk_DKind, BlnWk_PgChk, BlnWk_EmptyDataChk)
 
             '画面から印刷用テーブルへデータ移行_______________________
-            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestIndustrialWaste_A_Nonstop_DataInfo, ClsWk_DKind, 2)
+            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestIndustrialWaste_A_Nonstop_Data, ClsWk_DKind, 2)
             '__________________________________________________________
-            Call ClsPub_ManifestIndustrialWaste_A_Nonstop.SetReadDataToPrintData(ClsPub_ManifestIndustrialWaste_A_Nonstop_DataInfo, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
+            Call ClsPub_ManifestIndustrialWaste_A_Nonstop.SetReadDataToPrintData(ClsPub_ManifestIndustrialWaste_A_Nonstop_Data, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
 
             Call ClsPub_DenpyouPrint.PrintPage_End(sender, e, ClsWk_DKind, BlnWk_PgChk)
             Call CheckPrintCount(e)
@@ -553,9 +553,9 @@ Partial Public Class SFrm_Main
             Call ClsPub_DenpyouPrint.PrintPage_Start(sender, e, ClsWk_DKind, BlnWk_PgChk, BlnWk_EmptyDataChk)
 
             '画面から印刷用テーブルへデータ移行_______________________
-            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestIndustrialWaste_A_Transshipment_DataInfo, ClsWk_DKind, 3)
+            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestIndustrialWaste_A_Transshipment_Data, ClsWk_DKind, 3)
             '__________________________________________________________
-            Call ClsPub_ManifestIndustrialWaste_A_Transshipment.SetReadDataToPrintData(ClsPub_ManifestIndustrialWaste_A_Transshipment_DataInfo, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
+            Call ClsPub_ManifestIndustrialWaste_A_Transshipment.SetReadDataToPrintData(ClsPub_ManifestIndustrialWaste_A_Transshipment_Data, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
             Call ClsPub_DenpyouPrint.PrintPage_End(sender, e, ClsWk_DKind, BlnWk_PgChk)
 
 
@@ -585,9 +585,9 @@ Partial Public Class SFrm_Main
             Call ClsPub_DenpyouPrint.PrintPage_Start(sender, e, ClsWk_DKind, BlnWk_PgChk, BlnWk_EmptyDataChk)
 
             '画面から印刷用テーブルへデータ移行_______________________
-            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste_DataInfo, ClsWk_DKind, 4)
+            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste_Data, ClsWk_DKind, 4)
             '__________________________________________________________
-            Call ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste.SetReadDataToPrintData(ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste_DataInfo, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
+            Call ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste.SetReadDataToPrintData(ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste_Data, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
             Call ClsPub_DenpyouPrint.PrintPage_End(sender, e, ClsWk_DKind, BlnWk_PgChk)
 
             Call CheckPrintCount(e)
@@ -617,9 +617,9 @@ Partial Public Class SFrm_Main
             Call ClsPub_DenpyouPrint.PrintPage_Start(sender, e, ClsWk_DKind, BlnWk_PgChk, BlnWk_EmptyDataChk)
 
             '画面から印刷用テーブルへデータ移行_______________________
-            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestClericalWastes_DataInfo, ClsWk_DKind, 5)
+            Call SetControlToBuff_Denpyou(NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, ClsPub_ManifestClericalWastes_Data, ClsWk_DKind, 5)
             '__________________________________________________________
-            Call ClsPub_ManifestClericalWastes.SetReadDataToPrintData(ClsPub_ManifestClericalWastes_DataInfo, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
+            Call ClsPub_ManifestClericalWastes.SetReadDataToPrintData(ClsPub_ManifestClericalWastes_Data, ClsWk_DKind.Cls_PPI, BlnWk_EmptyDataChk) 'ポインタ
 
             Call ClsPub_DenpyouPrint.PrintPage_End(sender, e, ClsWk_DKind, BlnWk_PgChk)
 

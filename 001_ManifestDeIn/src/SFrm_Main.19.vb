@@ -19,11 +19,11 @@ Partial Public Class SFrm_Main
             ' printed.
             If IntCls64_ReadDataID = 0 Then
                 'データを読み込んでいないので脱出
-                CYRIBEXMsgBox("印刷する伝票を呼び出してください。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
+                NSDMsgBox("印刷する伝票を呼び出してください。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
                 Exit Sub
             End If
 
-            Dim Cls_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo = Cls_NowDenpyouKind
+            Dim Cls_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = Cls_NowDenpyouKind
             Dim StrPrint As String = "伝票を印刷します。" & vbCrLf & "よろしいですか？"
 
             ' The kind name is added to the prompt only when more than one kind can be chosen.
@@ -31,7 +31,7 @@ Partial Public Class SFrm_Main
                 StrPrint = "伝票種類：" & Cls_DKind.Str_Name & vbCrLf & vbCrLf & StrPrint
             End If
 
-            If CYRIBEXMsgBox(StrPrint, MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.No Then
+            If NSDMsgBox(StrPrint, MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
 
@@ -41,7 +41,7 @@ Partial Public Class SFrm_Main
             'プリンタが定義されているか
             If Not ClsPub_DenpyouPrint.IsSettingOkPrinter(Cls_DKind, Cmb_PrintPattern.SelectedIndex) Then
                 ' Printing goes on whether or not the user sets up a printer here.
-                If CYRIBEXMsgBox("印刷するプリンターが設定されていません。" & vbCrLf & "プリンターを設定しますか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.Yes Then
+                If NSDMsgBox("印刷するプリンターが設定されていません。" & vbCrLf & "プリンターを設定しますか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.Yes Then
                     TSMI_SerPrinter_Click_Sub(Cls_DKind)
                 End If
             End If
@@ -99,7 +99,7 @@ Partial Public Class SFrm_Main
             ' The combo index starts at 0 and the print kind at 1, so the first entry (index 0)
             ' prints as kind 1.
             ClsPub_DenpyouPrint.DenpyouKind = Me.Cmb_DenpyouKind.SelectedIndex + 1
-            Dim Cls_SearchKey As New CYRIBEXDataFile.CYRIBEX_DATA_SearchKeyInfo
+            Dim Cls_SearchKey As New NSDDataFile.NSD_DATA_SearchKeyInfo
             ' Only the record number is set in the key, and it identifies the slip to print.
             Cls_SearchKey.Int64_RecodeNo = IntCls64_ReadDataID
 
@@ -142,7 +142,7 @@ Partial Public Class SFrm_Main
                 Exit Sub
             End If
 
-            Dim Cls_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo = Cls_NowDenpyouKind
+            Dim Cls_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = Cls_NowDenpyouKind
             Try
                 '入力データ存在チェック/変更チェック
                 Dim Bln_ChangeData As Boolean = False
@@ -166,7 +166,7 @@ Partial Public Class SFrm_Main
                 End If
 
                 If Bln_ChangeData = False Then
-                    CYRIBEXMsgBox("入力データが無いか、データの変更が行われていません。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
+                    NSDMsgBox("入力データが無いか、データの変更が行われていません。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
                     SetEnabled_WriteButton(False)
                     ' Exit Try leaves only the inner Try, and the write button is disabled until
                     ' the data changes.
@@ -178,27 +178,27 @@ Partial Public Class SFrm_Main
                 Dim I As Integer = 0
 
                 'メインファイルの書込みテーブル種類をセット
-                Select Case DirectCast(Cmb_DenpyouKind.SelectedItem, CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo).Int_Kind
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_Wastes
+                Select Case DirectCast(Cmb_DenpyouKind.SelectedItem, NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo).Int_Kind
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_Wastes
                         '建設系廃棄物
                         I = 1
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
                         '産業廃棄物（Ａ票)
                         I = 2
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Transshipment
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Transshipment
                         '産業廃棄物（Ａ票)
                         I = 3
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_Construction_Relation_Waste
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_Construction_Relation_Waste
                         '産業廃棄物（Ａ票)
                         I = 4
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_ClericalWastes
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_ClericalWastes
                         '事務系廃棄物
                         I = 5
                 End Select
 
                 Dim J As Integer = 0
-                Dim Int_FieldCount As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(IntCls_MainTableNo, I, CYRIBEXSystemTableWrite.CYRIBEX_MAX_INDEX_STYLE.Style_All)
-                Dim TmpSetClass As CYRIBEXSystemTableWrite.CYRIBEXTableItemInputInfo_Entry
+                Dim Int_FieldCount As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(IntCls_MainTableNo, I, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_All)
+                Dim TmpSetClass As NSDSystemTableWrite.NSDTableItemInputInfo_Entry
                 ' The upper bound is inclusive, so the value from GetTableFieldMaxCount is used as
                 ' the last index. Table field J is checked against text box J, so the kind's text
                 ' boxes must follow the table's field order.
@@ -207,12 +207,12 @@ Partial Public Class SFrm_Main
                     ' Only Style_ON and Style_FixON fields are required. The first missing one
                     ' gets a message and focus, and the whole write stops with nothing saved.
                     Select Case TmpSetClass.Int_NecessaryInput
-                        Case CYRIBEXSystemTableWrite.CYRIBEX_NecessaryInput_Style.Style_ON, CYRIBEXSystemTableWrite.CYRIBEX_NecessaryInput_Style.Style_FixON
+                        Case NSDSystemTableWrite.NSD_NecessaryInput_Style.Style_ON, NSDSystemTableWrite.NSD_NecessaryInput_Style.Style_FixON
                             '必須入力項目
-                            If (TmpSetClass.Int_Specially_InputStyle And CYRIBEXSystemTableWrite.CYRIBEX_INPUT_SPECIALLY_STYLE.Style_SetComboBoxValue) <> 0 Then
+                            If (TmpSetClass.Int_Specially_InputStyle And NSDSystemTableWrite.NSD_INPUT_SPECIALLY_STYLE.Style_SetComboBoxValue) <> 0 Then
                                 'コンボボックス入力
                                 If Cls_DKind.Cls_TextBox(J).SetComboBox.SelectedIndex = -1 Then
-                                    CYRIBEXMsgBox("「" & TmpSetClass.Str_Name & "」を選択してください。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
+                                    NSDMsgBox("「" & TmpSetClass.Str_Name & "」を選択してください。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
                                     Cls_DKind.Cls_TextBox(J).SetComboBox.Focus()
                                     '中止
                                     Exit Sub
@@ -220,7 +220,7 @@ Partial Public Class SFrm_Main
                             Else
                                 'テキストボックス入力
                                 If String.IsNullOrEmpty(Cls_DKind.Cls_TextBox(J).SetTextBox.Text) Then
-                                    CYRIBEXMsgBox("「" & TmpSetClass.Str_Name & "」を入力してください。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
+                                    NSDMsgBox("「" & TmpSetClass.Str_Name & "」を入力してください。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
                                     Cls_DKind.Cls_TextBox(J).SetTextBox.Focus()
                                     '中止
                                     Exit Sub
@@ -232,7 +232,7 @@ Partial Public Class SFrm_Main
                 ' The confirmation appears only when configured. Answering No returns before any
                 ' control value is copied into the buffers.
                 If ClsPub_PgInfo.Cls_SystemInfo.Bln_BeforeWriteMsg Then
-                    If CYRIBEXMsgBox("登録します。" & vbCrLf & "よろしいですか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.No Then
+                    If NSDMsgBox("登録します。" & vbCrLf & "よろしいですか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.No Then
                         Exit Sub
                     End If
                 End If
@@ -242,24 +242,24 @@ Partial Public Class SFrm_Main
 
                 ' Control values are copied into the shared buffer for the kind, and ClsWrite
                 ' refers to that same buffer.
-                Select Case DirectCast(Cmb_DenpyouKind.SelectedItem, CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo).Int_Kind
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_Wastes
+                Select Case DirectCast(Cmb_DenpyouKind.SelectedItem, NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo).Int_Kind
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_Wastes
                         '建設系廃棄物
                         SetControlToBuff_ManifestWastes(ClsPub_ManifestWastes_FileData)
                         ClsWrite = ClsPub_ManifestWastes_FileData
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
                         '産業廃棄物（Ａ票)
-                        SetControlToBuff_CYRIBEXManifest_IndustrialWaste_A_Nonstop(ClsPub_ManifestIndustrialWaste_A_Nonstop_FileData)
+                        SetControlToBuff_NSDManifest_IndustrialWaste_A_Nonstop(ClsPub_ManifestIndustrialWaste_A_Nonstop_FileData)
                         ClsWrite = ClsPub_ManifestIndustrialWaste_A_Nonstop_FileData
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Transshipment
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Transshipment
                         '産業廃棄物（Ａ票)
-                        SetControlToBuff_CYRIBEXManifest_IndustrialWaste_A_Transshipment(ClsPub_ManifestIndustrialWaste_A_Transshipment_FileData)
+                        SetControlToBuff_NSDManifest_IndustrialWaste_A_Transshipment(ClsPub_ManifestIndustrialWaste_A_Transshipment_FileData)
                         ClsWrite = ClsPub_ManifestIndustrialWaste_A_Transshipment_FileData
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_Construction_Relation_Waste
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_Construction_Relation_Waste
                         '産業廃棄物（Ａ票)
-                        SetControlToBuff_CYRIBEXManifest_IndustrialWaste_Construction_Relation_Waste(ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste_FileData)
+                        SetControlToBuff_NSDManifest_IndustrialWaste_Construction_Relation_Waste(ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste_FileData)
                         ClsWrite = ClsPub_ManifestIndustrialWaste_Construction_Relation_Waste_FileData
-                    Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_ClericalWastes
+                    Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_ClericalWastes
                         '事務系廃棄物
                         SetControlToBuff_ManifestClericalWastes(ClsPub_ManifestClericalWastes_FileData)
                         ClsWrite = ClsPub_ManifestClericalWastes_FileData
@@ -302,8 +302,8 @@ Partial Public Class SFrm_Main
                 ' The error state is reset before writing, so the Select on ErrNo below sees only
                 ' the result of this write.
                 ClsPub_DataFile.NOTSET_ERR_SUCCESS = True
-                ClsPub_DataFile.ErrNo = CYRIBEXDataFile.CYRIBEX_DATAFILE_ERROR_NO.ERR_SUCCESS
-                Dim WrtDenpyouData As New CYRIBEXDataFile.CYRIBEX_DENPYOU_DATA_STYLE_INFO
+                ClsPub_DataFile.ErrNo = NSDDataFile.NSD_DATAFILE_ERROR_NO.ERR_SUCCESS
+                Dim WrtDenpyouData As New NSDDataFile.NSD_DENPYOU_DATA_STYLE_INFO
                 ' ファイル書込
                 With WrtDenpyouData
                     ' Each array has one element because exactly one header record is written.
@@ -314,8 +314,8 @@ Partial Public Class SFrm_Main
                     ' back from this array.
                     .Int64_HeaderRecodeNo(0) = IntCls64_ReadDataID
                     ReDim .Int_HeaderFileNo(0)
-                    .Int_HeaderFileNo(0) = CYRIBEXDataFile.CYRIBEX_FILE_NO.File_DenpyouHead01
-                    .Int_DataStyle = CYRIBEXDataFile.CYRIBEX_DENPYOU_DATA_STYLE.STYLE_ONE_ANY_STYLE_DATA
+                    .Int_HeaderFileNo(0) = NSDDataFile.NSD_FILE_NO.File_DenpyouHead01
+                    .Int_DataStyle = NSDDataFile.NSD_DENPYOU_DATA_STYLE.STYLE_ONE_ANY_STYLE_DATA
                     .Str_DenpyouNoField = StrPub_Field_Name_JisyaDenpyouNo
                     .Int_DenpyouNoStyle = Cls_DenpyouNoInfo.Int_DenpyoNoStyle
                     ' -1 means the slip number has no year-month field, so Nothing is passed.
@@ -346,7 +346,7 @@ Partial Public Class SFrm_Main
                     IntCls64_ReadDataID = WrtDenpyouData.Int64_HeaderRecodeNo(0)
 
                     SetEnabled_PrintButton()
-                    CYRIBEXMsgBox("登録しました。" & vbCrLf & vbCrLf & "自社伝票№：" & Str_DenpyouNo, MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
+                    NSDMsgBox("登録しました。" & vbCrLf & vbCrLf & "自社伝票№：" & Str_DenpyouNo, MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)
 
                     ' Printing runs after IntCls64_ReadDataID is updated, so a new slip passes the
                     ' print check for a loaded record.
@@ -373,8 +373,8 @@ Partial Public Class SFrm_Main
 
                         ' Only a newly added slip is shown again as the selected record.
                         If DataAllSelect Then
-                            Disp_SearchData(CYRIBEXClass.CYRIBEX_PG_SearchDataNoStyle.Data_SelectNo, 0, IntCls64_ReadDataID)
-                            SetLbl_MaxDataCount(ClsPub_DataFile.GetDataCount(Cls_FileInfo, CYRIBEXDataFile.CYRIBEX_DATA_USE_KIND.USE_UNKNOWN))
+                            Disp_SearchData(NSDClass.NSD_PG_SearchDataNoStyle.Data_SelectNo, 0, IntCls64_ReadDataID)
+                            SetLbl_MaxDataCount(ClsPub_DataFile.GetDataCount(Cls_FileInfo, NSDDataFile.NSD_DATA_USE_KIND.USE_UNKNOWN))
                         End If
                     End If
                     ' The timer is started after every successful save, whichever branch ran
@@ -382,13 +382,13 @@ Partial Public Class SFrm_Main
                     Me.Time_MoveFirstCtrol.Enabled = True
                 Else
                     Select Case ClsPub_DataFile.ErrNo
-                        Case CYRIBEXDataFile.CYRIBEX_DATAFILE_ERROR_NO.ERR_CHANGE_DATA
-                            CYRIBEXMsgBox("既に他のクライアントでデータが変更されています。" & vbCrLf & _
+                        Case NSDDataFile.NSD_DATAFILE_ERROR_NO.ERR_CHANGE_DATA
+                            NSDMsgBox("既に他のクライアントでデータが変更されています。" & vbCrLf & _
                                       "データの変更を行う前に、再度データを呼び出してください。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-                        Case CYRIBEXDataFile.CYRIBEX_DATAFILE_ERROR_NO.ERR_DUPLICATION_DATA
-                            CYRIBEXMsgBox("同一の" & ClsPub_DataFile.ErrItemInfo & "が存在します。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
+                        Case NSDDataFile.NSD_DATAFILE_ERROR_NO.ERR_DUPLICATION_DATA
+                            NSDMsgBox("同一の" & ClsPub_DataFile.ErrItemInfo & "が存在します。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
                         Case Else
-                            CYRIBEXMsgBox("登録に失敗しました。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
+                            NSDMsgBox("登録に失敗しました。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
                     End Select
                 End If
             Catch ex As Exception
@@ -424,7 +424,7 @@ Partial Public Class SFrm_Main
 #End Region
 
 #Region "クリア処理"
-    Private Sub ClearAllDenpyouCtrl(Cls_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo)
+    Private Sub ClearAllDenpyouCtrl(Cls_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
         Try
             If Cls_DKind Is Nothing = False Then
                 With Cls_DKind
@@ -466,24 +466,24 @@ Partial Public Class SFrm_Main
     '************************************************************************************************
     '* 名称　固定値のセット
     '* 機能　固定値があればセット
-    '* 引数  ByVal ClsVal_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo：伝票情報コントロール
+    '* 引数  ByVal ClsVal_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo：伝票情報コントロール
     '* 戻値　なし
     '* 備考  なし
     '************************************************************************************************
-    Private Sub SetFixData(ByVal ClsVal_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo)
+    Private Sub SetFixData(ByVal ClsVal_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
         Try
             With ClsVal_DKind
                 If .Cls_TextBox Is Nothing = False Then
                     Dim I As Integer = 0
                     Dim Bln_SetFixValue As Boolean = False
                     Dim Str_SetFixValue As String = Nothing
-                    Dim Cls_SetDay As CYRIBEXDate
+                    Dim Cls_SetDay As NSDDate
                     For I = 0 To .Cls_TextBox.Length - 1
                         Bln_SetFixValue = False
                         Str_SetFixValue = Nothing
                         If .Cls_TextBox(I).SetObject Is Nothing = False Then
-                            Dim ClsPg As CYRIBEX_PG_Text_DenpyoInfo = .Cls_TextBox(I).SetObject
-                            If ClsPg.Int_CtrlStyle = CYRIBEX_DenpyoDataInfo.CYRIBEX_D_DDI_ITEM_CTRL_STYLE.Style_TextBox AndAlso ClsPg.Cls_Item Is Nothing = False Then
+                            Dim ClsPg As NSD_PG_Text_DenpyoInfo = .Cls_TextBox(I).SetObject
+                            If ClsPg.Int_CtrlStyle = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_CTRL_STYLE.Style_TextBox AndAlso ClsPg.Cls_Item Is Nothing = False Then
                                 ' The text is overwritten even when the fixed value is empty, so
                                 ' an empty fixed value clears the box.
                                 ClsVal_DKind.Cls_TextBox(I).SetTextBox.Text = ClsPg.Cls_Item.Str_FixValue
@@ -502,7 +502,7 @@ Partial Public Class SFrm_Main
                             If Bln_SetFixValue AndAlso String.IsNullOrEmpty(Str_SetFixValue) Then
                                 Cls_SetDay = Nothing
                                 Try
-                                    Cls_SetDay = New CYRIBEXDate
+                                    Cls_SetDay = New NSDDate
                                     ClsVal_DKind.Cls_TextBox(I).SetTextBox.Text = Cls_SetDay.GetDay_DateFormat("yyyy/MM/dd", Now)
                                 Catch ex As Exception
 
@@ -516,18 +516,18 @@ Partial Public Class SFrm_Main
 
                 If .Cls_CheckBox Is Nothing = False Then
                     Dim I As Integer = 0
-                    Dim BlnPub_CYRIBEX_CalcInfo As New CYRIBEXClass.CYRIBEX_CalcInfo
+                    Dim BlnPub_NSD_CalcInfo As New NSDClass.NSD_CalcInfo
                     For I = 0 To .Cls_CheckBox.Length - 1
                         If .Cls_CheckBox(I).SetObject Is Nothing = False Then
-                            Dim ClsPg As CYRIBEX_PG_Text_DenpyoInfo = .Cls_CheckBox(I).SetObject
-                            If ClsPg.Int_CtrlStyle = CYRIBEX_DenpyoDataInfo.CYRIBEX_D_DDI_ITEM_CTRL_STYLE.Style_CheckBox AndAlso ClsPg.Cls_Item Is Nothing = False Then
+                            Dim ClsPg As NSD_PG_Text_DenpyoInfo = .Cls_CheckBox(I).SetObject
+                            If ClsPg.Int_CtrlStyle = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_CTRL_STYLE.Style_CheckBox AndAlso ClsPg.Cls_Item Is Nothing = False Then
                                 ' A check box state comes from the text of its fixed value through
                                 ' CBoolean.
-                                ClsVal_DKind.Cls_CheckBox(I).SetCheckBox.Checked = BlnPub_CYRIBEX_CalcInfo.CBoolean(ClsPg.Cls_Item.Str_FixValue)
+                                ClsVal_DKind.Cls_CheckBox(I).SetCheckBox.Checked = BlnPub_NSD_CalcInfo.CBoolean(ClsPg.Cls_Item.Str_FixValue)
                             End If
                         End If
                     Next
-                    BlnPub_CYRIBEX_CalcInfo = Nothing
+                    BlnPub_NSD_CalcInfo = Nothing
                 End If
             End With
         Catch ex As Exception
@@ -544,7 +544,7 @@ Partial Public Class SFrm_Main
     '************************************************************************************************
     Private Sub SetLbl_EditKind()
         Try
-            Dim C As CYRIBEXTextBox = Nothing
+            Dim C As NSDTextBox = Nothing
             ' If the slip number index is outside the text box array, the exception is caught, and
             ' the label and print button are left unchanged.
             If Cls_NowDenpyouKind Is Nothing = False AndAlso Cls_NowDenpyouKind.Cls_TextBox(IntCls_TextIndex_NoInput) Is Nothing = False Then

@@ -595,7 +595,7 @@ Partial Public Class SFrm_Main
                         ' picks the first with default image 0, and any other index picks the
                         ' second with default image 1.
                         Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
-                            Cls_DenpyouKind = CType(ClsPub_Denpyou_PRunInfo.Item(CstIntPub_DStyle_ManifestIndustrialWaste_A_Nonstop).Obj_Info, NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
+                            Cls_DenpyouKind = CType(ClsPub_Denpyou_PRunInfo(CstIntPub_DStyle_ManifestIndustrialWaste_A_Nonstop).Obj_Info, NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
 
                             If Cmb_DKind.SelectedIndex = 0 Then
                                 DialogInfo_PrnCoord.DenpyouKind = NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop

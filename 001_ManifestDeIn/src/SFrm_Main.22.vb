@@ -6,7 +6,7 @@ Partial Public Class SFrm_Main
     ''' Opens the printer settings dialog for one slip kind. On OK, the edited layout and setting
     ''' lists are stored in ClsRef_DKind and written to its printer information folder.
     ''' </summary>
-    Private Sub TSMI_SerPrinter_Click_Sub(ByRef ClsRef_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo)
+    Private Sub TSMI_SerPrinter_Click_Sub(ByRef ClsRef_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
 
         ' This is switched on before the dialog and off again after the Try block, so the off call
         ' runs even when the dialog throws.
@@ -26,13 +26,13 @@ Partial Public Class SFrm_Main
                     ' Nonstop and any other index selects Nonstop2. All other kinds pass through
                     ' unchanged.
                     Select Case ClsRef_DKind.Int_Kind
-                        Case CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
-                            Dim ClsDKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo
-                            ClsDKind = CType(ClsPub_Denpyou_PRunInfo(CstIntPub_DStyle_ManifestIndustrialWaste_A_Nonstop).Obj_Info, CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo)
+                        Case NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
+                            Dim ClsDKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo
+                            ClsDKind = CType(ClsPub_Denpyou_PRunInfo(CstIntPub_DStyle_ManifestIndustrialWaste_A_Nonstop).Obj_Info, NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
                             If Cmb_DKind.SelectedIndex = 0 Then
-                                .DenpyouKind = CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
+                                .DenpyouKind = NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop
                             Else
-                                .DenpyouKind = CYRIBEX_DenpyoDataInfo.CYRIBEX_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop2
+                                .DenpyouKind = NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop2
                             End If
 
 
@@ -44,19 +44,19 @@ Partial Public Class SFrm_Main
                     .RunInfo = ClsRef_DKind.Cls_RunInfo
                     ' The dialog gets copies of the arrays, so cancelling leaves the stored lists
                     ' as they were.
-                    .PrintSettingInfoList = CType(ClsRef_DKind.Cls_Printer_SettingInfoList.Clone(), CYRIBEXPrinterInfo.SettingInfo())
-                    .PrintLayoutInfoList = CType(ClsRef_DKind.Cls_PPI_List.Clone(), CYRIBEXPrinterPrintInfo.CYRIBEX_P_LayoutInfo())
-                    .InitPrintLayOutInfo = CType(ClsRef_DKind.Cls_PPI_InitData.Clone(), CYRIBEXPrinterPrintInfo.CYRIBEX_P_LayoutInfo)
+                    .PrintSettingInfoList = CType(ClsRef_DKind.Cls_Printer_SettingInfoList.Clone(), NSDPrinterInfo.SettingInfo())
+                    .PrintLayoutInfoList = CType(ClsRef_DKind.Cls_PPI_List.Clone(), NSDPrinterPrintInfo.NSD_P_LayoutInfo())
+                    .InitPrintLayOutInfo = CType(ClsRef_DKind.Cls_PPI_InitData.Clone(), NSDPrinterPrintInfo.NSD_P_LayoutInfo)
                     .Event_P_PrintPreviewShow = ClsRef_DKind.Int_Instance_Event_PrintPreviewShow
 
                     If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                         ' The lists are replaced before writing, so the files match what is held
                         ' in memory.
-                        ClsRef_DKind.Cls_PPI_List = CType(.PrintLayoutInfoList.Clone(), CYRIBEXPrinterPrintInfo.CYRIBEX_P_LayoutInfo())
-                        ClsRef_DKind.Cls_Printer_SettingInfoList = CType(.PrintSettingInfoList.Clone(), CYRIBEXPrinterInfo.SettingInfo())
+                        ClsRef_DKind.Cls_PPI_List = CType(.PrintLayoutInfoList.Clone(), NSDPrinterPrintInfo.NSD_P_LayoutInfo())
+                        ClsRef_DKind.Cls_Printer_SettingInfoList = CType(.PrintSettingInfoList.Clone(), NSDPrinterInfo.SettingInfo())
 
                         'プリンター情報(レイアウト・設定)を保存する
-                        Dim RCls As New CYRIBEXPrinterInfo
+                        Dim RCls As New NSDPrinterInfo
                         RCls.WriteInfo_PrinterLayOut(ClsRef_DKind.Str_PrinterInformationFolder, -1I,
                                                        ClsRef_DKind.Cls_PPI_List)
                         RCls.WriteInfo_PrinterSetting(ClsRef_DKind.Str_PrinterInformationFolder, -1I,
@@ -359,16 +359,16 @@ Partial Public Class SFrm_Main
 #Region "TabとGroupboxの色を同じにする"
     ''' <summary>
     ''' Sizes the tag arrays to one slot per tab page, and Preserve keeps slots already recorded. A
-    ''' tab without a tag gets a new CYRIBEX_PG_TagItemSize first.
+    ''' tab without a tag gets a new NSD_PG_TagItemSize first.
     ''' </summary>
     Private Sub SetTabInitInfo(ByRef CtrlRef_Tab As TabControl)
-        Dim ClsWk_TagInfo As CYRIBEX_PG_TagItemSize
+        Dim ClsWk_TagInfo As NSD_PG_TagItemSize
         Try
             If CtrlRef_Tab.Tag Is Nothing Then
-                CtrlRef_Tab.Tag = New CYRIBEX_PG_TagItemSize()
+                CtrlRef_Tab.Tag = New NSD_PG_TagItemSize()
             End If
 
-            ClsWk_TagInfo = CType(CtrlRef_Tab.Tag, CYRIBEX_PG_TagItemSize)
+            ClsWk_TagInfo = CType(CtrlRef_Tab.Tag, NSD_PG_TagItemSize)
             With ClsWk_TagInfo
                 ReDim Preserve .Bounds(CtrlRef_Tab.TabPages.Count - 1)
                 ReDim Preserve .SetBound(CtrlRef_Tab.TabPages.Count - 1)
@@ -390,7 +390,7 @@ Partial Public Class SFrm_Main
             Dim WidthWk As Integer = 2  'ボーダーの幅にすると良さそう！
 
             If Tab.Tag IsNot Nothing Then
-                Dim TagInfoWk As CYRIBEX_PG_TagItemSize = CType(Tab.Tag, CYRIBEX_PG_TagItemSize)
+                Dim TagInfoWk As NSD_PG_TagItemSize = CType(Tab.Tag, NSD_PG_TagItemSize)
                 With TagInfoWk
                     ' -1 in Int_TabWakuWidth means the tabs are not measured yet, and the default
                     ' of 2 is used until then.
@@ -439,9 +439,9 @@ Partial Public Class SFrm_Main
                     End If
 
                     If .Bln_SetOk = True Then
-                        ' The parent must be a CYRIBEXGroupBox. Otherwise the cast throws and the
+                        ' The parent must be a NSDGroupBox. Otherwise the cast throws and the
                         ' Catch ends drawing for this header.
-                        Using SB As New SolidBrush(CType(Tab.Parent, CYRIBEXGroupBox.CYRIBEXGroupBox).GBBackColor)
+                        Using SB As New SolidBrush(CType(Tab.Parent, NSDGroupBox.NSDGroupBox).GBBackColor)
                             ' This covers the empty strip to the right of the last tab, one pixel
                             ' taller than the headers.
                             Dim RectWk As New Rectangle(.Int_AfterSpaceX, 0, .Int_AfterSpaceWidth, Tab.ItemSize.Height + 1)
@@ -508,14 +508,14 @@ Partial Public Class SFrm_Main
                 End If
 
                 Dim RectW As New Rectangle(IntX, 0, IntW, e.Bounds.Y + WidthWk)
-                Using SB As New SolidBrush(CType(Tab.Parent, CYRIBEXGroupBox.CYRIBEXGroupBox).GBBackColor)
+                Using SB As New SolidBrush(CType(Tab.Parent, NSDGroupBox.NSDGroupBox).GBBackColor)
                     e.Graphics.FillRectangle(SB, RectW)
                 End Using
             End If
             ' This fills the gap to the left of the first tab when it does not start at X 0.
             If e.Index = 0 Then
                 If e.Bounds.X <> 0 Then
-                    Using SB As New SolidBrush(CType(Tab.Parent, CYRIBEXGroupBox.CYRIBEXGroupBox).GBBackColor)
+                    Using SB As New SolidBrush(CType(Tab.Parent, NSDGroupBox.NSDGroupBox).GBBackColor)
                         Dim RectW As New Rectangle(0, 0, e.Bounds.X, e.Bounds.Height + WidthWk + 1)
                         e.Graphics.FillRectangle(SB, RectW)
                     End Using
@@ -613,7 +613,7 @@ Partial Public Class SFrm_Main
             If Cls_CmbBoxList IsNot Nothing Then
                 Dim IntCnt As Integer
                 For IntCnt = 0 To Cls_CmbBoxList.Count - 1
-                    Dim ClsCmb As CYRIBEXClass.CYRIBEX_Combobox_Info = CType(Cls_CmbBoxList(IntCnt), CYRIBEXClass.CYRIBEX_Combobox_Info)
+                    Dim ClsCmb As NSDClass.NSD_Combobox_Info = CType(Cls_CmbBoxList(IntCnt), NSDClass.NSD_Combobox_Info)
                     If sender.Equals(ClsCmb.Cls_Cmb) = True Then
                         Try
                             If ClsCmb.Cls_BColorChangeCtrl IsNot Nothing Then
@@ -641,7 +641,7 @@ Partial Public Class SFrm_Main
             If Cls_CmbBoxList IsNot Nothing Then
                 Dim IntCnt As Integer
                 For IntCnt = 0 To Cls_CmbBoxList.Count - 1
-                    Dim ClsCmb As CYRIBEXClass.CYRIBEX_Combobox_Info = CType(Cls_CmbBoxList(IntCnt), CYRIBEXClass.CYRIBEX_Combobox_Info)
+                    Dim ClsCmb As NSDClass.NSD_Combobox_Info = CType(Cls_CmbBoxList(IntCnt), NSDClass.NSD_Combobox_Info)
                     If sender.Equals(ClsCmb.Cls_Cmb) = True Then
                         Try
                             If ClsCmb.Cls_BColorChangeCtrl IsNot Nothing Then

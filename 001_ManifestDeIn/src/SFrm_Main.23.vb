@@ -2,20 +2,20 @@ Partial Public Class SFrm_Main
     Inherits System.Windows.Forms.Form
 
 
-    Private Enum CYRIBEX_PG_Denpyou_Location
+    Private Enum NSD_PG_Denpyou_Location
         X = 8
         Y = 134
     End Enum
 
 
 #Region "表示コントロール操作動作管理クラス"
-    Public Class CYRIBEX_PG_Text_DenpyoInfo
-        Public Int_CtrlStyle As CYRIBEX_DenpyoDataInfo.CYRIBEX_D_DDI_ITEM_CTRL_STYLE = CYRIBEX_DenpyoDataInfo.CYRIBEX_D_DDI_ITEM_CTRL_STYLE.Style_Nothing
+    Public Class NSD_PG_Text_DenpyoInfo
+        Public Int_CtrlStyle As NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_CTRL_STYLE = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_CTRL_STYLE.Style_Nothing
         Public Int_ItemIndex As Integer = -1
         Public Int_TextIndex As Integer = -1
         Public Cls_TextList As ArrayList = Nothing
         Public Cls_CtrlList As ArrayList = Nothing
-        Public Cls_Item As CYRIBEX_DenpyoDataInfo.CYRIBEX_DDI_DCI_Item = Nothing
+        Public Cls_Item As NSD_DenpyoDataInfo.NSD_DDI_DCI_Item = Nothing
     End Class
 #End Region
 
@@ -25,7 +25,7 @@ Partial Public Class SFrm_Main
     ''' Each value is an item position in Cmb_DKind. Reordering the combo items without renumbering
     ''' here changes which controls each slip type gets.
     ''' </summary>
-    Private Enum CYRIBEX_PG_DenpyouKind_Cmb_Style
+    Private Enum NSD_PG_DenpyouKind_Cmb_Style
         D_Manifest_Wastes = 0       'マニュフェスト　（産業、事業）
         D_Manifest_IndustrialWaste_A_Nonstop = 1
         D_Manifest_IndustrialWaste_A_Transshipment = 2
@@ -33,15 +33,15 @@ Partial Public Class SFrm_Main
         D_Manifest_ClericalWastes = 4
     End Enum
 
-    Private Enum CYRIBEX_PG_PrinterPrintType
+    Private Enum NSD_PG_PrinterPrintType
         Type_Nothing = 0
         Type_OneUnit = 1
         Type_AllUnit = 2
     End Enum
 
-    Public Class CYRIBEX_PG_SettingInfo
+    Public Class NSD_PG_SettingInfo
         Public Int_SelectNo As Integer = 0
-        Public Int_DataFileStyle As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouSettingFileInfo.CYRIBEX_DENPYOU_READ_DATA_FILE_STYLE
+        Public Int_DataFileStyle As NSD_DenpyoDataInfo.NSD_DenpyouSettingFileInfo.NSD_DENPYOU_READ_DATA_FILE_STYLE
     End Class
 #End Region
 
@@ -49,7 +49,7 @@ Partial Public Class SFrm_Main
 #Region "ConfigInfo"
     Public Class myInfoData
         Public Class WindowState
-            Public b As Integer
+            Public WindowState As Integer
             Public Top As Integer
             Public Left As Integer
             Public Height As Integer
@@ -63,9 +63,9 @@ Partial Public Class SFrm_Main
 #End Region
 
 #Region "データ制御クラス"
-    Public Class CYRIBEX_PG_DenpyouCtrlSettingInfo
-        Public Int_CStyle As CYRIBEXControlMove.CYRIBEX_CM_Ctrl_Style = CYRIBEXControlMove.CYRIBEX_CM_Ctrl_Style.Style_TextBox
-        Public Cls_DKind As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo = Nothing
+    Public Class NSD_PG_DenpyouCtrlSettingInfo
+        Public Int_CStyle As NSDControlMove.NSD_CM_Ctrl_Style = NSDControlMove.NSD_CM_Ctrl_Style.Style_TextBox
+        Public Cls_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = Nothing
         Public Ctrl_TabPage As TabPage = Nothing
         Public Int_MIndex As Integer = 0
         Public Int_TxtBoxIndex As Integer = 0
@@ -80,7 +80,7 @@ Partial Public Class SFrm_Main
 #End Region
 
 #Region "表示用枠位置・大きさ保存クラス"
-    Public Class CYRIBEX_PG_TagItemSize
+    Public Class NSD_PG_TagItemSize
         Public Bln_SetOk As Boolean = False
         Public SetBound As Boolean()
         Public Bounds As Rectangle()
@@ -103,15 +103,15 @@ Partial Public Class SFrm_Main
             Dim blnKind3 As Boolean = False
 
             ' SelectedIndex is compared directly with the values of
-            ' CYRIBEX_PG_DenpyouKind_Cmb_Style, so the combo's item order must follow that
+            ' NSD_PG_DenpyouKind_Cmb_Style, so the combo's item order must follow that
             ' numbering.
             Select Case CType(sender, ComboBox).SelectedIndex
-                Case CYRIBEX_PG_DenpyouKind_Cmb_Style.D_Manifest_Wastes
+                Case NSD_PG_DenpyouKind_Cmb_Style.D_Manifest_Wastes
                     blnUseFlag2 = True
                     blnUseFlag3 = False
                     blnKind3 = False
 
-                Case CYRIBEX_PG_DenpyouKind_Cmb_Style.D_Manifest_IndustrialWaste_A_Nonstop
+                Case NSD_PG_DenpyouKind_Cmb_Style.D_Manifest_IndustrialWaste_A_Nonstop
                     blnUseFlag2 = False
                     blnUseFlag3 = True
                     blnKind3 = True

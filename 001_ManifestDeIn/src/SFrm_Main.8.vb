@@ -76,7 +76,7 @@ Partial Public Class SFrm_Main
             Call Pg_Initialize(Me, CType(5, Cls_Main_Init.NSD_Program_Style))
             ' A result of -2 restarts the program. The flag stops the program ini from being saved
             ' on close, and Exit Sub keeps the rest of loading from running on the closing form.
-            If SetDefaultPgInfo(SplashScreen1, ClsPub_PgInfo) = -2 Then
+            If SetDefaultPgInfo(ClsPub_PgInfo) = -2 Then
                 BlnCls_Restart = True
                 BlnCls_WriteProgramIni_NotSave = True
                 NSDMsgBox("プログラムを再起動します。", MessageBoxButtons.OK, Nothing, MessageBoxIcon.None, MessageBoxDefaultButton.Button1, Nothing)
@@ -87,7 +87,7 @@ Partial Public Class SFrm_Main
 
             ' Without a usable data folder, the admin program is started and this form closes
             ' without saving its ini.
-            If IsSetOkMainDataFolder(ClsPub_PgInfo, False, NSDPGName.NSD_ANY_CLIENT.NSD_OK_CLIENT_STYLE.STYLE_NoCheck) = False Then
+            If IsSetOkMainDataFolder(ClsPub_PgInfo) = False Then
                 Call RunKanriPg()
                 BlnCls_Restart = True
                 BlnCls_WriteProgramIni_NotSave = True
@@ -165,23 +165,23 @@ Partial Public Class SFrm_Main
             With Cmb_DenpyouKind
                 Dim DenpyoCtrlInfo As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = Nothing
                 DenpyoCtrlInfo = CType(.Items(0), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
-                Call Init_ManifestWastes(DenpyoCtrlInfo, StrImageFileName, False, False)
+                Call Init_ManifestWastes(DenpyoCtrlInfo, StrImageFileName)
 
                 DenpyoCtrlInfo = Nothing
                 DenpyoCtrlInfo = CType(.Items(1), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
-                Call Init_ManifestIndustrialWaste_A_Nonstop(DenpyoCtrlInfo, StrImageFileName, False, False)
+                Call Init_ManifestIndustrialWaste_A_Nonstop(DenpyoCtrlInfo, StrImageFileName)
 
                 DenpyoCtrlInfo = Nothing
                 DenpyoCtrlInfo = CType(.Items(2), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
-                Call Init_ManifestIndustrialWaste_A_Transshipment(DenpyoCtrlInfo, StrImageFileName, False, False)
+                Call Init_ManifestIndustrialWaste_A_Transshipment(DenpyoCtrlInfo, StrImageFileName)
 
                 DenpyoCtrlInfo = Nothing
                 DenpyoCtrlInfo = CType(.Items(3), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
-                Call Init_ManifestIndustrialWaste_Construction_Relation_Waste(DenpyoCtrlInfo, StrImageFileName, False, False)
+                Call Init_ManifestIndustrialWaste_Construction_Relation_Waste(DenpyoCtrlInfo, StrImageFileName)
 
                 DenpyoCtrlInfo = Nothing
                 DenpyoCtrlInfo = CType(.Items(4), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
-                Call Init_ManifestClericalWastes(DenpyoCtrlInfo, StrImageFileName, False, False)
+                Call Init_ManifestClericalWastes(DenpyoCtrlInfo, StrImageFileName)
             End With
             ' Written only after all five slip types have been set up.
             Call WriteDenpyouStyleInfo(ClsPub_DenpyouStyleInfo)

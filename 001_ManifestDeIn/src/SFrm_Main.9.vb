@@ -19,7 +19,7 @@ Partial Public Class SFrm_Main
                     ' compare sizes for mixed Latin and Japanese text. A failure partway leaves
                     ' the rest at zero, which divides to 0.
                     For LngCnt As Integer = 0 To SngCls_FontRate.Length - 1
-                        Dim sizeF2 As System.Drawing.SizeF = gra.MeasureString("Aあ", New Font(Me.Font.FontFamily, Mdl_Common.GetTextFontSize(ClsPub_PgInfo.Cls_SystemInfo.Cls_SystemCliantInfo.Cls_DispSize.Int_DispSize, CType(LngCnt, CYRIBEXTextBox.CYRIBEX_TEXT_INPUT_TEXT_SIZE))))
+                        Dim sizeF2 As System.Drawing.SizeF = gra.MeasureString("Aあ", New Font(Me.Font.FontFamily, Mdl_Common.GetTextFontSize(ClsPub_PgInfo.Cls_SystemInfo.Cls_SystemCliantInfo.Cls_DispSize.Int_DispSize, CType(LngCnt, NSDTextBox.NSD_TEXT_INPUT_TEXT_SIZE))))
                         SngCls_FontRate(LngCnt) = CSng(sizeF2.Width)
                     Next LngCnt
                 Catch ex As Exception
@@ -75,7 +75,7 @@ Partial Public Class SFrm_Main
                         ' keys leave Nothing gaps. Int_Index keeps the SearchInfo position because
                         ' combo indexes skip hidden keys.
                         ReDim Preserve Cls_HelpComboBoxList(LngCnt_SftNo)
-                        Cls_HelpComboBoxList(LngCnt_SftNo) = New CYRIBEXSearchDataInfo.CYRIBEX_HelpSelsectDispInfo
+                        Cls_HelpComboBoxList(LngCnt_SftNo) = New NSDSearchDataInfo.NSD_HelpSelsectDispInfo
                         Cls_HelpComboBoxList(LngCnt_SftNo).Cls_SearchDataNameInfo = .SearchInfo(LngCnt_SftNo)
                         Cls_HelpComboBoxList(LngCnt_SftNo).Name = CType(Cls_HelpComboBoxList(LngCnt_SftNo).Cls_SearchDataNameInfo.Name.Clone, String)
                         Cls_HelpComboBoxList(LngCnt_SftNo).Int_Index = LngCnt_SftNo
@@ -97,7 +97,7 @@ Partial Public Class SFrm_Main
                 ReDim Cls_SearchFieldInfo(.SearchInfo.Length - 1)
                 For LngCnt_SftNo = 0 To .SearchInfo.Length - 1
 
-                    Cls_SearchFieldInfo(LngCnt_SftNo) = New CYRIBEXDataFile.CYRIBEX_SEARCH_KEY_FIELDS_INFO
+                    Cls_SearchFieldInfo(LngCnt_SftNo) = New NSDDataFile.NSD_SEARCH_KEY_FIELDS_INFO
 
 
                     ' IntCntFlag ends as the largest field upper bound over all keys. For example,
@@ -107,7 +107,7 @@ Partial Public Class SFrm_Main
                     End If
                     ReDim Preserve Cls_SearchFieldInfo(LngCnt_SftNo).Item(.SearchInfo(LngCnt_SftNo).FieldNames.Length - 1)
                     For LngCnt_KeyFieldNo = 0 To .SearchInfo(LngCnt_SftNo).FieldNames.Length - 1
-                        Cls_SearchFieldInfo(LngCnt_SftNo).Item(LngCnt_KeyFieldNo) = New CYRIBEXDataFile.CYRIBEX_SEARCH_KEY_FIELD_INFO
+                        Cls_SearchFieldInfo(LngCnt_SftNo).Item(LngCnt_KeyFieldNo) = New NSDDataFile.NSD_SEARCH_KEY_FIELD_INFO
 
                         With Cls_SearchFieldInfo(LngCnt_SftNo).Item(LngCnt_KeyFieldNo)
                             .FieldName = CType(Cls_FileInfo.SearchInfo(LngCnt_SftNo).FieldNames(LngCnt_KeyFieldNo).Clone, String)
@@ -124,7 +124,7 @@ Partial Public Class SFrm_Main
             ' have a form control.
             ReDim Cls_SearchTextBox(IntCntFlag)
             For LngCnt_KeyFieldNo = 0 To Cls_SearchTextBox.Length - 1
-                Cls_SearchTextBox(LngCnt_KeyFieldNo) = New CYRIBEXTextBox
+                Cls_SearchTextBox(LngCnt_KeyFieldNo) = New NSDTextBox
 
                 Select Case LngCnt_KeyFieldNo
 
@@ -147,7 +147,7 @@ Partial Public Class SFrm_Main
 
                 Cls_SearchTextBox(LngCnt_KeyFieldNo).AddLabelCtrl(GB_Search, False)
                 With Cls_SearchTextBox(LngCnt_KeyFieldNo)
-                    .InputString = CYRIBEXTextBox.INPUT_STRING.ALL
+                    .InputString = NSDTextBox.INPUT_STRING.ALL
                     .GotFocusSelectedText = True
                     .BackColorChange = True
                     .LabelColorChange = True
@@ -238,7 +238,7 @@ Partial Public Class SFrm_Main
             If ClsPub_PgInfo.Cls_SystemInfo.Bln_PgEndMsg = True Then
                 ' A restart closes without the confirmation prompt.
                 If BlnCls_Restart = False Then
-                    If CYRIBEXMsgBox("プログラムを終了します。" & vbCrLf & "よろしいですか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.No Then
+                    If NSDMsgBox("プログラムを終了します。" & vbCrLf & "よろしいですか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.No Then
                         e.Cancel = True
                         Exit Sub
                     End If
@@ -272,7 +272,7 @@ Partial Public Class SFrm_Main
 
             If Cls_CmbBoxList IsNot Nothing Then
                 For LngCnt = 0 To Cls_CmbBoxList.Count - 1
-                    Dim Info As CYRIBEXClass.CYRIBEX_Combobox_Info = CType(Cls_CmbBoxList(LngCnt), CYRIBEXClass.CYRIBEX_Combobox_Info)
+                    Dim Info As NSDClass.NSD_Combobox_Info = CType(Cls_CmbBoxList(LngCnt), NSDClass.NSD_Combobox_Info)
                     ' Handlers are removed before Dispose so that no combo event reaches a
                     ' disposed info object. A new delegate still matches because delegates compare
                     ' by target and method.
@@ -288,7 +288,7 @@ Partial Public Class SFrm_Main
 
             With Cmb_DenpyouKind
                 For LngCnt = 0 To .Items.Count - 1
-                    Dim Cls_Info As CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo = CType(.Items(LngCnt), CYRIBEX_DenpyoDataInfo.CYRIBEX_DenpyouKindCtrlInfo)
+                    Dim Cls_Info As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = CType(.Items(LngCnt), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
                     If Cls_Info IsNot Nothing Then
                         If Cls_Info.Cls_CtrlMoveInfo IsNot Nothing Then
                             RemoveHandler Cls_Info.Cls_CtrlMoveInfo.Event_GetAfterMoveCount, AddressOf GetAfterMoveCountEventHandler
@@ -303,9 +303,9 @@ Partial Public Class SFrm_Main
                                     RemoveHandler Cls_Info.Cls_TextBox(Cnt).SetTextBox.KeyDown, New KeyEventHandler(AddressOf TextBox_KeyDown)
                                     RemoveHandler Cls_Info.Cls_TextBox(Cnt).Event_TextKeyDown, AddressOf TextKeyDown
                                     RemoveHandler Cls_Info.Cls_TextBox(Cnt).Event_TextPreviewKeyDown, AddressOf TextBox_PreviewKeyDown
-                                    RemoveHandler Cls_Info.Cls_TextBox(Cnt).Event_SubFormClose, New CYRIBEXTextBox.SubFormClose(AddressOf SubFormClose)
+                                    RemoveHandler Cls_Info.Cls_TextBox(Cnt).Event_SubFormClose, New NSDTextBox.SubFormClose(AddressOf SubFormClose)
                                     If Cls_Info.Cls_TextBox(Cnt).SetOtherFormObject IsNot Nothing Then
-                                        With CType(Cls_Info.Cls_TextBox(Cnt).SetOtherFormObject, CYRIBEX_PG_CtrlInfo.CYRIBEX_PG_OtherFormRunInfo)
+                                        With CType(Cls_Info.Cls_TextBox(Cnt).SetOtherFormObject, NSD_PG_CtrlInfo.NSD_PG_OtherFormRunInfo)
                                             RemoveHandler .Cls_Button.Click, AddressOf FromShow_Button_Click
                                             ' The button Tag is cleared so that the button no
                                             ' longer points at the run info being disposed.
@@ -365,6 +365,12 @@ Partial Public Class SFrm_Main
 
     Private Sub Form1_Move(sender As Object, e As EventArgs) Handles Me.Move
         Try
+            ' The position written on close follows the window once loading has finished, while it
+            ' is not minimized (the border is fixed, so the size stays as loaded).
+            If BlnCls_Start = True AndAlso Me.WindowState = FormWindowState.Normal Then
+                Form_Top = Me.Top
+                Form_Left = Me.Left
+            End If
             ' Moving the window forces a repaint so that the top border line is drawn again.
             Refresh()
         Catch ex As Exception
@@ -454,7 +460,7 @@ Partial Public Class SFrm_Main
     Private Sub NUD_DispData_GotFocus(sender As Object, e As EventArgs) Handles NUD_DispData.GotFocus
         Try
             CType(sender, NumericUpDown).BackColor = ClsPub_PgInfo.Cls_SystemInfo.Cls_SystemCliantInfo.Cls_SystemColorInfo.Color_InputTextBackColor
-            CType(sender, NumericUpDown).Font = New Font(CType(sender, NumericUpDown).Font.FontFamily, GetTextFontSize(CType(-1, CYRIBEXClass.CYRIBEX_ControlStateInfo.CYRIBEX_CONTROL_STATE_STYLE), CType(-1, CYRIBEXTextBox.CYRIBEX_TEXT_INPUT_TEXT_SIZE)))
+            CType(sender, NumericUpDown).Font = New Font(CType(sender, NumericUpDown).Font.FontFamily, GetTextFontSize(CType(-1, NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE), CType(-1, NSDTextBox.NSD_TEXT_INPUT_TEXT_SIZE)))
             GB_Search.BorderColor = ClsPub_PgInfo.Cls_SystemInfo.Cls_SystemCliantInfo.Cls_SystemColorInfo.Color_TitleForColor
             GB_Search.Refresh()
         Catch ex As Exception
@@ -466,11 +472,11 @@ Partial Public Class SFrm_Main
         Try
             CType(sender, NumericUpDown).BackColor = Color.White
 
-            FontFlag = GetTextFontSize(CType(-1, CYRIBEXClass.CYRIBEX_ControlStateInfo.CYRIBEX_CONTROL_STATE_STYLE), CYRIBEXTextBox.CYRIBEX_TEXT_INPUT_TEXT_SIZE.SIZE_NORMAL)
+            FontFlag = GetTextFontSize(CType(-1, NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE), NSDTextBox.NSD_TEXT_INPUT_TEXT_SIZE.SIZE_NORMAL)
             ' A Font cannot be built with a size of zero or less, so the font is only reset when a
             ' size is returned.
             If FontFlag <> 0 Then
-                CType(sender, NumericUpDown).Font = New Font(CType(sender, NumericUpDown).Font.FontFamily, GetTextFontSize(CType(-1, CYRIBEXClass.CYRIBEX_ControlStateInfo.CYRIBEX_CONTROL_STATE_STYLE), CYRIBEXTextBox.CYRIBEX_TEXT_INPUT_TEXT_SIZE.SIZE_NORMAL))
+                CType(sender, NumericUpDown).Font = New Font(CType(sender, NumericUpDown).Font.FontFamily, GetTextFontSize(CType(-1, NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE), NSDTextBox.NSD_TEXT_INPUT_TEXT_SIZE.SIZE_NORMAL))
             End If
 
             GB_Search.BorderColor = Color.White
@@ -495,7 +501,7 @@ Partial Public Class SFrm_Main
                 If .Value <> CDec(1) Then
                     .Value = 1
                 Else
-                    Disp_SearchData(CYRIBEXClass.CYRIBEX_PG_SearchDataNoStyle.Data_First, 0, -1)
+                    Disp_SearchData(NSDClass.NSD_PG_SearchDataNoStyle.Data_First, 0, -1)
                 End If
             End With
         Catch ex As Exception
@@ -557,7 +563,7 @@ Partial Public Class SFrm_Main
                 If .Value <> .Maximum Then
                     .Value = .Maximum
                 Else
-                    Disp_SearchData(CYRIBEXClass.CYRIBEX_PG_SearchDataNoStyle.Data_Last, CInt(.Maximum), -1)
+                    Disp_SearchData(NSDClass.NSD_PG_SearchDataNoStyle.Data_Last, CInt(.Maximum), -1)
                 End If
             End With
         Catch ex As Exception
@@ -623,7 +629,7 @@ Partial Public Class SFrm_Main
                     BlnCls_SearchKeyListClear = True
                     Btn_New_Click_Sub(True, True)
                 Else
-                    Disp_SearchData(CYRIBEXClass.CYRIBEX_PG_SearchDataNoStyle.Data_SelectNo, CInt(IntVal_DataNo), -1)
+                    Disp_SearchData(NSDClass.NSD_PG_SearchDataNoStyle.Data_SelectNo, CInt(IntVal_DataNo), -1)
                 End If
             Else
                 If IntVal_DataNo = 0 Then
@@ -633,7 +639,7 @@ Partial Public Class SFrm_Main
                         ' the box stays at zero and the label is still updated.
                         If IntCls_DispDataNo <> -1 Then NUD_DispData.Value = CDec(IntCls_DispDataNo) : Exit Sub
                     Else
-                        If CYRIBEXMsgBox("呼び出しデータを初期化して、新規状態に戻します。" & vbCrLf & "よろしいですか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.Yes Then
+                        If NSDMsgBox("呼び出しデータを初期化して、新規状態に戻します。" & vbCrLf & "よろしいですか？", MessageBoxButtons.YesNo, Nothing, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, Nothing) = Windows.Forms.DialogResult.Yes Then
                             BlnCls_SearchKeyListClear = True
                             Btn_New_Click_Sub(False, True)
 
@@ -642,7 +648,7 @@ Partial Public Class SFrm_Main
                         End If
                     End If
                 Else
-                    Disp_SearchData(CYRIBEXClass.CYRIBEX_PG_SearchDataNoStyle.Data_SelectNo, CInt(IntVal_DataNo - 1), -1)
+                    Disp_SearchData(NSDClass.NSD_PG_SearchDataNoStyle.Data_SelectNo, CInt(IntVal_DataNo - 1), -1)
                 End If
             End If
             SetLbl_EditKind()

@@ -3,19 +3,17 @@ Imports System.IO
 Imports System.Security.AccessControl
 #End Region
 
-Partial Public Class CYRIBEXFile
+Partial Public Class NSDFile
 #Region "End Class Definition"
-    Partial Public Class CYRIBEXDeleteFolder : Implements IDisposable
+    Partial Public Class NSDDeleteFolder : Implements IDisposable
 #Region "Member Variables"
-        Private Cls_File As New CYRIBEXFile
-        Private Cls_FileAndFolder_GetList As CYRIBEXFile = Nothing 'フォルダー、ファイル取得Class
-        Private IntCls_EndStyle As CYRIBEXDeleteFolder_EndStyle = CYRIBEXDeleteFolder_EndStyle.NoErr
+        Private Cls_File As New NSDFile
 #End Region
 #Region "Constructors and Destructors"
         Public Sub New()
         End Sub
         ''' <summary>
-        ''' Event handlers are detached first, then both CYRIBEXFile helpers are disposed and set
+        ''' Event handlers are detached first, then both NSDFile helpers are disposed and set
         ''' to Nothing, so a second Dispose finds nothing left to release.
         ''' </summary>
         Public Overridable Sub Dispose() Implements IDisposable.Dispose
@@ -40,14 +38,12 @@ Partial Public Class CYRIBEXFile
 #End Region
 #Region "Member Variables"
 #Region "   Delete Folder Function"
-        Private IntCls_DeleteFolderRun As CYRIBEX_File_Run_Style = CYRIBEX_File_Run_Style.NotRunning
-        Private BlnCls_StopDeleteFolder As Boolean = False
         Private BlnCls_DeleteFolderEnd_Events As Boolean = False
 #End Region
 #End Region
 
 #Region "Property Methods"
-        ReadOnly Property IsDeleteFolderRunning As CYRIBEX_File_Run_Style
+        ReadOnly Property IsDeleteFolderRunning As NSD_File_Run_Style
             Get
                 Return IntCls_DeleteFolderRun
             End Get
@@ -60,21 +56,21 @@ Partial Public Class CYRIBEXFile
                 BlnCls_StopDeleteFolder = Val
             End Set
         End Property
-        Public Function GetEndStyleMsg(IntVal_EndStyle As CYRIBEXDeleteFolder_EndStyle) As String
+        Public Function GetEndStyleMsg(IntVal_EndStyle As NSDDeleteFolder_EndStyle) As String
             ' Any value not listed below keeps this unknown-error message.
             Dim StrRet As String = "不明なエラーで終了しました。"
             Try
 
                 Select Case IntVal_EndStyle
-                    Case CYRIBEXDeleteFolder_EndStyle.NoErr
+                    Case NSDDeleteFolder_EndStyle.NoErr
                         StrRet = "削除が終了しました。"
-                    Case CYRIBEXDeleteFolder_EndStyle.Running
+                    Case NSDDeleteFolder_EndStyle.Running
                         StrRet = "削除中です。"
-                    Case CYRIBEXDeleteFolder_EndStyle.ErrStop
+                    Case NSDDeleteFolder_EndStyle.ErrStop
                         StrRet = "削除中にエラーが発生しました。"
-                    Case CYRIBEXDeleteFolder_EndStyle.UserStop
+                    Case NSDDeleteFolder_EndStyle.UserStop
                         StrRet = "削除を中止しました。"
-                    Case CYRIBEXDeleteFolder_EndStyle.NotDeleteFolder
+                    Case NSDDeleteFolder_EndStyle.NotDeleteFolder
                         StrRet = "削除フォルダーがありません。"
                 End Select
 
@@ -87,14 +83,7 @@ Partial Public Class CYRIBEXFile
 #End Region
 #Region "Delete Folder Function"
 #Region "End Class Delegates and Events"
-        Public Event Event_DeleteFolderOneFile As DeleteFolderEventHandler
-        Public Event Event_DeleteFolderOneFolder As DeleteFolderEventHandler
-        Public Event Event_DeleteFolderEnd As DeleteFolderEventHandler
-        Private IntCls_Instance_Event_DeleteFolderOneFile As DeleteFolderEventHandler = Nothing
-        Private IntCls_Instance_Event_DeleteFolderOneFolder As DeleteFolderEventHandler = Nothing
 #Region "Event_DeleteFolderEndEvent_S Delegates and Events"
-        ' Event_DeleteFolderEndEvent Event delegate (Sync function)
-        Private IntCls_Instance_Event_DeleteFolderEnd As DeleteFolderEventHandler = Nothing
 #End Region
 #End Region
 #Region "Event_DeleteFolderEndEvent_S Execution Methods"
@@ -131,7 +120,7 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' End callback passed by DeleteFolder. It only raises the flag that the wait loop polls.
         ''' </summary>
-        Private Sub Event_DeleteFolderEnd_S(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXDeleteFolder.CYRIBEXDeleteFolderEventArgs)
+        Private Sub Event_DeleteFolderEnd_S(ByVal sender As Object, ByVal e As NSDFile.NSDDeleteFolder.NSDDeleteFolderEventArgs)
             Try
                 BlnCls_DeleteFolderEnd_Events = True
             Catch ex As Exception

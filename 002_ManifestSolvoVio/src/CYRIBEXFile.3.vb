@@ -3,9 +3,9 @@ Imports System.IO
 Imports System.Security.AccessControl
 #End Region
 
-Partial Public Class CYRIBEXFile : Implements IDisposable
+Partial Public Class NSDFile : Implements IDisposable
 #Region "End Class Definition"
-    Partial Public Class CYRIBEX_FILE_SEARCH_DATA_INFO_FileSize
+    Partial Public Class NSD_FILE_SEARCH_DATA_INFO_FileSize
         Implements IComparer
         ''' <summary>
         ''' Orders two items by their late-bound Length member, so each item must expose Length or
@@ -33,15 +33,15 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
     ''' Folder comparer whose items are read late bound through FullName and Name, so DirectoryInfo
     ''' or FileInfo objects fit.
     ''' </summary>
-    Public Class CYRIBEX_FOLDER_SEARCH_DATA_INFO
+    Public Class NSD_FOLDER_SEARCH_DATA_INFO
         Implements IComparer
 #Region "  End Class Enumerations  "
-        Public Enum CYRIBEX_FOLDER_SEARCH_SORT_TYPE
+        Public Enum NSD_FOLDER_SEARCH_SORT_TYPE
             ASC = 0
             DESC = 1
 
         End Enum
-        Public Enum CYRIBEX_FOLDER_SEARCH_SORT_STYLE
+        Public Enum NSD_FOLDER_SEARCH_SORT_STYLE
             FullName = 0
             FolderName = 1
 
@@ -59,10 +59,10 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
         ''' </summary>
         Private Int_ComparisonType As StringComparison = StringComparison.Ordinal
 
-        Private IntPrv_SortType() As CYRIBEX_FOLDER_SEARCH_SORT_TYPE
-        Private Int_IDSortType As CYRIBEX_FOLDER_SEARCH_SORT_TYPE = CYRIBEX_FOLDER_SEARCH_SORT_TYPE.ASC
+        Private IntPrv_SortType() As NSD_FOLDER_SEARCH_SORT_TYPE
+        Private Int_IDSortType As NSD_FOLDER_SEARCH_SORT_TYPE = NSD_FOLDER_SEARCH_SORT_TYPE.ASC
 
-        Private Int_SortStyle As CYRIBEX_FOLDER_SEARCH_SORT_STYLE = CYRIBEX_FOLDER_SEARCH_SORT_STYLE.FullName
+        Private Int_SortStyle As NSD_FOLDER_SEARCH_SORT_STYLE = NSD_FOLDER_SEARCH_SORT_STYLE.FullName
 
 #End Region
 #Region "Property Methods"
@@ -78,17 +78,17 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
         ''' <summary>
         ''' A value other than ASC or DESC keeps the previous pair.
         ''' </summary>
-        Public Property IDSortType As CYRIBEX_FOLDER_SEARCH_SORT_TYPE
+        Public Property IDSortType As NSD_FOLDER_SEARCH_SORT_TYPE
             Get
                 Return Int_IDSortType
             End Get
-            Set(ByVal value As CYRIBEX_FOLDER_SEARCH_SORT_TYPE)
+            Set(ByVal value As NSD_FOLDER_SEARCH_SORT_TYPE)
                 Int_IDSortType = value
                 Select Case Int_IDSortType
-                    Case CYRIBEX_FOLDER_SEARCH_SORT_TYPE.ASC
+                    Case NSD_FOLDER_SEARCH_SORT_TYPE.ASC
                         Int_X_ID_Small = -1
                         Int_Y_ID_Small = 1
-                    Case CYRIBEX_FOLDER_SEARCH_SORT_TYPE.DESC
+                    Case NSD_FOLDER_SEARCH_SORT_TYPE.DESC
                         Int_X_ID_Small = 1
                         Int_Y_ID_Small = -1
                 End Select
@@ -100,7 +100,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
         ''' Nothing input returns False and keeps the previous arrays. An empty array succeeds but
         ''' leaves no index 0.
         ''' </summary>
-        Public Function SetSortType(ByVal IntVal_SortType() As CYRIBEX_FOLDER_SEARCH_SORT_TYPE) As Boolean
+        Public Function SetSortType(ByVal IntVal_SortType() As NSD_FOLDER_SEARCH_SORT_TYPE) As Boolean
             Dim Flag As Boolean = False
             Try
                 If IntVal_SortType Is Nothing Then Exit Try
@@ -113,10 +113,10 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
                     ' An entry that is neither ASC nor DESC leaves both slots 0, so a Nothing item
                     ' then compares equal to anything.
                     Select Case IntPrv_SortType(I)
-                        Case CYRIBEX_FOLDER_SEARCH_SORT_TYPE.ASC
+                        Case NSD_FOLDER_SEARCH_SORT_TYPE.ASC
                             Int_X_Small(I) = -1
                             Int_Y_Small(I) = 1
-                        Case CYRIBEX_FOLDER_SEARCH_SORT_TYPE.DESC
+                        Case NSD_FOLDER_SEARCH_SORT_TYPE.DESC
                             Int_X_Small(I) = 1
                             Int_Y_Small(I) = -1
                     End Select
@@ -131,7 +131,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
         ''' Hands back the stored array itself, not a copy. Changing its elements changes what later
         ''' calls return but not the pairs Compare uses. Before any SetSortType it yields Nothing.
         ''' </summary>
-        Public Function GetSortType(ByRef IntRef_SortType() As CYRIBEX_FOLDER_SEARCH_SORT_TYPE) As Boolean
+        Public Function GetSortType(ByRef IntRef_SortType() As NSD_FOLDER_SEARCH_SORT_TYPE) As Boolean
             Dim Flag As Boolean = False
             Try
                 IntRef_SortType = IntPrv_SortType
@@ -157,12 +157,12 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
             End If
             ' A style outside the enum falls through to 0, treating the items as equal.
             Select Case Int_SortStyle
-                Case CYRIBEXFile.CYRIBEX_FOLDER_SEARCH_DATA_INFO.CYRIBEX_FOLDER_SEARCH_SORT_STYLE.FullName
+                Case NSDFile.NSD_FOLDER_SEARCH_DATA_INFO.NSD_FOLDER_SEARCH_SORT_STYLE.FullName
                     RetInt = String.Compare(x.FullName, y.FullName, Me.Int_ComparisonType)
                     If RetInt <> 0 Then
                         Return RetInt
                     End If
-                Case CYRIBEXFile.CYRIBEX_FOLDER_SEARCH_DATA_INFO.CYRIBEX_FOLDER_SEARCH_SORT_STYLE.FolderName
+                Case NSDFile.NSD_FOLDER_SEARCH_DATA_INFO.NSD_FOLDER_SEARCH_SORT_STYLE.FolderName
                     RetInt = String.Compare(x.Name, y.Name, Me.Int_ComparisonType)
                     If RetInt <> 0 Then
                         Return RetInt
@@ -179,12 +179,12 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
     ''' Sorts an ArrayList of FileInfo by name, full path and/or size with its own quicksort on a
     ''' working copy.
     ''' </summary>
-    Public Class CYRIBEXFileListSort : Implements IDisposable
+    Public Class NSDFileListSort : Implements IDisposable
 #Region "Member Variables"
         Private Cls_FileInfo As ArrayList = Nothing
 #End Region
 #Region "  End Class Enumerations  "
-        Public Enum CYRIBEX_FILE_SEARCH_SORT_STYLE
+        Public Enum NSD_FILE_SEARCH_SORT_STYLE
             FullPathName = 0
             FileName = 1
             FileName_FileSize = 2
@@ -224,7 +224,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
 #End Region
 
 #Region "Member Variables"
-        Private IntCls_SortStyle As CYRIBEX_FILE_SEARCH_SORT_STYLE = CYRIBEX_FILE_SEARCH_SORT_STYLE.FileName_FileSize
+        Private IntCls_SortStyle As NSD_FILE_SEARCH_SORT_STYLE = NSD_FILE_SEARCH_SORT_STYLE.FileName_FileSize
         Private IntCls_ComparisonType As StringComparison = StringComparison.Ordinal
 #End Region
 #Region "Private Methods"
@@ -234,7 +234,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
         ''' anything throws, including for a Nothing list, the caller's reference is left as it was.
         ''' A list of zero or one item comes back as an unsorted copy.
         ''' </summary>
-        Friend Sub SortFileList(ByRef ClsRef_FileInfo As ArrayList, ByVal IntVal_SortStyle As CYRIBEX_FILE_SEARCH_SORT_STYLE, ByVal IntVal_ComparisonType As StringComparison)
+        Friend Sub SortFileList(ByRef ClsRef_FileInfo As ArrayList, ByVal IntVal_SortStyle As NSD_FILE_SEARCH_SORT_STYLE, ByVal IntVal_ComparisonType As StringComparison)
             Try
                 Dim IntLoc_MinIdx As Integer = 0
                 Dim IntLoc_MaxIdx As Integer = 0
@@ -294,15 +294,15 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
                             Int_Compare = 0
                             Try
                                 Select Case Me.IntCls_SortStyle
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FileName
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FileName
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).Name, FileInfoMid.Name, Me.IntCls_ComparisonType)
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FullPathName
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).FullName, FileInfoMid.FullName, Me.IntCls_ComparisonType)
                                     ' A lower name only counts as lower when the size is also
                                     ' smaller. Otherwise the item is treated as higher and the
                                     ' scan stops. For example, "a.txt" of 10 bytes against a pivot
                                     ' "b.txt" of 5 bytes stops the scan.
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FileName_FileSize
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FileName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).Name, FileInfoMid.Name, Me.IntCls_ComparisonType)
                                         If Int_Compare < 0 Then
                                             If Cls_FileInfo(IntLoc_List_I).Length < FileInfoMid.Length Then
@@ -311,7 +311,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
                                                 Int_Compare = 1
                                             End If
                                         End If
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FullPathName_FileSize
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).FullName, FileInfoMid.FullName, Me.IntCls_ComparisonType)
                                         If Int_Compare < 0 Then
                                             If Cls_FileInfo(IntLoc_List_I).Length < FileInfoMid.Length Then
@@ -323,7 +323,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
                                     ' An equal size stops the scan, so equal items are swapped
                                     ' across the pivot, which keeps the two parts balanced when
                                     ' many sizes match.
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FileSize
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FileSize
                                         If Cls_FileInfo(IntLoc_List_I).Length < FileInfoMid.Length Then
                                             Int_Compare = -1
                                         Else
@@ -348,12 +348,12 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
                             Int_Compare = 0
                             Try
                                 Select Case Me.IntCls_SortStyle
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FileName
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FileName
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_J).Name, FileInfoMid.Name, Me.IntCls_ComparisonType)
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FullPathName
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_J).FullName, FileInfoMid.FullName, Me.IntCls_ComparisonType)
 
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FileName_FileSize
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FileName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_J).Name, FileInfoMid.Name, Me.IntCls_ComparisonType)
                                         ' Mirror of the left scan: a higher name only stays higher
                                         ' when the size is also larger.
@@ -364,7 +364,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
                                                 Int_Compare = -1
                                             End If
                                         End If
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FullPathName_FileSize
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_J).FullName, FileInfoMid.FullName, Me.IntCls_ComparisonType)
                                         If Int_Compare > 0 Then
                                             If Cls_FileInfo(IntLoc_List_J).Length > FileInfoMid.Length Then
@@ -373,7 +373,7 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
                                                 Int_Compare = -1
                                             End If
                                         End If
-                                    Case CYRIBEX_FILE_SEARCH_SORT_STYLE.FileSize
+                                    Case NSD_FILE_SEARCH_SORT_STYLE.FileSize
                                         If Cls_FileInfo(IntLoc_List_J).Length > FileInfoMid.Length Then
                                             Int_Compare = 1
                                         Else
@@ -417,13 +417,13 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
 #End Region
     End Class
 #End Region
-#Region "CYRIBEXFileFolderListEventArgs class"
+#Region "NSDFileFolderListEventArgs class"
 
     ''' <summary>
     ''' Event data carrying a file or folder list and a path. Each constructor fills only List or
     ''' SList, so the other stays Nothing.
     ''' </summary>
-    Public Class CYRIBEXFileFolderListEventArgs
+    Public Class NSDFileFolderListEventArgs
         Inherits EventArgs
 #Region "Member Variables"
         Private Bln_Stop As Boolean = False
@@ -492,12 +492,12 @@ Partial Public Class CYRIBEXFile : Implements IDisposable
     End Class
 
 #End Region
-#Region "CYRIBEXFileFolderCountEventArgs class"
+#Region "NSDFileFolderCountEventArgs class"
 
     ''' <summary>
     ''' Event data for file and folder counts, with the same writable SearchStop flag.
     ''' </summary>
-    Public Class CYRIBEXFileFolderCountEventArgs
+    Public Class NSDFileFolderCountEventArgs
         Inherits EventArgs
 #Region "Member Variables"
         Private Bln_Stop As Boolean = False

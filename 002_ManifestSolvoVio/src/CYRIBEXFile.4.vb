@@ -1,17 +1,11 @@
 Option Strict On
 Option Explicit On
 Option Infer Off
-Partial Public Class CYRIBEXFile
+Partial Public Class NSDFile
     Implements IDisposable
 
-    Partial Public Class CYRIBEXTextFile
+    Partial Public Class NSDTextFile
         Implements IDisposable
-
-        ''' <summary>
-        ''' Provides IsFile and GetFileSize for the delete and insert methods. While it is Nothing,
-        ''' those methods end in the caught exception and return 0.
-        ''' </summary>
-        Private Cls_File As CYRIBEXFile
 
         ''' <summary>
         ''' 行数を指定してファイルの先頭の行を削除する
@@ -681,7 +675,7 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
             (ByVal StrVal_FileName As String, ByVal StrVal_TextData As String, _
              ByVal ClsVal_Encoding As System.Text.Encoding, _
              ByVal StrVal_NewLineCode As String, _
-             Optional ByVal IntVal_BOMStyle As CYRIBEX_BOM_Style = CYRIBEX_BOM_Style.CheckAndSet_BOM) As Boolean
+             Optional ByVal IntVal_BOMStyle As NSD_BOM_Style = NSD_BOM_Style.CheckAndSet_BOM) As Boolean
             Dim RtnVal As Boolean = False
             Try
                 If String.IsNullOrEmpty(StrVal_TextData) = True Then
@@ -806,7 +800,7 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
         Public Function AppendStartNLine _
             (ByVal StrVal_FileName As String, ByVal StrVal_TextData As String, _
              ByVal ClsVal_Encoding As System.Text.Encoding, ByVal StrVal_NewLineCode As String, _
-             Optional ByVal IntVal_BOMStyle As CYRIBEX_BOM_Style = CYRIBEX_BOM_Style.CheckAndSet_BOM, _
+             Optional ByVal IntVal_BOMStyle As NSD_BOM_Style = NSD_BOM_Style.CheckAndSet_BOM, _
              Optional ByVal BlnVal_LastNullAdd As Boolean = False, _
              Optional ByVal IntVal_OneReadBufferSize As Integer = 4096) As Long
             Dim RtnVal As Long = 0
@@ -857,7 +851,7 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
                             Select Case IntVal_BOMStyle
                                 ' A new file gets a BOM only for Set_BOM and CheckAndNewSet_BOM,
                                 ' and only when the encoding has one.
-                                Case CYRIBEX_BOM_Style.Set_BOM, CYRIBEX_BOM_Style.CheckAndNewSet_BOM
+                                Case NSD_BOM_Style.Set_BOM, NSD_BOM_Style.CheckAndNewSet_BOM
                                     Dim NewFile_BOMCode() As Byte = Nothing
                                     Dim NewFile_BOM_Size As Integer = GetBOMCode(ClsVal_Encoding, NewFile_BOMCode)
                                     If NewFile_BOM_Size <> 0 Then
@@ -895,7 +889,7 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
                             ' new byte move the data 2 bytes towards the start.
                             If IsBOM_Flag AndAlso WriteBytes.Length < BOM_Size Then
                                 Select Case IntVal_BOMStyle
-                                    Case CYRIBEX_BOM_Style.NotSet_BOM
+                                    Case NSD_BOM_Style.NotSet_BOM
                                         fs.Position = 0
                                         fs.Write(WriteBytes, 0, WriteBytes.Length)
                                         New_File_Size += WriteBytes.Length
@@ -936,19 +930,19 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
                         ' bytes under NotSet_BOM becomes 12 bytes.
                         If IsWrite_Flag = False Then
                             Select Case IntVal_BOMStyle
-                                Case CYRIBEX_BOM_Style.Set_BOM
+                                Case NSD_BOM_Style.Set_BOM
                                     If IsBOM_Flag Then
                                         New_File_Size = File_Size + WriteBytes.Length
                                     Else
                                         New_File_Size = File_Size + WriteBytes.Length + BOM_Size
                                     End If
-                                Case CYRIBEX_BOM_Style.NotSet_BOM
+                                Case NSD_BOM_Style.NotSet_BOM
                                     If IsBOM_Flag Then
                                         New_File_Size = File_Size + WriteBytes.Length - BOM_Size
                                     Else
                                         New_File_Size = File_Size + WriteBytes.Length
                                     End If
-                                Case CYRIBEX_BOM_Style.CheckAndSet_BOM, CYRIBEX_BOM_Style.CheckAndNewSet_BOM
+                                Case NSD_BOM_Style.CheckAndSet_BOM, NSD_BOM_Style.CheckAndNewSet_BOM
                                     New_File_Size = File_Size + WriteBytes.Length
                             End Select
                             ' The file is extended before the copy so the moved data can be
@@ -1003,10 +997,10 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
                             ' sets one, followed by the new bytes.
                             fs.Position = 0
                             Select Case IntVal_BOMStyle
-                                Case CYRIBEX_BOM_Style.Set_BOM
+                                Case NSD_BOM_Style.Set_BOM
                                     fs.Write(BOMCode, 0, BOMCode.Length)
-                                Case CYRIBEX_BOM_Style.NotSet_BOM
-                                Case CYRIBEX_BOM_Style.CheckAndSet_BOM, CYRIBEX_BOM_Style.CheckAndNewSet_BOM
+                                Case NSD_BOM_Style.NotSet_BOM
+                                Case NSD_BOM_Style.CheckAndSet_BOM, NSD_BOM_Style.CheckAndNewSet_BOM
                                     If IsBOM_Flag Then
                                         fs.Write(BOMCode, 0, BOMCode.Length)
                                     End If

@@ -3,59 +3,16 @@ Option Explicit On
 Imports System.IO
 Imports System.Threading
 
-Partial Public Class CYRIBEXFile
+Partial Public Class NSDFile
     Implements IDisposable
 
-    Partial Public Class CYRIBEXCopyFolder
+    Partial Public Class NSDCopyFolder
         Implements IDisposable
-
-        ''' <summary>
-        ''' Copies a folder tree through list callbacks: folders may be created as they are found,
-        ''' files are copied with an optional limit on copies in flight, and the end event waits
-        ''' until every copy has finished. The public counters are updated from those callbacks
-        ''' while a run is in progress.
-        ''' </summary>
-        Private IntCls_CreateFolderStyle As CYRIBEX_CREATE_FOLDER_STYLE
-        Private BlnCls_OverWrite As Boolean
-        Private BlnCls_OverWriteReadOnly As Boolean
-        Private BlnCls_OverWriteFileErrSkip As Boolean
-        Private BlnCls_StopCopyFolder As Boolean
-        Private Cls_File As CYRIBEXFile
-        Private Cls_FileAndFolder_GetList As CYRIBEXFile
-        Private Cls_FileAndFolder_GetListFolderCount As CYRIBEXFile
-        Private Cls_DispControl As CYRIBEXFile.CYRIBEX_Asynchronization_DispControl
-        Private IntCls_CopyFolder_Source_RootFolderLength As Integer
-        Private StrCls_CopyFolder_Destination_RootFolder As String
-        Public IntCls_CopyFolder_CopyFileCounter As Integer
-        Public IntCls_CopyFolder_Copy_SimultaneouslyCounter As Integer
-        Public BlnCls_CopyFolder_WaiteCopyFile As Boolean
-        Public IntCls_CopyFolder_CheckWaiteTime As Integer
-        Public IntCls_CopyFolder_EndStyle As CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle
-        Public IntCls_AllFileCount As Integer
-        Public IntCls_CopyFileCount As Integer
-        Public IntCls_SkipFileCount As Integer
-        Public IntCls_AllFodlerCount As Integer
-
-        Public Event Event_CopyFolderOneAdd As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler
-        Public Event Event_CopyFolder_FileDataWrite As CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler
-        Public Event Event_CopyFolder_FileCopyEnd As CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler
-        Public Event Event_CopyFolderOneFolderEnd As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler
-        Public Event Event_CopyFolderEnd As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler
-
-        ''' <summary>
-        ''' Hold the delegate last attached to each event so the matching RemoveHandler method can
-        ''' detach that same delegate.
-        ''' </summary>
-        Private IntCls_Instance_Event_CopyFolderOneAdd As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler
-        Private IntCls_Instance_Event_CopyFolder_FileDataWrite As CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler
-        Private IntCls_Instance_Event_CopyFolder_FileCopyEnd As CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler
-        Private IntCls_Instance_Event_CopyFolderOneFolderEnd As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler
-        Private IntCls_Instance_Event_CopyFolderEnd As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler
 
         ''' <summary>
         ''' ファイルデータ書込みイベントのハンドラー登録
         ''' </summary>
-        Private Sub AddHandler_Event_CopyFolder_FileDataWrite(ByVal Ev As CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler)
+        Private Sub AddHandler_Event_CopyFolder_FileDataWrite(ByVal Ev As NSDFile.NSDCopyFile.FileCopyEventHandler)
 
             Try
 
@@ -76,7 +33,7 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' ファイル複製終了イベントのハンドラー登録
         ''' </summary>
-        Private Sub AddHandler_Event_CopyFolder_FileCopyEnd(ByVal Ev As CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler)
+        Private Sub AddHandler_Event_CopyFolder_FileCopyEnd(ByVal Ev As NSDFile.NSDCopyFile.FileCopyEventHandler)
 
             Try
 
@@ -94,7 +51,7 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' フォルダー1件終了イベントのハンドラー登録
         ''' </summary>
-        Private Sub AddHandler_Event_CopyFolderOneFolderEnd(ByVal Ev As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler)
+        Private Sub AddHandler_Event_CopyFolderOneFolderEnd(ByVal Ev As NSDFile.NSDCopyFolder.CopyFolderEventHandler)
 
             Try
 
@@ -112,7 +69,7 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' フォルダー複製終了イベントのハンドラー登録
         ''' </summary>
-        Private Sub AddHandler_Event_CopyFolderEnd(ByVal Ev As CYRIBEXFile.CYRIBEXCopyFolder.CopyFolderEventHandler)
+        Private Sub AddHandler_Event_CopyFolderEnd(ByVal Ev As NSDFile.NSDCopyFolder.CopyFolderEventHandler)
 
             Try
 
@@ -221,17 +178,17 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' ファイル1件取得時のコールバック（ファイル複製）
         ''' </summary>
-        Private Sub CopyFolder_OneFileCallBack(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXFileFolderListEventArgs)
+        Private Sub CopyFolder_OneFileCallBack(ByVal sender As Object, ByVal e As NSDFile.NSDFileFolderListEventArgs)
 
             Try
 
-                Dim Cls_EventArgs As CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEXCopyFolderEventArgs
+                Dim Cls_EventArgs As NSDFile.NSDCopyFolder.NSDCopyFolderEventArgs
                 Dim Fi_Source As FileInfo
                 Dim Str_Destination As String
                 Dim Str_SubPath As String
-                Dim Cls_SkipInfo As CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
-                Dim Cls_CopyFile As CYRIBEXFile.CYRIBEXCopyFile
-                Dim Cls_ExistsInfo As CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
+                Dim Cls_SkipInfo As NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
+                Dim Cls_CopyFile As NSDFile.NSDCopyFile
+                Dim Cls_ExistsInfo As NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
 
                 If Not BlnCls_StopCopyFolder Then
 
@@ -263,8 +220,8 @@ Partial Public Class CYRIBEXFile
                         Str_SubPath = Fi_Source.FullName.Substring(IntCls_CopyFolder_Source_RootFolderLength)
                         Str_Destination = StrCls_CopyFolder_Destination_RootFolder & Str_SubPath
 
-                        Cls_EventArgs = New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEXCopyFolderEventArgs( _
-                                Fi_Source.FullName, Str_Destination, CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle.NoErr)
+                        Cls_EventArgs = New NSDFile.NSDCopyFolder.NSDCopyFolderEventArgs( _
+                                Fi_Source.FullName, Str_Destination, NSDFile.NSDCopyFile.NSDFileCopy_EndStyle.NoErr)
 
                         ' Handlers may set SkipFile or SearchStop on the args. Those values decide
                         ' the branch below.
@@ -276,7 +233,7 @@ Partial Public Class CYRIBEXFile
                             ' counted in CopyFolder_CopyFileEndCallback instead.
                             IntCls_SkipFileCount += 1
 
-                            Cls_SkipInfo = New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
+                            Cls_SkipInfo = New NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
                             Cls_SkipInfo.Int_FileCount = IntCls_CopyFileCount
                             Cls_SkipInfo.Int_SkipFileCount = IntCls_SkipFileCount
                             Cls_SkipInfo.Int_AllFileCount = IntCls_AllFileCount
@@ -288,12 +245,12 @@ Partial Public Class CYRIBEXFile
                             ' CopyFolder_CopyFileEndCallback is the only place that decrements it.
                             IntCls_CopyFolder_CopyFileCounter += 1
 
-                            Cls_CopyFile = New CYRIBEXFile.CYRIBEXCopyFile
+                            Cls_CopyFile = New NSDFile.NSDCopyFile
 
                             ' With CreateFileFolder, folders are not made in
                             ' CopyFolder_OneAllFolderCallBack, so the copier is asked to carry
                             ' over the source folder attributes.
-                            If IntCls_CreateFolderStyle = CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CREATE_FOLDER_STYLE.CreateFileFolder Then
+                            If IntCls_CreateFolderStyle = NSDFile.NSDCopyFolder.NSD_CREATE_FOLDER_STYLE.CreateFileFolder Then
                                 Cls_CopyFile.CopySourceFolderAttributes = True
                             End If
 
@@ -303,8 +260,8 @@ Partial Public Class CYRIBEXFile
                             ' the copy callbacks through CallbackObj.
                             If Not Cls_CopyFile.CopyFile(Fi_Source.FullName, Str_Destination, _
                                     BlnCls_OverWrite, BlnCls_OverWriteReadOnly, _
-                                    New CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler(AddressOf CopyFolder_CopyFileDataWriteCallback), _
-                                    New CYRIBEXFile.CYRIBEXCopyFile.FileCopyEventHandler(AddressOf CopyFolder_CopyFileEndCallback), _
+                                    New NSDFile.NSDCopyFile.FileCopyEventHandler(AddressOf CopyFolder_CopyFileDataWriteCallback), _
+                                    New NSDFile.NSDCopyFile.FileCopyEventHandler(AddressOf CopyFolder_CopyFileEndCallback), _
                                     Cls_DispControl, Cls_CopyFile) Then
 
                                 If Cls_CopyFile.IsDestinationFileExists Then
@@ -314,7 +271,7 @@ Partial Public Class CYRIBEXFile
                                     If Not BlnCls_OverWrite OrElse Not BlnCls_OverWriteReadOnly Then
                                         If Not e.SearchStop Then
 
-                                            Cls_ExistsInfo = New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
+                                            Cls_ExistsInfo = New NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
                                             Cls_ExistsInfo.Int_FileCount = IntCls_CopyFileCount
                                             Cls_ExistsInfo.Int_SkipFileCount = IntCls_SkipFileCount
                                             Cls_ExistsInfo.Int_AllFileCount = IntCls_AllFileCount
@@ -358,11 +315,11 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' フォルダー1件取得時のコールバック（フォルダー作成）
         ''' </summary>
-        Private Sub CopyFolder_OneAllFolderCallBack(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXFileFolderListEventArgs)
+        Private Sub CopyFolder_OneAllFolderCallBack(ByVal sender As Object, ByVal e As NSDFile.NSDFileFolderListEventArgs)
 
             Try
 
-                Dim Cls_EventArgs As CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEXCopyFolderEventArgs
+                Dim Cls_EventArgs As NSDFile.NSDCopyFolder.NSDCopyFolderEventArgs
                 Dim Di_Source As DirectoryInfo
                 Dim Str_Destination As String
                 Dim Str_DestinationPath As String
@@ -391,7 +348,7 @@ Partial Public Class CYRIBEXFile
                         ' Only CreateAll makes folders here. Attributes are applied after Create
                         ' so the new folder exists, and the event then carries the full name of
                         ' the created folder. Other styles pass the concatenated path unchanged.
-                        If IntCls_CreateFolderStyle = CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CREATE_FOLDER_STYLE.CreateAll Then
+                        If IntCls_CreateFolderStyle = NSDFile.NSDCopyFolder.NSD_CREATE_FOLDER_STYLE.CreateAll Then
 
                             Di_Destination = New DirectoryInfo(Str_DestinationPath)
                             Di_Destination.Create()
@@ -400,7 +357,7 @@ Partial Public Class CYRIBEXFile
 
                         End If
 
-                        Cls_EventArgs = New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEXCopyFolderEventArgs( _
+                        Cls_EventArgs = New NSDFile.NSDCopyFolder.NSDCopyFolderEventArgs( _
                                 Di_Source.FullName, Str_Destination, IntCls_CopyFolder_EndStyle)
 
                         RaiseEvent Event_CopyFolderOneFolderEnd(Me, Cls_EventArgs)
@@ -428,11 +385,11 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' 検索終了時のコールバック（複製終了待ち）
         ''' </summary>
-        Private Sub CopyFolder_EndCallBack(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXFileFolderListEventArgs)
+        Private Sub CopyFolder_EndCallBack(ByVal sender As Object, ByVal e As NSDFile.NSDFileFolderListEventArgs)
 
             Try
 
-                Dim Cls_EventArgs As CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEXCopyFolderEventArgs
+                Dim Cls_EventArgs As NSDFile.NSDCopyFolder.NSDCopyFolderEventArgs
 
                 ' No end event is raised when no list object is set.
                 If Cls_FileAndFolder_GetList IsNot Nothing Then
@@ -444,7 +401,7 @@ Partial Public Class CYRIBEXFile
                         Thread.Sleep(IntCls_CopyFolder_CheckWaiteTime)
                     Loop
 
-                    Cls_EventArgs = New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEXCopyFolderEventArgs( _
+                    Cls_EventArgs = New NSDFile.NSDCopyFolder.NSDCopyFolderEventArgs( _
                             Nothing, Nothing, IntCls_CopyFolder_EndStyle)
 
                     RaiseEvent Event_CopyFolderEnd(Me, Cls_EventArgs)
@@ -470,18 +427,18 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' ファイルデータ書込み時のコールバック
         ''' </summary>
-        Public Sub CopyFolder_CopyFileDataWriteCallback(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopyEventArgs)
+        Public Sub CopyFolder_CopyFileDataWriteCallback(ByVal sender As Object, ByVal e As NSDFile.NSDCopyFile.NSDFileCopyEventArgs)
 
             Try
 
-                Dim Cls_EventArgs As CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopyEventArgs
+                Dim Cls_EventArgs As NSDFile.NSDCopyFile.NSDFileCopyEventArgs
 
                 If Not BlnCls_StopCopyFolder Then
 
                     ' A fresh args object is raised with sender Nothing. A handler's SearchStop is
                     ' read back from it and then applied to e through StopSet_GetFileCallback.
-                    Cls_EventArgs = New CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopyEventArgs( _
-                            e.SourceFileSize, e.CopySize, CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle.NoErr, e.CallbackObj)
+                    Cls_EventArgs = New NSDFile.NSDCopyFile.NSDFileCopyEventArgs( _
+                            e.SourceFileSize, e.CopySize, NSDFile.NSDCopyFile.NSDFileCopy_EndStyle.NoErr, e.CallbackObj)
 
                     RaiseEvent Event_CopyFolder_FileDataWrite(Nothing, Cls_EventArgs)
 
@@ -506,12 +463,12 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' ファイル複製終了時のコールバック
         ''' </summary>
-        Public Sub CopyFolder_CopyFileEndCallback(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopyEventArgs)
+        Public Sub CopyFolder_CopyFileEndCallback(ByVal sender As Object, ByVal e As NSDFile.NSDCopyFile.NSDFileCopyEventArgs)
 
             Try
 
-                Dim Cls_EventArgs As CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopyEventArgs
-                Dim Cls_Info As CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
+                Dim Cls_EventArgs As NSDFile.NSDCopyFile.NSDFileCopyEventArgs
+                Dim Cls_Info As NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
 
                 ' Counting and the decrement run even after a stop. Skipping them would leave
                 ' CopyFolder_EndCallBack waiting forever.
@@ -525,8 +482,8 @@ Partial Public Class CYRIBEXFile
 
                 If Not BlnCls_StopCopyFolder Then
 
-                    Cls_EventArgs = New CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopyEventArgs( _
-                            e.SourceFileSize, e.CopySize, CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle.NoErr, e.SkipData, e.CallbackObj)
+                    Cls_EventArgs = New NSDFile.NSDCopyFile.NSDFileCopyEventArgs( _
+                            e.SourceFileSize, e.CopySize, NSDFile.NSDCopyFile.NSDFileCopy_EndStyle.NoErr, e.SkipData, e.CallbackObj)
 
                     RaiseEvent Event_CopyFolder_FileCopyEnd(Nothing, Cls_EventArgs)
 
@@ -534,16 +491,16 @@ Partial Public Class CYRIBEXFile
                     ' search. The count callbacks notice the flag on their next call.
                     If Cls_EventArgs.SearchStop Then
                         e.SearchStop = True
-                        SetEndStyle(CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle.UserStop)
+                        SetEndStyle(NSDFile.NSDCopyFile.NSDFileCopy_EndStyle.UserStop)
                         BlnCls_StopCopyFolder = True
                     End If
 
                     Cls_EventArgs = Nothing
 
                     ' Any copy error stops the whole run.
-                    If e.EndStyle <> CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle.NoErr Then
-                        StopSet_GetFileCallback(e)
+                    If e.EndStyle <> NSDFile.NSDCopyFile.NSDFileCopy_EndStyle.NoErr Then
                         SetEndStyle(e.EndStyle)
+                        StopSet_GetFileCallback(e)
                     End If
 
                 Else
@@ -555,7 +512,7 @@ Partial Public Class CYRIBEXFile
                 ' Progress is shown only while this copy has not been stopped.
                 If Not e.SearchStop Then
 
-                    Cls_Info = New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
+                    Cls_Info = New NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
                     Cls_Info.Int_FileCount = IntCls_CopyFileCount
                     Cls_Info.Int_SkipFileCount = IntCls_SkipFileCount
                     Cls_Info.Int_AllFileCount = IntCls_AllFileCount
@@ -572,7 +529,7 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' ファイル数カウント中のコールバック
         ''' </summary>
-        Private Sub CopyFolder_FileFolderCountOneFileCallBack(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXFileFolderCountEventArgs)
+        Private Sub CopyFolder_FileFolderCountOneFileCallBack(ByVal sender As Object, ByVal e As NSDFile.NSDFileFolderCountEventArgs)
 
             Try
 
@@ -584,7 +541,7 @@ Partial Public Class CYRIBEXFile
 
                         IntCls_AllFileCount = e.FileCount
 
-                        Dim Cls_Info As New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
+                        Dim Cls_Info As New NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
                         Cls_Info.Int_SetNo = 1
                         Cls_Info.Int_AllFileCount = IntCls_AllFileCount
                         Cls_Info.Int_FileCount = IntCls_CopyFileCount
@@ -609,7 +566,7 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' ファイル数カウント終了時のコールバック
         ''' </summary>
-        Private Sub CopyFolder_FileFolderCountEndCallBack(ByVal sender As Object, ByVal e As CYRIBEXFile.CYRIBEXFileFolderCountEventArgs)
+        Private Sub CopyFolder_FileFolderCountEndCallBack(ByVal sender As Object, ByVal e As NSDFile.NSDFileFolderCountEventArgs)
 
             Try
 
@@ -620,7 +577,7 @@ Partial Public Class CYRIBEXFile
                     IntCls_AllFileCount = e.FileCount
                     IntCls_AllFodlerCount = e.FolderCount
 
-                    Dim Cls_Info As New CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo
+                    Dim Cls_Info As New NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
                     Cls_Info.Int_SetNo = 1
                     Cls_Info.Int_AllFileCount = IntCls_AllFileCount
                     Cls_Info.Int_SkipFileCount = IntCls_SkipFileCount
@@ -656,9 +613,9 @@ Partial Public Class CYRIBEXFile
                     Cls_FileAndFolder_GetListFolderCount.StopGetFileFolderCount = True
                 End If
 
-                ' Always records UserStop, even when the stop came from a copy error. SetEndStyle
-                ' keeps whichever value came first.
-                SetEndStyle(CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle.UserStop)
+                ' Records UserStop unless a copy error has already recorded its own end style.
+                ' SetEndStyle keeps whichever value came first.
+                SetEndStyle(NSDFile.NSDCopyFile.NSDFileCopy_EndStyle.UserStop)
 
                 BlnCls_StopCopyFolder = True
 
@@ -671,13 +628,13 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' 終了状態の設定（最初の状態のみ保持）
         ''' </summary>
-        Private Sub SetEndStyle(ByVal IntVal_EndStyle As CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle)
+        Private Sub SetEndStyle(ByVal IntVal_EndStyle As NSDFile.NSDCopyFile.NSDFileCopy_EndStyle)
 
             Try
 
                 ' Only the first non-NoErr value is kept. For example, UserStop followed by an
                 ' error stays UserStop.
-                If IntCls_CopyFolder_EndStyle = CYRIBEXFile.CYRIBEXCopyFile.CYRIBEXFileCopy_EndStyle.NoErr Then
+                If IntCls_CopyFolder_EndStyle = NSDFile.NSDCopyFile.NSDFileCopy_EndStyle.NoErr Then
                     IntCls_CopyFolder_EndStyle = IntVal_EndStyle
                 End If
 
@@ -690,7 +647,7 @@ Partial Public Class CYRIBEXFile
         ''' <summary>
         ''' 表示コントロールへの進捗反映
         ''' </summary>
-        Public Sub SetControl_CopyFolder(ByVal ClsVal_CF As CYRIBEXFile.CYRIBEXCopyFolder.CYRIBEX_CopyFolderInfo)
+        Public Sub SetControl_CopyFolder(ByVal ClsVal_CF As NSDFile.NSDCopyFolder.NSD_CopyFolderInfo)
 
             Try
 
@@ -705,7 +662,7 @@ Partial Public Class CYRIBEXFile
 
                     For Int_Count = 0 To Arr_Control.Count - 1
 
-                        With CType(Arr_Control(Int_Count), CYRIBEXFile.CYRIBEX_DispControl)
+                        With CType(Arr_Control(Int_Count), NSDFile.NSD_DispControl)
 
                             Select Case .Int_ControlKind
 
@@ -713,13 +670,13 @@ Partial Public Class CYRIBEXFile
                                 ' runs the update on the form's thread and blocks the caller until
                                 ' it has run. A control with no parent or no form throws, the
                                 ' Catch swallows it, and no progress is shown.
-                                Case CYRIBEXFile.CYRIBEX_DispControl_ControlKind.NotSelect, _
-                                        CYRIBEXFile.CYRIBEX_DispControl_ControlKind.SelectCopyFile
+                                Case NSDFile.NSD_DispControl_ControlKind.NotSelect, _
+                                        NSDFile.NSD_DispControl_ControlKind.SelectCopyFile
 
                                     If .Obj_Control IsNot Nothing Then
 
                                         .Obj_Control.Parent.FindForm.Invoke( _
-                                                New CYRIBEXFile.CYRIBEXCopyFolder.SetControlCopyFolderHandler(AddressOf SetControl_CopyFolder_Sub), _
+                                                New NSDFile.NSDCopyFolder.SetControlCopyFolderHandler(AddressOf SetControl_CopyFolder_Sub), _
                                                 ClsVal_CF)
 
                                         ' One display update per call, even when several controls

@@ -1,12 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class CYRIBEXManifest
+Partial Public Class NSDManifest
     Implements System.ICloneable
 
 
 #Region "構造体定義 - A:産廃 伝票"
-    Partial Public Class CYRIBEXManifest_IndustrialWaste_A_Nonstop
+    Partial Public Class NSDManifest_IndustrialWaste_A_Nonstop
         Implements IDisposable
 
 
@@ -14,7 +14,7 @@ Partial Public Class CYRIBEXManifest
         ''' 印字状態列挙定数（ステートインデックス定数）
         ''' </summary>
         ''' <remarks></remarks>
-        Public Enum CYRIBEX_IndustrialWaste_A_Nonstop_Data_PrintState_Index As Integer
+        Public Enum NSD_IndustrialWaste_A_Nonstop_Data_PrintState_Index As Integer
             ''' <summary>交付情報</summary>
             Grant_Info
             ''' <summary>交付情報（年）</summary>
@@ -395,27 +395,202 @@ Partial Public Class CYRIBEXManifest
         ''' スタイル列挙定数
         ''' </summary>
         ''' <remarks></remarks>
-        Public Enum CYRIBEX_IndustrialWaste_A_Nonstop_Denpyou_Style As Integer
+        Public Enum NSD_IndustrialWaste_A_Nonstop_Denpyou_Style As Integer
             ''' <summary>スタイル(旧)</summary>
             Style_Old
             ''' <summary>スタイル(新-R520301)</summary>
             Style_New
         End Enum
+
+        ''' <summary>
+        ''' 印字項目番号列挙定数（EntryItemsの並び順 = Init_ManifestIndustrialWaste_A_Nonstop_Data_Item のCase番号）
+        ''' </summary>
+        ''' <remarks>値は EntryItems の添字（0～167）。SetReadDataToPrintData はこの値で項目を選ぶ</remarks>
+        Public Enum E_NO_NSDPrint_NonStop As Integer
+            _NS_BaseInfo '0 交付情報
+            _NS_Date_GrantDay_Era '1 年
+            _NS_Date_GrantDay_Mon '2 月
+            _NS_Date_GrantDay_Day '3 日
+            _NS_GrantNo '4 交付番号
+            _NS_ReferenceNo '5 整理番号
+            _NS_Tantousya_Name '6 交付担当者
+            _NS_Entrepreneur_Buisyo '7 事業者(排出者)
+            _NS_Entrepreneur_Name '8 名称
+            _NS_Entrepreneur_ZipCode '9 郵便番号
+            _NS_Entrepreneur_TelNo '10 電話番号
+            _NS_Entrepreneur_Address1 '11 事業者住所(上段)
+            _NS_Entrepreneur_Address2 '12 事業者住所(下段)
+            _NS_Office_Buisyo '13 事業場(排出事業場)
+            _NS_Office_Name '14 名称
+            _NS_Office_ZipCode '15 郵便番号
+            _NS_Office_TelNo '16 電話番号
+            _NS_Office_Address1 '17 事業場所在地(上段)
+            _NS_Office_Address2 '18 事業場所在地(下段)
+            _NS_IndustrialWaste_Kind '19 産業廃棄物
+            _NS_IndustrialWaste_Kind_ALL_1 '20 種類(普通の産業廃棄物)
+            _NS_IndustrialWaste_Kind1_0100 '21 0100 燃えがら
+            _NS_IndustrialWaste_Kind1_0200 '22 0200 汚泥
+            _NS_IndustrialWaste_Kind1_0300 '23 0300 廃油
+            _NS_IndustrialWaste_Kind1_0400 '24 0400 廃酸
+            _NS_IndustrialWaste_Kind1_0500 '25 0500 廃アルカリ
+            _NS_IndustrialWaste_Kind1_0600 '26 0600 廃プラスチック類
+            _NS_IndustrialWaste_Kind1_0700 '27 0700 紙くず
+            _NS_IndustrialWaste_Kind1_0800 '28 0800 木くず
+            _NS_IndustrialWaste_Kind1_0900 '29 0900 繊維くず
+            _NS_IndustrialWaste_Kind1_1000 '30 1000 動植物性残さ
+            _NS_IndustrialWaste_Kind1_1100 '31 1100 ゴムくず
+            _NS_IndustrialWaste_Kind1_1200 '32 1200 金属くず
+            _NS_IndustrialWaste_Kind1_1300 '33 1300 ガラス・コンクリート・陶磁器くず
+            _NS_IndustrialWaste_Kind1_1400 '34 1400 鉱さい
+            _NS_IndustrialWaste_Kind1_1500 '35 1500 がれき類
+            _NS_IndustrialWaste_Kind1_1600 '36 1600 家畜のふん尿
+            _NS_IndustrialWaste_Kind1_1700 '37 1700 家畜の死体
+            _NS_IndustrialWaste_Kind1_1800 '38 1800 ばいじん
+            _NS_IndustrialWaste_Kind1_1900 '39 1900 13号廃棄物
+            _NS_IndustrialWaste_Kind1_4000 '40 4000 動物系固形不要物
+            _NS_IndustrialWaste_Kind1_Space1 '41 普通の産業廃棄物の追加項目1
+            _NS_IndustrialWaste_Kind1_Space1_Name '42 普通の産業廃棄物の追加項目1の名前
+            _NS_IndustrialWaste_Kind1_Space2 '43 普通の産業廃棄物の追加項目2
+            _NS_IndustrialWaste_Kind1_Space2_Name '44 普通の産業廃棄物の追加項目2の名前
+            _NS_IndustrialWaste_Kind_ALL_2 '45 種類(特別管理産業廃棄物)
+            _NS_IndustrialWaste_Kind2_7000 '46 7000 引火性廃油
+            _NS_IndustrialWaste_Kind2_7010 '47 7010 引火性廃油(有害)
+            _NS_IndustrialWaste_Kind2_7100 '48 7100 強酸
+            _NS_IndustrialWaste_Kind2_7110 '49 7110 強酸(有害)
+            _NS_IndustrialWaste_Kind2_7200 '50 7200 強アルカリ
+            _NS_IndustrialWaste_Kind2_7210 '51 7210 強アルカリ(有害)
+            _NS_IndustrialWaste_Kind2_7300 '52 7300 感染性廃棄物
+            _NS_IndustrialWaste_Kind2_7410 '53 7410 PCB等
+            _NS_IndustrialWaste_Kind2_7421 '54 7421 廃石綿等
+            _NS_IndustrialWaste_Kind2_7422 '55 7422 指定下水汚泥
+            _NS_IndustrialWaste_Kind2_7423 '56 7423 鉱さい(有害)
+            _NS_IndustrialWaste_Kind2_7424 '57 7424 燃えがら(有害)
+            _NS_IndustrialWaste_Kind2_7425 '58 7425 廃油(有害)
+            _NS_IndustrialWaste_Kind2_7426 '59 7426 汚泥(有害)
+            _NS_IndustrialWaste_Kind2_7427 '60 7427 廃酸(有害)
+            _NS_IndustrialWaste_Kind2_7428 '61 7428 廃アルカリ(有害)
+            _NS_IndustrialWaste_Kind2_7429 '62 7429 ばいじん(有害)
+            _NS_IndustrialWaste_Kind2_7430 '63 7430 13号廃棄物(有害)
+            _NS_IndustrialWaste_Kind2_Space1 '64 特別管理産業廃棄物の追加項目1
+            _NS_IndustrialWaste_Kind2_Space1_Name '65 特別管理産業廃棄物の追加項目1の名前
+            _NS_IndustrialWaste_Kind2_Space2 '66 特別管理産業廃棄物の追加項目2
+            _NS_IndustrialWaste_Kind2_Space2_Name '67 特別管理産業廃棄物の追加項目2の名前
+            _NS_IndustrialWaste_Kind2_Space3 '68 特別管理産業廃棄物の追加項目3
+            _NS_IndustrialWaste_Kind2_Space3_Name '69 特別管理産業廃棄物の追加項目3の名前
+            _NS_IndustrialWaste_Kind2_Space4 '70 特別管理産業廃棄物の追加項目4
+            _NS_IndustrialWaste_Kind2_Space4_Name '71 特別管理産業廃棄物の追加項目4の名前
+            _NS_Kind_Suu1 '72 数量(及び単位)(上段)
+            _NS_Kind_Suu2 '73 数量(及び単位)(下段)
+            _NS_Kind_Nisugata1 '74 荷姿(上段)
+            _NS_Kind_Nisugata2 '75 荷姿(下段)
+            _NS_Kind_SangyouHaikibutu_Name '76 産業廃棄物の名称
+            _NS_Kind_YuugaiBussitu_Syasen '77 有害物質等の斜線
+            _NS_Kind_YuugaiBussitu1 '78 有害物質等(上段)
+            _NS_Kind_YuugaiBussitu2 '79 有害物質等(下段)
+            _NS_Kind_SyobunHouhou1 '80 処分方法(上段)
+            _NS_Kind_SyobunHouhou2 '81 処分方法(下段)
+            _NS_Kind_Bikou_Syasen '82 備考・通信欄の斜線
+            _NS_Kind_Bikou1 '83 備考・通信欄(上段)
+            _NS_Kind_Bikou2 '84 備考・通信欄(中段)
+            _NS_Kind_Bikou3 '85 備考・通信欄(下段)
+            _NS_IntermediateTreatmentIndustrialWaste '86 中間処理産業廃棄物
+            _NS_IntermediateTreatmentIndustrialWaste_Check1 '87 帳簿記載のとおり
+            _NS_IntermediateTreatmentIndustrialWaste_Check2 '88 当欄記載のとおり
+            _NS_IntermediateTreatmentIndustrialWaste_Syasen '89 斜線
+            _NS_IntermediateTreatmentIndustrialWaste_Name1 '90 管理票交付者(処分委託者)の氏名又は名称
+            _NS_IntermediateTreatmentIndustrialWaste_Name2 '91 管理票の交付番号(登録番号)
+            _NS_PlaceFinalDisposal '92 最終処分の場所
+            _NS_PlaceFinalDisposal_Check1 '93 委託契約書記載のとおり
+            _NS_PlaceFinalDisposal_Check2 '94 当欄記載のとおり
+            _NS_PlaceFinalDisposal_Name '95 名称
+            _NS_PlaceFinalDisposal_Address '96 所在地
+            _NS_PlaceFinalDisposal_Tel '97 電話番号
+            _NS_ConveyanceTrustee '98 運搬受託者
+            _NS_ConveyanceTrustee_Syasen '99 斜線
+            _NS_ConveyanceTrustee_Name '100 名称
+            _NS_ConveyanceTrustee_ZipCode '101 郵便番号
+            _NS_ConveyanceTrustee_Tel '102 電話番号
+            _NS_ConveyanceTrustee_Address1 '103 住所(上段)
+            _NS_ConveyanceTrustee_Address2 '104 住所(下段)
+            _NS_ConveyanceTrustee_Office '105 運搬先の事業場(処分事業場)
+            _NS_ConveyanceTrustee_Office_Syasen '106 斜線
+            _NS_ConveyanceTrustee_Office_Name '107 名称
+            _NS_ConveyanceTrustee_Office_ZipCode '108 郵便番号
+            _NS_ConveyanceTrustee_Office_Tel '109 電話番号
+            _NS_ConveyanceTrustee_Office_Address1 '110 所在地(上段)
+            _NS_ConveyanceTrustee_Office_Address2 '111 所在地(下段)
+            _NS_DisposalTrustee '112 処分受託者
+            _NS_DisposalTrustee_Syasen '113 斜線
+            _NS_DisposalTrustee_Name '114 名称
+            _NS_DisposalTrustee_ZipCode '115 郵便番号
+            _NS_DisposalTrustee_Tel '116 電話番号
+            _NS_DisposalTrustee_Address1 '117 住所(上段)
+            _NS_DisposalTrustee_Address2 '118 住所(下段)
+            _NS_DisposalTrustee_Transshipment '119 積替え又は保管
+            _NS_DisposalTrustee_Transshipment_Syasen '120 斜線
+            _NS_DisposalTrustee_Transshipment_Name '121 名称
+            _NS_DisposalTrustee_Transshipment_ZipCode '122 郵便番号
+            _NS_DisposalTrustee_Transshipment_Tel '123 電話番号
+            _NS_DisposalTrustee_Transshipment_Address1 '124 所在地(上段)
+            _NS_DisposalTrustee_Transshipment_Address2 '125 所在地(下段)
+            _NS_TrustOfConveyance '126 運搬の受託
+            _NS_TrustOfConveyance_Syasen '127 斜線
+            _NS_TrustOfConveyance_Name1 '128 受託者の氏名
+            _NS_TrustOfConveyance_Name2 '129 運搬担当者の氏名
+            _NS_Date_TrustOfConveyance_Day_Era '130 運搬終了年
+            _NS_Date_TrustOfConveyance_Day_Mon '131 運搬終了月
+            _NS_Date_TrustOfConveyance_Day_Day '132 運搬終了日
+            _NS_TrustOfConveyance_Suu '133 有価物拾集量
+            _NS_CommissionOfDisposal '134 処分の委託
+            _NS_CommissionOfDisposal_Syasen '135 斜線
+            _NS_CommissionOfDisposal_Name1 '136 受託者の氏名
+            _NS_CommissionOfDisposal_Name2 '137 処分担当者の氏名
+            _NS_Date_CommissionOfDisposal_Day1_Era '138 処分終了年
+            _NS_Date_CommissionOfDisposal_Day1_Mon '139 処分終了月
+            _NS_Date_CommissionOfDisposal_Day1_Day '140 処分終了日
+            _NS_Date_CommissionOfDisposal_Day2_Era '141 最終処分終了年
+            _NS_Date_CommissionOfDisposal_Day2_Mon '142 最終処分終了月
+            _NS_Date_CommissionOfDisposal_Day2_Day '143 最終処分終了日
+            _NS_PlaceWhichPerformedFinalDisposal_Syasen '144 最終処分を行った場所
+            _NS_PlaceWhichPerformedFinalDisposal_Name '145 名称
+            _NS_PlaceWhichPerformedFinalDisposal_Address '146 住所
+            _NS_PlaceWhichPerformedFinalDisposal_Tel '147 電話番号
+            _NS_CollationCheck '148 照合確認
+            _NS_Date_CollationCheck_Day1_Era '149 B2票(年)
+            _NS_Date_CollationCheck_Day1_Mon '150 B2票(月)
+            _NS_Date_CollationCheck_Day1_Day '151 B2票(日)
+            _NS_Date_CollationCheck_Day2_Era '152 D 票(年)
+            _NS_Date_CollationCheck_Day2_Mon '153 D 票(月)
+            _NS_Date_CollationCheck_Day2_Day '154 D 票(日)
+            _NS_Date_CollationCheck_Day3_Era '155 E 票(年)
+            _NS_Date_CollationCheck_Day3_Mon '156 E 票(月)
+            _NS_Date_CollationCheck_Day3_Day '157 E 票(日)
+            _NS_IntermediateTreatmentIndustrialWaste_RowCount '158 中間処理産業廃棄物の斜線2
+            _NS_IndustrialWaste_Kind2_7440 '159 7440 廃水銀等
+            _NS_IndustrialWaste_Kind3_1 '160 水銀使用製品産業廃棄物
+            _NS_IndustrialWaste_Kind3_2 '161 水銀含有ばいじん等
+            _NS_IndustrialWaste_Kind3_3 '162 石綿含有産業廃棄物
+            _NS_IndustrialWaste_Kind3_4 '163 特定産業廃棄物
+            _NS_Kind_Bikou_RowCount '164 備考・通信欄の斜線2
+            _NS_Kind_Bikou1_RowCount '165 備考・通信欄(上段)
+            _NS_Kind_Bikou2_RowCount '166 備考・通信欄(中段)
+            _NS_Kind_Bikou3_RowCount '167 備考・通信欄(下段)
+        End Enum
     End Class
 #End Region
 
 #Region "構造体定義 - A:産廃（積替）伝票"
-    Partial Public Class CYRIBEXManifest_IndustrialWaste_A_Transshipment
+    Partial Public Class NSDManifest_IndustrialWaste_A_Transshipment
         Implements IDisposable
 
         ''' <summary>マイネーム</summary>
         Private Const StrCstCls_MyName As String = "ManifestIndustrialWaste_A_Transshipment"
 
         ''' <summary>プリンタ情報クラス</summary>
-        Private Cls_PrinterInfo As CYRIBEXClass.CYRIBEX_PrinterInfo
+        Private Cls_PrinterInfo As NSDClass.NSD_PrinterInfo
 
         ''' <summary>伝票読取構造体情報クラス</summary>
-        Private Cls_DenpyoReadStructureInfo As CYRIBEXClass.CYRIBEX_DenpyoReadStructureInfo
+        Private Cls_DenpyoReadStructureInfo As NSDClass.NSD_DenpyoReadStructureInfo
 
         ''' <summary>
         '''　コンストラクタ
@@ -432,27 +607,27 @@ Partial Public Class CYRIBEXManifest
                 If Cls_PrinterInfo Is Nothing Then
                     ' Instance fields start as Nothing, so in a new object this branch always
                     ' runs.
-                    Me.Cls_PrinterInfo = New CYRIBEXClass.CYRIBEX_PrinterInfo
+                    Me.Cls_PrinterInfo = New NSDClass.NSD_PrinterInfo
                 End If
                 ' The info object is keyed by StrCstCls_MyName. Every SetInfomation and AddItem
                 ' call in this class passes the same constant.
                 Me.Cls_PrinterInfo.SetInfomation(StrCstCls_MyName, True)
 
                 ' ClsPub_DenpyouStyleInfo belongs to Mdl_Common, so every instance sees the same
-                ' registry. The check stops a second construction from adding Style_New again. It
+                ' registry. The check stops a second construction from adding style 3 again. It
                 ' tests only the style number and not the name, so if any caller has already
-                ' registered Style_New, no entry is added under this class's name. The style enum
-                ' here comes from Mdl_Common, not from the nested A_Nonstop style enum.
-                If Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(Mdl_Common.CYRIBEX_Denpyou_Style.Style_New) = False Then
+                ' registered style 3, no entry is added under this class's name. Like its
+                ' siblings (1, 2, 4) it registers its own slip number, 3 (積替).
+                If Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(3) = False Then
                     ' The entry is added here and never removed by Dispose, so it lasts as long as
                     ' the shared registry.
-                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, Mdl_Common.CYRIBEX_Denpyou_Style.Style_New, True)
+                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, 3, True)
                 End If
 
                 ' Same pattern as the printer info. It is reached only if the printer info and
                 ' style steps did not throw.
                 If Cls_DenpyoReadStructureInfo Is Nothing Then
-                    Me.Cls_DenpyoReadStructureInfo = New CYRIBEXClass.CYRIBEX_DenpyoReadStructureInfo
+                    Me.Cls_DenpyoReadStructureInfo = New NSDClass.NSD_DenpyoReadStructureInfo
                 End If
                 ' This uses the same name key as the printer info, so both settings objects refer
                 ' to the same slip type.
@@ -469,7 +644,7 @@ Partial Public Class CYRIBEXManifest
         ''' <remarks></remarks>
         Public Overridable Sub Dispose() Implements System.IDisposable.Dispose
             ' Dispose only drops the two references. It calls nothing on the objects and leaves
-            ' the Style_New registration in place. After Dispose, both folder properties throw
+            ' the style 3 registration in place. After Dispose, both folder properties throw
             ' NullReferenceException, because their fields are Nothing.
             Try
                 '//メモリの開放

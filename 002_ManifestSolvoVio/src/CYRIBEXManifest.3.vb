@@ -1,20 +1,20 @@
 Option Strict On
 Option Explicit On
-Imports CYRIBEX = CYRIBEXClass.CYRIBEX_FontInfo
-Imports CYRIBEXClass
-Partial Public Class CYRIBEXManifest
+Imports NSD = Manifest_SolvoVio.NSDClass.NSD_FontInfo
+Imports NSDClass
+Partial Public Class NSDManifest
     Implements System.ICloneable
 
 #Region "印刷イメージ用関連"
-    Partial Public Class CYRIBEXManifest_IndustrialWaste_A_Transshipment
+    Partial Public Class NSDManifest_IndustrialWaste_A_Transshipment
         Implements IDisposable
         ''' <summary>
         ''' 産業廃棄物管理票(マニフェストpaper)
         ''' A票、B2、B4、B6票共通
         ''' </summary>
-        ''' <param name="ClsRef_PPI">CYRIBEX_P_LayoutInfoを指定</param>
+        ''' <param name="ClsRef_PPI">NSD_P_LayoutInfoを指定</param>
         ''' <remarks></remarks>
-        Public Sub Init_ManifestIndustrialWaste_A_Transshipment_Data_Item(ByRef ClsRef_PPI As CYRIBEXPrinterPrintInfo.CYRIBEX_P_LayoutInfo)
+        Public Sub Init_ManifestIndustrialWaste_A_Transshipment_Data_Item(ByRef ClsRef_PPI As NSDPrinterPrintInfo.NSD_P_LayoutInfo)
             ' Fills EntryItems with the 148 items of the manifest layout, one per Case, in a fixed
             ' order from the issue date down to the E-copy check date. The array index is each
             ' item's only identity.
@@ -22,7 +22,7 @@ Partial Public Class CYRIBEXManifest
                 ' ClsRef_PPI is ByRef so that a layout created here for a Nothing argument reaches
                 ' the caller. An existing layout is kept, and only its EntryItems are rebuilt.
                 If ClsRef_PPI Is Nothing = True Then
-                    ClsRef_PPI = New CYRIBEXPrinterPrintInfo.CYRIBEX_P_LayoutInfo
+                    ClsRef_PPI = New NSDPrinterPrintInfo.NSD_P_LayoutInfo
                 End If
                 ' MaxLoopCount is the upper bound of EntryItems, so the array holds 148 slots, 0
                 ' through 147. It must equal the highest Case number. A Case above it would index
@@ -32,10 +32,10 @@ Partial Public Class CYRIBEXManifest
                 ' ReDim without Preserve replaces any earlier EntryItems array, so calling this
                 ' again discards every item a previous call stored.
                 ReDim ClsRef_PPI.EntryItems(MaxLoopCount)
-                Dim ClsF As New CYRIBEXClass.CYRIBEX_FontInfo.CYRIBEXFontInfo
+                Dim ClsF As New NSDClass.NSD_FontInfo.NSDFontInfo
                 ' Clone is called on Cls_AllFont, so Cls_AllFont must not be Nothing when an
                 ' existing layout is passed in.
-                ClsF = CType(ClsRef_PPI.Cls_AllFont.Clone, CYRIBEX.CYRIBEXFontInfo)
+                ClsF = CType(ClsRef_PPI.Cls_AllFont.Clone, NSD.NSDFontInfo)
 
                 Dim LoopCounter As Integer = 0
                 ' Every local below is declared with an initializer inside the loop, so each pass
@@ -44,26 +44,26 @@ Partial Public Class CYRIBEXManifest
                 ' spacing and correction of 0. Each Case sets only what differs, and nothing set
                 ' for one item carries over to the next.
                 Do
-                    Dim ClsFontInfo As CYRIBEX.CYRIBEXFontInfo = Nothing
+                    Dim ClsFontInfo As NSD.NSDFontInfo = Nothing
                     Dim itemName As String = Nothing
                     Dim SampleData As String = Nothing
                     Dim Print As Boolean = True   '印刷するかしないか
-                    Dim ItemStyle As CYRIBEXClass.CYRIBEX_PrintOutItem_Style = _
-                        CYRIBEX_PrintOutItem_Style.Style_Data  '基本データ
+                    Dim ItemStyle As NSDClass.NSD_PrintOutItem_Style = _
+                        NSD_PrintOutItem_Style.Style_Data  '基本データ
                     Dim Sng_H_X As Single = 0
                     Dim Sng_H_Y As Single = 0
-                    Dim HorizontalSetStyle As CYRIBEX_Print_Horizontal_Setting_Style = _
-                        CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                    Dim HorizontalSetStyle As NSD_Print_Horizontal_Setting_Style = _
+                        NSD_Print_Horizontal_Setting_Style.Style_Width
                     Dim Sng_H_CountW As Single = 0
-                    Dim Int_H_WAlign As CYRIBEX_HorizontalAlignment = _
-                        CYRIBEX_HorizontalAlignment.Left
+                    Dim Int_H_WAlign As NSD_HorizontalAlignment = _
+                        NSD_HorizontalAlignment.Left
                     Dim Int_H_Fix_count As Integer = 0
-                    Dim Int_H_FxAlign As CYRIBEX_HorizontalAlignment = _
-                        CYRIBEX_HorizontalAlignment.Left
+                    Dim Int_H_FxAlign As NSD_HorizontalAlignment = _
+                        NSD_HorizontalAlignment.Left
                     Dim Sng_H_SpaceW As Single = 0
                     Dim Sng_V_RowH As Single = 1
-                    Dim Int_V_RowHF As CYRIBEX_VerticalAlignment = _
-                        CYRIBEX_VerticalAlignment.Top
+                    Dim Int_V_RowHF As NSD_VerticalAlignment = _
+                        NSD_VerticalAlignment.Top
                     Dim Int_V_RowF_count As Integer = 0
                     ' No Case assigns the correction values, so every item is stored with
                     ' Sng_Print_Hosei_X and Sng_Print_Hosei_Y of 0.
@@ -82,7 +82,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "交付情報"
                         Case 1
                             '交付年　1
@@ -93,9 +93,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 12
                             Sng_H_Y = 2.9
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 2
                             '交付月   2
                             itemName = "月"
@@ -104,9 +104,9 @@ Partial Public Class CYRIBEXManifest
                             SampleData = "99"
                             ' Month and day use Style_FixInputCount with 2 right-aligned positions
                             ' and a width space of 1. Their X values 16.8 and 19.8 are 3 apart.
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_H_Fix_count = 2
-                            Int_H_FxAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_FxAlign = NSD_HorizontalAlignment.Right
                             Sng_H_SpaceW = 1
                         Case 3
                             '交付日  3
@@ -114,9 +114,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 19.8
                             Sng_H_Y = 2.9
                             SampleData = "99"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_H_Fix_count = 2
-                            Int_H_FxAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_FxAlign = NSD_HorizontalAlignment.Right
                             Sng_H_SpaceW = 1
                         Case 4
                             '交付番号  4
@@ -125,10 +125,10 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 27.6
                             Sng_H_Y = 2.2
                             SampleData = "99999999999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Sng_H_SpaceW = 1.5
-                            ClsFontInfo = New CYRIBEX.CYRIBEXFontInfo
-                            ClsFontInfo = CType(ClsF.Clone, CYRIBEX.CYRIBEXFontInfo)
+                            ClsFontInfo = New NSD.NSDFontInfo
+                            ClsFontInfo = CType(ClsF.Clone, NSD.NSDFontInfo)
                             ' The font object here comes from ClsF.Clone, and its size is raised
                             ' to 18. This is the only per-item font in the layout.
                             ClsFontInfo.FontSize = 18
@@ -140,9 +140,9 @@ Partial Public Class CYRIBEXManifest
                             ' The sample "01234567" has exactly the 8 positions given in
                             ' Int_H_Fix_count, so the preview shows every position filled.
                             SampleData = "01234567"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_H_Fix_count = 8
-                            Int_H_FxAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_FxAlign = NSD_HorizontalAlignment.Right
                             Sng_H_SpaceW = 1
                         Case 6
                             '交付担当者   6
@@ -157,7 +157,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "事業者(排出者)"
                         Case 8
                             '事業者名 8
@@ -205,7 +205,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "事業場(排出事業場)"
                         Case 14
                             '事業場名   14
@@ -251,7 +251,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "産業廃棄物"
                         Case 20
                             '産業廃棄物の種類    20
@@ -306,7 +306,7 @@ Partial Public Class CYRIBEXManifest
                             ' Every X-mark item sets it to 1, and every other item leaves it at 0.
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 26
                             '有害物質等 26
                             Sng_H_X = 45
@@ -327,7 +327,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "中間処理産業廃棄物"
                         Case 29
                             '帳簿記載のとおり   29
@@ -342,7 +342,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 30
                             '当欄記載のとおり 30
                             itemName = "当欄記載のとおり"
@@ -353,7 +353,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 31
                             '中間処理産業廃棄物の斜線 31
                             itemName = "中間処理産業廃棄物の斜線"
@@ -367,7 +367,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 32
                             '管理票交付者・管理票の交付番号 32
                             itemName = "管理票交付者・管理票の交付番号"
@@ -381,7 +381,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "最終処分の場所"
                         Case 34
                             '名称／電話番号   34
@@ -402,7 +402,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 36
                             '当欄記載のとおり 36
                             itemName = "当欄記載のとおり"
@@ -413,7 +413,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 37
                             '所在地  37
                             itemName = "所在地"
@@ -427,7 +427,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬受託者(区間1)"
                         Case 39
                             '斜線 39
@@ -443,7 +443,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 40
                             '区間1名称   40
                             itemName = "名称"
@@ -484,7 +484,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬先の事業場1"
                         Case 46
                             '斜線 46
@@ -500,7 +500,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 47
                             '処分施設    47
                             itemName = "処分施設"
@@ -513,7 +513,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 48
                             '積替保管   48
                             itemName = "積替保管"
@@ -524,7 +524,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 49
                             '事業場名   49
                             itemName = "名称"
@@ -565,7 +565,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬受託者(区間2)"
                         Case 55
                             '斜線   55
@@ -582,7 +582,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 56
                             '区間2名称   56
                             itemName = "名称"
@@ -623,7 +623,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬先の事業場2"
                         Case 62
                             '斜線 62
@@ -639,7 +639,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 63
                             '処分施設    63
                             itemName = "処分施設"
@@ -650,7 +650,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 64
                             '積替保管   64
                             itemName = "積替保管"
@@ -661,7 +661,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 65
                             '事業場名   65
                             itemName = "名称"
@@ -702,7 +702,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬受託者(区間3)"
                         Case 71
                             '斜線 71
@@ -715,7 +715,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 72
                             '名称   72
                             itemName = "名称"
@@ -756,7 +756,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬先の事業場3"
                         Case 78
                             '斜線 78
@@ -769,7 +769,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 79
                             '処分施設    79
                             itemName = "処分施設"
@@ -780,7 +780,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 80
                             '積替保管   80
                             itemName = "積替保管"
@@ -791,7 +791,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_V_RowH = 0.6
                             Sng_H_SpaceW = 0.4
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintCheckMark
+                                NSD_PrintOutItem_Style.Style_PrintCheckMark
                         Case 81
                             '事業場名   81
                             itemName = "名称"
@@ -832,7 +832,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "処分受託者"
                         Case 87
                             '斜線 87
@@ -847,7 +847,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 88
                             '名称   88
                             itemName = "名称"
@@ -888,7 +888,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬の受託(区間1)"
                         Case 94
                             '斜線  94
@@ -905,7 +905,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 95
                             '受託者の氏名又は名称  95
                             itemName = "受託者の氏名又は名称"
@@ -932,9 +932,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 58.9
                             Sng_H_Y = 38.4
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 98
                             '運搬終了日付・月   98
                             itemName = "運搬終了月"
@@ -964,7 +964,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬の受託(区間2)"
                         Case 102
                             '斜線 102
@@ -977,7 +977,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 103
                             '受託者の氏名又は名称 103
                             itemName = "受託者の氏名又は名称"
@@ -998,9 +998,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 58.9
                             Sng_H_Y = 40.9
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 106
                             '運搬終了日付・月 106
                             itemName = "運搬終了月"
@@ -1028,7 +1028,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "運搬の受託(区間3)"
                         Case 110
                             '斜線 110
@@ -1041,7 +1041,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 111
                             '受託者の氏名又は名称 111
                             itemName = "受託者の氏名又は名称"
@@ -1062,9 +1062,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 58.9
                             Sng_H_Y = 43.4
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 114
                             '運搬終了日付・月 114
                             itemName = "運搬終了月"
@@ -1092,7 +1092,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "処分の委託"
                         Case 118
                             '斜線 118
@@ -1105,7 +1105,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_SpaceW = 0.5
                             Int_V_RowF_count = 1
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                                NSD_PrintOutItem_Style.Style_PrintX_Mark
                         Case 119
                             '受託者の氏名又は名称 119
                             itemName = "受託者の氏名又は名称"
@@ -1126,9 +1126,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 58.9
                             Sng_H_Y = 45.9
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 122
                             '処分終了日付・月 122
                             itemName = "処分終了月"
@@ -1152,9 +1152,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 75
                             Sng_H_Y = 45.9
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 125
                             '最終処分終了日付・月 125
                             itemName = "最終処分終了月"
@@ -1175,7 +1175,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "最終処分を行った場所"
                         Case 128
                             '名称／電話番号 128
@@ -1199,7 +1199,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "備考"
                         Case 131
                             '備考・通信欄   131
@@ -1216,7 +1216,7 @@ Partial Public Class CYRIBEXManifest
                             '************************************
                             Print = False
                             ItemStyle = _
-                                CYRIBEX_PrintOutItem_Style.Style_Name
+                                NSD_PrintOutItem_Style.Style_Name
                             itemName = "照合確認"
                         Case 133
                             'B2票(年)133
@@ -1228,9 +1228,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 71
                             Sng_H_Y = 47.4
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 134
                             'B2票(月)134
                             itemName = "B2票(月)"
@@ -1250,9 +1250,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 71
                             Sng_H_Y = 48.6
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 137
                             'B4票(月)137
                             itemName = "B4票(月)"
@@ -1271,9 +1271,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 71
                             Sng_H_Y = 49.8
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 140
                             'B6票(月)140
                             itemName = "B6票(月)"
@@ -1292,9 +1292,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 71
                             Sng_H_Y = 51
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 143
                             'D 票(月)143
                             itemName = "D 票(月)"
@@ -1316,9 +1316,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_H_X = 71
                             Sng_H_Y = 52.2
                             SampleData = "9999"
-                            HorizontalSetStyle = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            HorizontalSetStyle = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_H_CountW = 4
-                            Int_H_WAlign = CYRIBEX_HorizontalAlignment.Right
+                            Int_H_WAlign = NSD_HorizontalAlignment.Right
                         Case 146
                             'E 票(月)146
                             itemName = "E 票(月)"
@@ -1341,7 +1341,7 @@ Partial Public Class CYRIBEXManifest
                     ' ReDim left every slot Nothing, so each pass creates the item object before
                     ' filling it.
                     ClsRef_PPI.EntryItems(LoopCounter) = _
-                        New CYRIBEXPrinterPrintInfo.NSDPPI_ItemInfo
+                        New NSDPrinterPrintInfo.NSDPPI_ItemInfo
                     With ClsRef_PPI.EntryItems(LoopCounter)
                         .Str_ItemName = itemName
                         .Int_ItemStyle = ItemStyle
@@ -1366,7 +1366,7 @@ Partial Public Class CYRIBEXManifest
                         Else
                             ' The entry receives the result of Clone rather than ClsFontInfo
                             ' itself.
-                            .Cls_Font = CType(ClsFontInfo.Clone, CYRIBEX.CYRIBEXFontInfo)
+                            .Cls_Font = CType(ClsFontInfo.Clone, NSD.NSDFontInfo)
                         End If
                         .Str_SampleData = SampleData
                     End With

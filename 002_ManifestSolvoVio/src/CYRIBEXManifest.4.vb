@@ -1,15 +1,15 @@
-Imports Manifest_SolvoVio.CYRIBEXClass
-Imports Manifest_SolvoVio.CYRIBEXPrinterPrintInfo
-Partial Public Class CYRIBEXManifest
+Imports Manifest_SolvoVio.NSDClass
+Imports Manifest_SolvoVio.NSDPrinterPrintInfo
+Partial Public Class NSDManifest
     Implements ICloneable
 
 
-    Partial Public Class CYRIBEXManifest_IndustrialWaste_Construction_Relation_Waste
+    Partial Public Class NSDManifest_IndustrialWaste_Construction_Relation_Waste
         Implements IDisposable
 
-#Region "    印字位置初期設定 CYRIBEX_PrinterPrintInfoに設定"
+#Region "    印字位置初期設定 NSD_PrinterPrintInfoに設定"
 
-        Public Sub Init_ManifestIndustrialWaste_Construction_Relation_Waste_Data_Item(ByRef ClsRef_PPI As CYRIBEX_P_LayoutInfo)
+        Public Sub Init_ManifestIndustrialWaste_Construction_Relation_Waste_Data_Item(ByRef ClsRef_PPI As NSD_P_LayoutInfo)
             ' Any exception from here on is caught and discarded. The slot being built and every
             ' later slot stay Nothing, and the caller gets no signal.
             Try
@@ -18,7 +18,7 @@ Partial Public Class CYRIBEXManifest
                 ' in its own variable.
                 If ClsRef_PPI Is Nothing = True Then
 
-                    ClsRef_PPI = New CYRIBEX_P_LayoutInfo
+                    ClsRef_PPI = New NSD_P_LayoutInfo
 
                 End If
 
@@ -31,7 +31,7 @@ Partial Public Class CYRIBEXManifest
                 ' already had are dropped and all 246 are rebuilt on every call.
                 ReDim ClsRef_PPI.EntryItems(Int_ItemCount)
 
-                Dim ClsWk_AllFont As New CYRIBEX_FontInfo.CYRIBEXFontInfo
+                Dim ClsWk_AllFont As New NSD_FontInfo.NSDFontInfo
                 ' The single per-item font override below starts from this working copy, so
                 ' overrides are derived from the overall font rather than built from scratch. If
                 ' Cls_AllFont is Nothing, the Clone call raises before any slot is filled, and the
@@ -49,7 +49,7 @@ Partial Public Class CYRIBEXManifest
 
                     '印字するならフォントを指定
                     '例）文字ごと--Nothingを設定
-                    Dim Int_ItemStyle As Integer = CYRIBEX_PrintOutItem_Style.Style_Data    '項目に対するスタイル個別
+                    Dim Int_ItemStyle As Integer = NSD_PrintOutItem_Style.Style_Data    '項目に対するスタイル個別
 
                     '------------------------------------------------------------
                     'セットすべきX・Y座標
@@ -57,24 +57,24 @@ Partial Public Class CYRIBEXManifest
                     '------------------------------------------------------------
                     Dim Sng_Print_X As Single = 0.0    '実際の開始位置Ｘ
                     Dim Sng_Print_Y As Single = 0.0    '実際の開始位置Ｙ
-                    Dim Int_HorizontalSettingType As Integer = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width    '印字タイプ
+                    Dim Int_HorizontalSettingType As Integer = NSD_Print_Horizontal_Setting_Style.Style_Width    '印字タイプ
                     Dim Sng_Print_Width_Count As Single = 0.0    '横幅の場合 論理文字数、インプットカウントの場合はカウント数
-                    Dim Int_Print_Width_Align As Integer = CYRIBEX_HorizontalAlignment.Left    '行揃え
+                    Dim Int_Print_Width_Align As Integer = NSD_HorizontalAlignment.Left    '行揃え
                     Dim Int_Print_FixCount As Integer = 0    '印字するCount数 例） 10 数値で印字する　000000101001
 
-                    Dim Int_Print_FixCount_Align As Integer = CYRIBEX_HorizontalAlignment.Left    'Int_Print_Countのアライメント左右方向
+                    Dim Int_Print_FixCount_Align As Integer = NSD_HorizontalAlignment.Left    'Int_Print_Countのアライメント左右方向
                     Dim Sng_Print_Width_Space As Single = 0.0    '文字間隔。文字ごとの場合
 
 
                     Dim Int_ItemSubStyle As Integer = 0     '現行 0 Style_VeticalTyoandCirclePlusSplit または 0 以外　次期以降。縦書き特殊処置を行うか？
                     Dim Sng_Print_Row_Count As Single = 1.0    '行数をセット＝行高さ
-                    Dim Int_Print_Row_Align As Integer = CYRIBEX_VerticalAlignment.Top    '行揃え
+                    Dim Int_Print_Row_Align As Integer = NSD_VerticalAlignment.Top    '行揃え
 
                     Dim Sng_Print_Hosei_X As Single = 0.0    '印字開始位置の補正値 X
                     Dim Sng_Print_Hosei_Y As Single = 0.0    '印字開始位置の補正値 Y
 
                     ' Only Case 4 assigns a font here.
-                    Dim ClsWkFont As CYRIBEX_FontInfo.CYRIBEXFontInfo = Nothing    'フォント 個別フォント 最強優先 項目、項目行、項目文字。未設定なら、全体のフォントを参照する
+                    Dim ClsWkFont As NSD_FontInfo.NSDFontInfo = Nothing    'フォント 個別フォント 最強優先 項目、項目行、項目文字。未設定なら、全体のフォントを参照する
 
                     Dim Str_SampleData As String = Nothing    'サンプルデータ
 
@@ -91,7 +91,7 @@ Partial Public Class CYRIBEXManifest
                         Case 0
 
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("交付情報")
 
 
@@ -112,9 +112,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 11.9
                             Sng_Print_Y = 2.7
                             Str_SampleData = "99"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 2
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
                             Sng_Print_Width_Space = 1
 
 
@@ -123,9 +123,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 14.8
                             Sng_Print_Y = 2.7
                             Str_SampleData = "99"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 2
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
                             Sng_Print_Width_Space = 1.0
 
                         ' This item is not printed, yet it still gets a position, fixed-count
@@ -137,12 +137,12 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 21.0
                             Sng_Print_Y = 2.4
                             Str_SampleData = "99999999999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Sng_Print_Width_Space = 1.5
                             ' The override begins as a Clone of the working overall font, so only
                             ' FontSize differs from it. This is the only Case that sets ClsWkFont;
                             ' every other item leaves it Nothing.
-                            ClsWkFont = New CYRIBEX_FontInfo.CYRIBEXFontInfo
+                            ClsWkFont = New NSD_FontInfo.NSDFontInfo
                             ClsWkFont = ClsWk_AllFont.Clone
                             ClsWkFont.FontSize = 18
 
@@ -178,7 +178,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 9
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("排出事業者")
 
                         Case 10
@@ -258,7 +258,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 20
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("産業廃棄物の種類")
 
 
@@ -267,7 +267,7 @@ Partial Public Class CYRIBEXManifest
                             ' Every check circle on the form uses sample "1", width 1.2, row count
                             ' 0.7 and spacing 0.3. The four unit circles are stepped at X 25.2,
                             ' 27.0, 28.8 and 31.0.
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 25.2
                             Sng_Print_Y = 10.8
                             Str_SampleData = "1"
@@ -277,7 +277,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 22
                             Str_ItemName = ("単位(Kg)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 27.0
                             Sng_Print_Y = 10.8
                             Str_SampleData = "1"
@@ -288,7 +288,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 23
                             Str_ItemName = ("単位(立法メートル(㎥))")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 28.8    '実際の開始位置Ｘ
                             Sng_Print_Y = 10.8
                             Str_SampleData = "1"
@@ -298,7 +298,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 24
                             Str_ItemName = ("単位(リットル(ℓ))")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 31.0    '実際の開始位置Ｘ
                             Sng_Print_Y = 10.8
                             Str_SampleData = "1"
@@ -308,7 +308,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 25
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("安定型品目")
 
 
@@ -318,7 +318,7 @@ Partial Public Class CYRIBEXManifest
                         ' 12.8 to 17.8 in steps of 1.0.
                         Case 26
                             Str_ItemName = ("01 コンクリートがら")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 6.0
                             ' A circle's Y is 0.05 below its quantity's Y on the same row, for
                             ' example 12.85 against 12.8. Keep that offset when moving a row.
@@ -337,14 +337,14 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Width_Count = 4.0
                             ' Quantities use 4 fixed cells, right-aligned, and the width is also
                             ' 4. The sample "9999" shows the largest digit count the field takes.
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 28
                             Str_ItemName = ("02 アスコンがら")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 6.0
                             Sng_Print_Y = 13.85
                             Str_SampleData = "1"
@@ -359,13 +359,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 13.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 30
                             Str_ItemName = ("03 その他がれき類")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 6.0
                             Sng_Print_Y = 14.85
                             Str_SampleData = "1"
@@ -380,14 +380,14 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 14.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 32
                             Str_ItemName = ("04 ガラス・陶磁器くず")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 6.0
                             Sng_Print_Y = 15.85
                             Str_SampleData = "1"
@@ -402,14 +402,14 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 15.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 34
                             Str_ItemName = ("05 廃プラスチック類")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 6.0
                             Sng_Print_Y = 16.85
                             Str_SampleData = "1"
@@ -424,13 +424,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 16.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 36
                             Str_ItemName = ("06 金属くず")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 6.0
                             Sng_Print_Y = 17.85
                             Str_SampleData = "1"
@@ -445,13 +445,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 17.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 38
                             Str_ItemName = ("07 混合(安定型のみ)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 22.9
                             Sng_Print_Y = 12.85
                             Str_SampleData = "1"
@@ -466,13 +466,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 12.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 40
                             Str_ItemName = ("08 石綿含有産業廃棄物")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 22.9
                             Sng_Print_Y = 13.85
                             Str_SampleData = "1"
@@ -487,13 +487,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 13.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 42
                             Str_ItemName = ("09 安定型品目追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 22.9
                             Sng_Print_Y = 14.85
                             Str_SampleData = "1"
@@ -519,13 +519,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 14.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 45
                             Str_ItemName = ("10 安定型品目追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 22.9
                             Sng_Print_Y = 15.85
                             Str_SampleData = "1"
@@ -548,14 +548,14 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 15.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 48
                             Str_ItemName = ("11 安定型品目追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 22.9
                             Sng_Print_Y = 16.85
                             Str_SampleData = "1"
@@ -578,13 +578,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 16.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 51
                             Str_ItemName = ("12 安定型品目追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 22.9
                             Sng_Print_Y = 17.85
                             Str_SampleData = "1"
@@ -607,17 +607,17 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 17.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
                         Case 54
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("管理型品目")
 
                         Case 55
                             Str_ItemName = ("11 建設汚泥")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 38.9
                             Sng_Print_Y = 12.85
                             Str_SampleData = "1"
@@ -631,14 +631,14 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 12.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 57
                             Str_ItemName = ("12 紙くず")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 38.9
                             Sng_Print_Y = 13.85
                             Str_SampleData = "1"
@@ -653,14 +653,14 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 13.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 59
                             Str_ItemName = ("13 木くず")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 38.9
                             Sng_Print_Y = 14.85
                             Str_SampleData = "1"
@@ -675,13 +675,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 14.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 61
                             Str_ItemName = ("14 繊維くず")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 38.9
                             Sng_Print_Y = 15.85
                             Str_SampleData = "1"
@@ -696,13 +696,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 15.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 63
                             Str_ItemName = ("15 廃石膏ボード")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 38.9
                             Sng_Print_Y = 16.85
                             Str_SampleData = "1"
@@ -717,13 +717,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 16.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 65
                             Str_ItemName = ("16 混合(管理型含む)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 38.9
                             Sng_Print_Y = 17.85
                             Str_SampleData = "1"
@@ -738,13 +738,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 17.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 67
                             Str_ItemName = ("17 石綿含有産業廃棄物")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 54.5
                             Sng_Print_Y = 12.85
                             Str_SampleData = "1"
@@ -759,13 +759,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 12.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 69
                             Str_ItemName = ("18 管理型品目追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 54.5
                             Sng_Print_Y = 13.85
                             Str_SampleData = "1"
@@ -788,13 +788,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 13.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 72
                             Str_ItemName = ("19 管理型品目追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 54.5
                             Sng_Print_Y = 14.85
                             Str_SampleData = "1"
@@ -817,13 +817,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 14.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 75
                             Str_ItemName = ("20 管理型品目追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 54.5
                             Sng_Print_Y = 15.85
                             Str_SampleData = "1"
@@ -844,9 +844,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 15.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 78
                             ' The total sits in the quantity column at X 66.0, below the last
@@ -857,18 +857,18 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 17.3
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
                         Case 79
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("特別管理産廃")
 
 
                         Case 80
                             Str_ItemName = ("21 廃石綿等")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 70.9
                             Sng_Print_Y = 12.85
                             Str_SampleData = "1"
@@ -883,14 +883,14 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 12.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 82
                             Str_ItemName = ("22 特別管理産廃追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 70.9
                             Sng_Print_Y = 13.85
                             Str_SampleData = "1"
@@ -913,13 +913,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 13.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 85
                             Str_ItemName = ("23 特別管理産廃追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 70.9
                             Sng_Print_Y = 14.85
                             Str_SampleData = "1"
@@ -941,13 +941,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 14.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 88
                             Str_ItemName = ("24 特別管理産廃追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 70.9
                             Sng_Print_Y = 15.85
                             Str_SampleData = "1"
@@ -970,13 +970,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 15.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 91
                             Str_ItemName = ("25 特別管理産廃追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 70.9
                             Sng_Print_Y = 16.85
                             Str_SampleData = "1"
@@ -999,13 +999,13 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 16.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 94
                             Str_ItemName = ("26 特別管理産廃追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 70.9
                             Sng_Print_Y = 17.85
                             Str_SampleData = "1"
@@ -1028,19 +1028,19 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Y = 17.8
                             Str_SampleData = "9999"
                             Sng_Print_Width_Count = 4.0
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_FixInputCount
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_FixInputCount
                             Int_Print_FixCount = 4
-                            Int_Print_FixCount_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_FixCount_Align = NSD_HorizontalAlignment.Right
 
                         Case 97
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("形状")
 
 
                         Case 98
                             Str_ItemName = ("1 固形型")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 86.5
                             Sng_Print_Y = 11.85
                             Str_SampleData = "1"
@@ -1051,7 +1051,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 99
                             Str_ItemName = ("2 泥　状")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 86.5
                             Sng_Print_Y = 12.85
                             Str_SampleData = "1"
@@ -1062,7 +1062,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 100
                             Str_ItemName = ("3 液　状")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 86.5
                             Sng_Print_Y = 13.85
                             Str_SampleData = "1"
@@ -1073,7 +1073,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 101
                             Str_ItemName = ("4 形状追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 86.5
                             Sng_Print_Y = 14.85
                             Str_SampleData = "1"
@@ -1093,7 +1093,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 103
                             Str_ItemName = ("5 形状追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 86.5
                             Sng_Print_Y = 15.85
                             Str_SampleData = "1"
@@ -1111,7 +1111,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 105
                             Str_ItemName = ("6 形状追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 86.5
                             Sng_Print_Y = 16.85
                             Str_SampleData = "1"
@@ -1130,7 +1130,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 107
                             Str_ItemName = ("7 形状追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 86.5
                             Sng_Print_Y = 17.85
                             Str_SampleData = "1"
@@ -1148,13 +1148,13 @@ Partial Public Class CYRIBEXManifest
 
                         Case 109
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("荷姿")
 
 
                         Case 110
                             Str_ItemName = ("1 バラ")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 93.5
                             Sng_Print_Y = 11.85
                             Str_SampleData = "1"
@@ -1165,7 +1165,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 111
                             Str_ItemName = ("2 コンテナ")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 93.5
                             Sng_Print_Y = 12.85
                             Str_SampleData = "1"
@@ -1176,7 +1176,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 112
                             Str_ItemName = ("3 ドラム缶")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 93.5
                             Sng_Print_Y = 13.85
                             Str_SampleData = "1"
@@ -1187,7 +1187,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 113
                             Str_ItemName = ("4 袋")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 93.5
                             Sng_Print_Y = 14.85
                             Str_SampleData = "1"
@@ -1198,7 +1198,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 114
                             Str_ItemName = ("5 荷姿追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 93.5
                             Sng_Print_Y = 15.85
                             Str_SampleData = "1"
@@ -1215,7 +1215,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 116
                             Str_ItemName = ("6 荷姿追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 93.5
                             Sng_Print_Y = 16.85
                             Str_SampleData = "1"
@@ -1234,7 +1234,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 118
                             Str_ItemName = ("7 荷姿追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 93.5
                             Sng_Print_Y = 17.85
                             Str_SampleData = "1"
@@ -1252,7 +1252,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 120
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("中間処理産業廃棄物")
 
 
@@ -1269,7 +1269,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Width_Space = 0.5
                             Sng_Print_Row_Count = 0.9
                             Int_ItemSubStyle = 1
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintX_Mark
 
 
                         Case 122
@@ -1282,7 +1282,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 123
                             Str_ItemName = ("記載種類 (帳簿記載のとおり)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             ' These circles sit at Y 19.9, 0.4 below the text row at 19.5.
                             Sng_Print_X = 38.5
                             Sng_Print_Y = 19.9
@@ -1294,7 +1294,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 124
                             Str_ItemName = ("記載種類 (当欄記載のとおり)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 54.95
                             Sng_Print_Y = 19.9
                             Str_SampleData = "1"
@@ -1304,7 +1304,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 125
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("最終処分(埋立処分、再生等)の場所(予定)")
 
                         Case 126
@@ -1317,7 +1317,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 127
                             Str_ItemName = ("記載種類 (委託契約書記載のとおり)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 28.6
                             Sng_Print_Y = 21.9
                             Str_SampleData = "1"
@@ -1328,7 +1328,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 128
                             Str_ItemName = ("記載種類 (当欄記載のとおり)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 49.0
                             Sng_Print_Y = 21.9
                             Str_SampleData = "1"
@@ -1338,7 +1338,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 129
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("運搬受託者(収集運搬業者)(1)")
 
                         Case 130
@@ -1372,7 +1372,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 134
                             Str_ItemName = ("積替え・保管(有)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 6.0
                             Sng_Print_Y = 29.8
                             Str_SampleData = "1"
@@ -1383,7 +1383,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 135
                             Str_ItemName = ("積替え・保管(無)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             ' The yes/no pair is 4.0 apart, 6.0 and 10.0. Carrier (2) uses the
                             ' same gap, 37.9 and 41.9.
                             Sng_Print_X = 10.0
@@ -1410,7 +1410,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 138
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("運搬の受託(1)")
 
                         Case 139
@@ -1441,9 +1441,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 7.5
                             Sng_Print_Y = 42.0
                             Str_SampleData = "9999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
 
                         Case 142
                             Str_ItemName = ("運搬終了日(月)")
@@ -1463,7 +1463,7 @@ Partial Public Class CYRIBEXManifest
                         Case 144
                             Bln_Print = False
 
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("運搬受託者(収集運搬業者)(2)")
 
 
@@ -1480,7 +1480,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Width_Space = 0.5
                             Sng_Print_Row_Count = 5.7
                             Int_ItemSubStyle = 1
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintX_Mark
 
 
                         Case 146
@@ -1514,7 +1514,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 150
                             Str_ItemName = ("積替え・保管(有)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 37.9
                             Sng_Print_Y = 29.8
                             Str_SampleData = "1"
@@ -1525,7 +1525,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 151
                             Str_ItemName = ("積替え・保管(無)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 41.9
                             Sng_Print_Y = 29.8
                             Str_SampleData = "1"
@@ -1549,7 +1549,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 154
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("運搬の受託(2)")
 
 
@@ -1572,9 +1572,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 19.3
                             Sng_Print_Y = 42.0
                             Str_SampleData = "9999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
 
                         Case 158
                             Str_ItemName = ("運搬終了日(月)")
@@ -1593,7 +1593,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 160
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("運搬先の事業場")
 
 
@@ -1628,12 +1628,12 @@ Partial Public Class CYRIBEXManifest
 
                         Case 165
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("中間処理")
 
                         Case 166
                             Str_ItemName = ("1.脱水")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 76.9
                             Sng_Print_Y = 28.9
                             Str_SampleData = "1"
@@ -1644,7 +1644,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 167
                             Str_ItemName = ("2.焼却")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 80.7
                             Sng_Print_Y = 28.9
                             Str_SampleData = "1"
@@ -1655,7 +1655,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 168
                             Str_ItemName = ("3.破砕")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 84.5
                             Sng_Print_Y = 28.9
                             Str_SampleData = "1"
@@ -1666,7 +1666,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 169
                             Str_ItemName = ("4. 中間処理追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 88.4
                             Sng_Print_Y = 28.9
                             Str_SampleData = "1"
@@ -1686,7 +1686,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 171
                             Str_ItemName = ("5. 中間処理追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 92.1
                             Sng_Print_Y = 28.9
                             Str_SampleData = "1"
@@ -1703,7 +1703,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 173
                             Str_ItemName = ("6. 中間処理追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 95.9
                             Sng_Print_Y = 28.9
                             Str_SampleData = "1"
@@ -1720,7 +1720,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 175
                             Str_ItemName = ("7. 中間処理追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             ' Items 7 and 8 repeat the X positions of 5 and 6 one row lower, at Y
                             ' 29.8. That row also holds the final disposal circles at X 76.9, 82.0
                             ' and 87.2. On this row each name sits 0.1 below its circle, while on
@@ -1741,7 +1741,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 177
                             Str_ItemName = ("8. 中間処理追加項目")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 95.9
                             Sng_Print_Y = 29.8
                             Str_SampleData = "1"
@@ -1758,12 +1758,12 @@ Partial Public Class CYRIBEXManifest
 
                         Case 179
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("最終処分")
 
                         Case 180
                             Str_ItemName = ("1.安定型")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 76.9
                             Sng_Print_Y = 29.8
                             Str_SampleData = "1"
@@ -1774,7 +1774,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 181
                             Str_ItemName = ("2.管理型")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 82.0
                             Sng_Print_Y = 29.8
                             Str_SampleData = "1"
@@ -1785,7 +1785,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 182
                             Str_ItemName = ("3.遮断型")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 87.2
                             Sng_Print_Y = 29.8
                             Str_SampleData = "1"
@@ -1796,7 +1796,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 183
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("処分受託者(処分業者)")
 
                         Case 184
@@ -1829,7 +1829,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 188
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("積替え又は保管")
 
                         Case 189
@@ -1844,7 +1844,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Width_Space = 0.5
                             Sng_Print_Row_Count = 3.7
                             Int_ItemSubStyle = 1
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintX_Mark
 
 
                         Case 190
@@ -1870,7 +1870,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 193
                             Str_ItemName = ("有価物拾集 (有)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 45.0
                             Sng_Print_Y = 35.9
                             Str_SampleData = "1"
@@ -1881,7 +1881,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 194
                             Str_ItemName = ("有価物拾集 (無)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 48.9
                             Sng_Print_Y = 35.9
                             Str_SampleData = "1"
@@ -1901,7 +1901,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 196
                             Str_ItemName = ("単位 (t)")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 65.0
                             Sng_Print_Y = 35.9
                             Str_SampleData = "1"
@@ -1912,7 +1912,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 197
                             Str_ItemName = ("単位 (立法メートル(㎥))")
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintCircle
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintCircle
                             Sng_Print_X = 66.8
                             Sng_Print_Y = 35.9
                             Str_SampleData = "1"
@@ -1923,7 +1923,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 198
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("処分の委託(受領)")
 
                         Case 199
@@ -1946,9 +1946,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 31.0
                             Sng_Print_Y = 42.0
                             Str_SampleData = "99"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
                         Case 202
                             Str_ItemName = ("受領日(月)")
                             Sng_Print_X = 36.0
@@ -1967,7 +1967,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 204
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("処分の委託(処分)")
 
                         Case 205
@@ -1990,9 +1990,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 43.9
                             Sng_Print_Y = 42.0
                             Str_SampleData = "9999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 208
@@ -2011,7 +2011,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 210
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("最終処分終了日(埋立処分、再生等)")
 
                         Case 211
@@ -2019,9 +2019,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 57.8
                             Sng_Print_Y = 38.9
                             Str_SampleData = "9999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
 
                         Case 212
                             Str_ItemName = ("最終処分終了日(月)")
@@ -2064,7 +2064,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 217
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("追加記載事項")
 
 
@@ -2142,7 +2142,7 @@ Partial Public Class CYRIBEXManifest
 
                         Case 228
                             Bln_Print = False
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_Name
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_Name
                             Str_ItemName = ("照合確認")
 
 
@@ -2157,7 +2157,7 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_Row_Count = 4.5
                             Sng_Print_Width_Space = 0.5
                             Int_ItemSubStyle = 1
-                            Int_ItemStyle = CYRIBEX_PrintOutItem_Style.Style_PrintX_Mark
+                            Int_ItemStyle = NSD_PrintOutItem_Style.Style_PrintX_Mark
 
 
                         Case 230
@@ -2172,9 +2172,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 67.9
                             Sng_Print_Y = 9.1
                             Str_SampleData = "9999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
                         Case 232
                             Str_ItemName = ("B1票(月)")
                             Sng_Print_X = 72.2
@@ -2201,9 +2201,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 75.4
                             Sng_Print_Y = 9.1
                             Str_SampleData = "9999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
                         Case 236
                             Str_ItemName = ("B2票(月)")
                             Sng_Print_X = 79.7
@@ -2230,9 +2230,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 82.9
                             Sng_Print_Y = 9.1
                             Str_SampleData = "99"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
                         Case 240
                             Str_ItemName = ("D票(月)")
                             Sng_Print_X = 87.2
@@ -2259,9 +2259,9 @@ Partial Public Class CYRIBEXManifest
                             Sng_Print_X = 90.4
                             Sng_Print_Y = 9.1
                             Str_SampleData = "9999"
-                            Int_HorizontalSettingType = CYRIBEX_Print_Horizontal_Setting_Style.Style_Width
+                            Int_HorizontalSettingType = NSD_Print_Horizontal_Setting_Style.Style_Width
                             Sng_Print_Width_Count = 4.0
-                            Int_Print_Width_Align = CYRIBEX_HorizontalAlignment.Right
+                            Int_Print_Width_Align = NSD_HorizontalAlignment.Right
 
 
                         Case 244

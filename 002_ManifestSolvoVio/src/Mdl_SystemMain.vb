@@ -68,6 +68,7 @@ Module Mdl_SystemMain
     Public CstIntPub_DStyle_ManifestIndustrialWaste_A_Nonstop As Integer = 2
     Public CstIntPub_DStyle_ManifestIndustrialWaste_A_Transshipment As Integer = 3
     Public CstIntPub_DStyle_ManifestIndustrialWaste_Construction_Relation_Waste As Integer = 4
+    Public CstIntPub_DStyle_ManifestClericalWastes As Integer = 5
 
 
     '----------------------------------------------------------------------------
@@ -2795,4 +2796,12 @@ Module Mdl_SystemMain
     End Function
 
 
+    '事務系
+    ' INTERIM (kinds): the full Init_ManifestClericalWastes waits for NSDManifest_ClericalWastes' members.
+    Public ClsPub_ManifestClericalWastes As NSDManifest.NSDManifest_ClericalWastes = Nothing
+    Public ClsPub_ManifestClericalWastes_Data As NSDSystemTable.NSDTbl_Manifest_ClericalWastes_Info = Nothing
+    Public ClsPub_ManifestClericalWastes_FileData As NSDSystemTable.NSDTbl_Manifest_ClericalWastes_Info = Nothing
+    Public Sub Init_ManifestClericalWastes(ByRef ClsRef_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo, ByVal StrVal_ImageFileName() As String)
+        'SKELETON
+    End Sub
 End Module

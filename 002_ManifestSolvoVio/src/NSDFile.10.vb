@@ -16,10 +16,6 @@ Partial Public Class NSDFile
 
 #Region "変数定義"
 
-        ''' <summary>
-        ''' Cls_File is used for the folder check and for deleting single files.
-        ''' </summary>
-        Private Cls_File As NSDFile
         Private Cls_FileAndFolder_GetList As NSDFile
         ''' <summary>
         ''' Set to Running when DeleteFolder starts, and set back to NotRunning only on the failure
@@ -749,6 +745,7 @@ Partial Public Class NSDFile
                                             IntStartPoint += 1
                                         Loop
                                 End Select
+                                If IntStartPoint < BytArray_Sereach.Length Then BlnPartLine = True   '改行コードより短い末尾(例 CR LF の後の1文字)も最終行の文字
                             End If
 
 

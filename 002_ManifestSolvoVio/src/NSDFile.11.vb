@@ -526,6 +526,8 @@ Partial Public Class NSDFile
         FolderSize_FolderCount = 32
         FolderSize_FolderSize = 33
         FolderSize_FileCountAndFolderCount = 34
+        FolderSize_FileSize = 33    'FolderSize_FolderSizeと同じ表示（SetControl_FolderSize_Subで使用）
+        FolderSize_All = 34         'FolderSize_FileCountAndFolderCountと同じ表示
 
         'フォルダコピー
         CopyFolder_FileCountAndAllFileCount = 61
@@ -533,6 +535,11 @@ Partial Public Class NSDFile
         CopyFolder_AllFileCount = 63
         CopyFolder_Parsent = 64
         CopyFolder_FileCountAndSkipFileCountAndAllFileCount = 65
+        CountOver_Int_Count = 61    'CopyFolder_～と同じ表示（SetControl_CopyFolder_Subで使用）
+        Int_Count = 62
+        All_Int_Count = 63
+        Int_Progress = 64
+        OtherInfo = 65
 
         'プラス加算
         Plus_Kanma = 1000

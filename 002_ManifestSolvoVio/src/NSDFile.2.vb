@@ -14,11 +14,6 @@ Partial Public Class NSDFile
 #End Region
 
 #Region "Wind32API"
-    ''' <summary>
-    ''' Declare Unicode binds the wide-character entry point. lpFileSizeHigh receives the upper 32
-    ''' bits of the size.
-    ''' </summary>
-    Private Declare Unicode Function GetCompressedFileSizeW Lib "kernel32.dll" (ByVal lpFileName As String, ByRef lpFileSizeHigh As Integer) As Integer
 
 #End Region
 

@@ -571,7 +571,7 @@ Partial Public Class NSDFile
                     If Cls_SFolderInfo Is Nothing = False Then
                         Cls_SFolderInfo.Clear()
                     Else
-                        Cls_SFolderInfo = New SortedList
+                        Cls_SFolderInfo = New SortedList(New NSD_FOLDER_SEARCH_DATA_INFO)
                     End If
             End Select
 

@@ -85,7 +85,7 @@ Partial Public Class NSDFile
     ''' cannot be found. LngRef_TotalSize is only set on the network path branch and is left
     ''' unchanged otherwise.
     ''' </summary>
-    Public Function GetDriveFreeSpace(ByVal StrVal_Path As String, ByRef LngRef_TotalSize As Long) As Long
+    Public Overloads Function GetDriveFreeSpace(ByVal StrVal_Path As String, ByRef LngRef_TotalSize As Long) As Long
         Dim LngRet_FreeSpace As Long = -1
         Try
             If String.IsNullOrEmpty(StrVal_Path) = True Then Exit Try
@@ -114,6 +114,7 @@ Partial Public Class NSDFile
             Dim IntLoc_Head As Integer = StrLoc_Path.IndexOf(System.IO.Path.VolumeSeparatorChar)
             If IntLoc_Head <> -1 Then
                 StrLoc_Path = StrLoc_Path.Substring(0, IntLoc_Head)
+                If StrLoc_Path = "" Then StrLoc_Path = Path.DirectorySeparatorChar 'Mono(Unix)：区切り文字が"/"でドライブ文字がないため、ルートで調べる
                 Dim ClsLoc_DriveInfo As New System.IO.DriveInfo(StrLoc_Path)
                 If ClsLoc_DriveInfo.IsReady = True Then
                     LngRet_FreeSpace = ClsLoc_DriveInfo.AvailableFreeSpace

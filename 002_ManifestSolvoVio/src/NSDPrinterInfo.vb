@@ -1,0 +1,277 @@
+Option Explicit On
+
+Imports System.Xml.Serialization
+
+''' <summary>
+''' 伝票のプリンタ情報（印刷実行情報・プリンタ設定）と、印刷パターン毎の
+''' 印字レイアウト・プリンタ設定ファイルの読込／書込
+''' </summary>
+''' <remarks>
+''' ファイルは伝票別のプリンタ情報フォルダに、印刷パターン（0～10）毎に１ファイル。
+''' Mdl_SystemMain の設定ファイルと同じく XmlSerializer で読み書きする。
+''' </remarks>
+Public Class NSDPrinterInfo
+
+    '印字レイアウトファイル名（＋パターン番号２桁＋拡張子）
+    Private Const CstStrCls_LayOutFileName As String = "PrinterLayOut"
+    'プリンタ設定ファイル名（＋パターン番号２桁＋拡張子）
+    Private Const CstStrCls_SettingFileName As String = "PrinterSetting"
+    Private Const CstStrCls_FileExtension As String = ".NSD"
+
+    ''' <summary>
+    ''' 伝票毎の印刷実行情報（用紙・伝票イメージ・今回の印刷パターン）
+    ''' </summary>
+    Public Class RunInfo
+        '伝票（用紙）名
+        Public Str_DenpyouPaperName As String
+        '伝票イメージファイル（旧様式・新様式等）
+        Public Str_DenpyouPictureFileName As String()
+        '用紙サイズ（インチ）
+        Public Sng_PaperSize_Inch_Width As Single
+        Public Sng_PaperSize_Inch_Height As Single
+        '伝票イメージ部分のサイズ（インチ）
+        Public Sng_Picture_PaperSize_Inch_Width As Single
+        Public Sng_Picture_PaperSize_Inch_Height As Single
+        '伝票イメージ毎の印字開始位置（インチ）と傾き補正（度）
+        Public Sng_Preview_Margin_Left As Single()
+        Public Sng_Preview_Margin_Top As Single()
+        Public Sng_ImageRotate As Single()
+        'この印刷実行情報を持つ伝票（NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo）
+        <XmlIgnore()> Public Obj_Info As Object
+        '今回の印刷パターン番号
+        Public Int_PatternNo As Integer
+        '伝票イメージを印刷する
+        Public Bln_PrintImage As Boolean
+    End Class
+
+    ''' <summary>
+    ''' 印刷パターン毎のプリンタ設定
+    ''' </summary>
+    Public Class SettingInfo
+        'パターン名
+        Public Str_Name As String
+        '印刷するプリンタ名（Nothing:未設定）
+        Public Str_PrinterName As String
+        '伝票入力で印刷時に枚数を指定する
+        Public Bln_DenIn_NumberOfPrints As Boolean
+        '伝票入力で伝票イメージも印刷する
+        Public Bln_DenIn_ImagePrints As Boolean
+
+        ''' <summary>
+        ''' クローンの作成（フィールドはすべて値・文字列なので複写で独立する）
+        ''' </summary>
+        Public Function Clone() As Object
+            Return Me.MemberwiseClone
+        End Function
+    End Class
+
+    '**************************************************************
+    '機能） 印字レイアウト読込
+    '
+    '引数） StrVal_Folder     : 伝票別のプリンタ情報フォルダ
+    '       IntVal_Index      : 印刷パターン番号（-1:全パターン）
+    '       ClsRef_PPIList    : 読込先のレイアウト一覧
+    '       ClsRef_InitPPI    : 初期レイアウト
+    '       BlnVal_Reset      : True:初期化起動（読み込まない）
+    '
+    '機能説明) ファイルがない時はレイアウトをそのままにする（未設定なら初期レイアウト）。
+    '          保存時より項目が増えている時は、増えた項目を初期レイアウトから補う。
+    '
+    Public Sub ReadInfo_PrinterLayOut(ByVal StrVal_Folder As String, ByVal IntVal_Index As Integer, _
+                                      ByRef ClsRef_PPIList As NSDPrinterPrintInfo.NSD_P_LayoutInfo(), _
+                                      ByRef ClsRef_InitPPI As NSDPrinterPrintInfo.NSD_P_LayoutInfo, _
+                                      ByVal BlnVal_Reset As Boolean)
+        Try
+            If BlnVal_Reset = True Then Exit Sub
+
+            For Each IntIndex As Integer In GetIndexList(IntVal_Index, ClsRef_PPIList.Length)
+                Dim ClsPPI As NSDPrinterPrintInfo.NSD_P_LayoutInfo = Nothing
+                Dim ObjRead As Object = ReadXmlFile(GetFileName(StrVal_Folder, CstStrCls_LayOutFileName, IntIndex), GetType(NSDPrinterPrintInfo.NSD_P_LayoutInfo))
+                If ObjRead Is Nothing = False Then
+                    ClsPPI = DirectCast(ObjRead, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
+                    If ClsRef_InitPPI Is Nothing = False Then
+                        '初期レイアウトにしかない部分を補う
+                        If ClsPPI.Cls_AllFont Is Nothing Then
+                            ClsPPI.Cls_AllFont = DirectCast(ClsRef_InitPPI.Cls_AllFont.Clone, NSDClass.NSD_FontInfo.NSDFontInfo)
+                        End If
+                        If ClsRef_InitPPI.EntryItems Is Nothing = False Then
+                            Dim IntOldCount As Integer = 0
+                            If ClsPPI.EntryItems Is Nothing = False Then IntOldCount = ClsPPI.EntryItems.Length
+                            If IntOldCount < ClsRef_InitPPI.EntryItems.Length Then
+                                ReDim Preserve ClsPPI.EntryItems(ClsRef_InitPPI.EntryItems.Length - 1)
+                            End If
+                            For IntItem As Integer = 0 To ClsRef_InitPPI.EntryItems.Length - 1
+                                If ClsPPI.EntryItems(IntItem) Is Nothing AndAlso ClsRef_InitPPI.EntryItems(IntItem) Is Nothing = False Then
+                                    ClsPPI.EntryItems(IntItem) = DirectCast(ClsRef_InitPPI.EntryItems(IntItem).Clone, NSDPrinterPrintInfo.NSDPPI_ItemInfo)
+                                End If
+                            Next
+                        End If
+                    End If
+                    ClsRef_PPIList(IntIndex) = ClsPPI
+                ElseIf ClsRef_PPIList(IntIndex) Is Nothing AndAlso ClsRef_InitPPI Is Nothing = False Then
+                    'ファイルがなく、レイアウトもない場合は初期レイアウト
+                    ClsRef_PPIList(IntIndex) = DirectCast(ClsRef_InitPPI.Clone, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    '**************************************************************
+    '機能） 印字レイアウト書込
+    '
+    '引数） StrVal_Folder     : 伝票別のプリンタ情報フォルダ（なければ作成する）
+    '       IntVal_Index      : 印刷パターン番号（-1:全パターン）
+    '       ClsVal_PPIList    : レイアウト一覧
+    '
+    Public Sub WriteInfo_PrinterLayOut(ByVal StrVal_Folder As String, ByVal IntVal_Index As Integer, _
+                                       ByVal ClsVal_PPIList As NSDPrinterPrintInfo.NSD_P_LayoutInfo())
+        Try
+            For Each IntIndex As Integer In GetIndexList(IntVal_Index, ClsVal_PPIList.Length)
+                If ClsVal_PPIList(IntIndex) Is Nothing = False Then
+                    WriteXmlFile(GetFileName(StrVal_Folder, CstStrCls_LayOutFileName, IntIndex), GetType(NSDPrinterPrintInfo.NSD_P_LayoutInfo), ClsVal_PPIList(IntIndex))
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    '**************************************************************
+    '機能） プリンタ設定読込
+    '
+    '引数） StrVal_Folder     : 伝票別のプリンタ情報フォルダ
+    '       IntVal_Index      : 印刷パターン番号（-1:全パターン）
+    '       ClsRef_SettingList: 読込先の設定一覧
+    '       BlnVal_Reset      : True:初期化起動（読み込まない）
+    '
+    '機能説明) ファイルがない時は設定をそのままにする。
+    '
+    Public Sub ReadInfo_PrinterSetting(ByVal StrVal_Folder As String, ByVal IntVal_Index As Integer, _
+                                       ByRef ClsRef_SettingList As NSDPrinterInfo.SettingInfo(), _
+                                       ByVal BlnVal_Reset As Boolean)
+        Try
+            If BlnVal_Reset = True Then Exit Sub
+
+            For Each IntIndex As Integer In GetIndexList(IntVal_Index, ClsRef_SettingList.Length)
+                Dim ObjRead As Object = ReadXmlFile(GetFileName(StrVal_Folder, CstStrCls_SettingFileName, IntIndex), GetType(NSDPrinterInfo.SettingInfo))
+                If ObjRead Is Nothing = False Then
+                    ClsRef_SettingList(IntIndex) = DirectCast(ObjRead, NSDPrinterInfo.SettingInfo)
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    '**************************************************************
+    '機能） プリンタ設定書込
+    '
+    '引数） StrVal_Folder     : 伝票別のプリンタ情報フォルダ（なければ作成する）
+    '       IntVal_Index      : 印刷パターン番号（-1:全パターン）
+    '       ClsVal_SettingList: 設定一覧
+    '
+    Public Sub WriteInfo_PrinterSetting(ByVal StrVal_Folder As String, ByVal IntVal_Index As Integer, _
+                                        ByVal ClsVal_SettingList As NSDPrinterInfo.SettingInfo())
+        Try
+            For Each IntIndex As Integer In GetIndexList(IntVal_Index, ClsVal_SettingList.Length)
+                If ClsVal_SettingList(IntIndex) Is Nothing = False Then
+                    WriteXmlFile(GetFileName(StrVal_Folder, CstStrCls_SettingFileName, IntIndex), GetType(NSDPrinterInfo.SettingInfo), ClsVal_SettingList(IntIndex))
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    '対象の印刷パターン番号（-1:全部）
+    Private Function GetIndexList(ByVal IntVal_Index As Integer, ByVal IntVal_Count As Integer) As List(Of Integer)
+        Dim ClsList As New List(Of Integer)
+        If IntVal_Index = -1 Then
+            For IntIndex As Integer = 0 To IntVal_Count - 1
+                ClsList.Add(IntIndex)
+            Next
+        ElseIf IntVal_Index >= 0 AndAlso IntVal_Index < IntVal_Count Then
+            ClsList.Add(IntVal_Index)
+        End If
+        Return ClsList
+    End Function
+
+    'フォルダ\ファイル名＋パターン番号２桁.NSD
+    Private Function GetFileName(ByVal StrVal_Folder As String, ByVal StrVal_Name As String, ByVal IntVal_Index As Integer) As String
+        Return System.IO.Path.Combine(StrVal_Folder, StrVal_Name & IntVal_Index.ToString("00") & CstStrCls_FileExtension)
+    End Function
+
+    '**************************************************************
+    '機能） ＸＭＬファイル読込（Mdl_SystemMain の設定ファイルと同じ手順）
+    '
+    '返り値） 読み込んだ情報（ファイルがない・空・読めない時は Nothing）
+    '
+    Private Function ReadXmlFile(ByVal StrVal_FileName As String, ByVal TypeVal As Type) As Object
+        Dim ObjRead As Object = Nothing
+        Try
+            If System.IO.File.Exists(StrVal_FileName) = True Then
+                Dim BlnWorkDo As Boolean = False
+                Dim LngRCount As Integer = 0
+                Do
+                    BlnWorkDo = False
+                    Dim serializer As New XmlSerializer(TypeVal)
+                    Try
+                        Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                            If FS.Length Then
+                                ObjRead = serializer.Deserialize(FS)
+                            End If
+                            FS.Close()
+                        End Using
+                    Catch ex As Exception
+                        LngRCount += 1
+                        If LngRCount < IntPub_FileReadWriteRetryCount Then
+                            BlnWorkDo = True
+                            System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
+                        End If
+                    End Try
+                    serializer = Nothing
+                Loop While BlnWorkDo
+            End If
+        Catch ex As Exception
+
+        End Try
+        Return ObjRead
+    End Function
+
+    '**************************************************************
+    '機能） ＸＭＬファイル書込（フォルダがなければ作成する）
+    '
+    Private Sub WriteXmlFile(ByVal StrVal_FileName As String, ByVal TypeVal As Type, ByVal ObjVal As Object)
+        Try
+            Dim StrFolder As String = System.IO.Path.GetDirectoryName(StrVal_FileName)
+            If String.IsNullOrEmpty(StrFolder) = False AndAlso System.IO.Directory.Exists(StrFolder) = False Then
+                System.IO.Directory.CreateDirectory(StrFolder)
+            End If
+
+            Dim BlnWorkDo As Boolean = False
+            Dim LngRCount As Integer = 0
+            Do
+                BlnWorkDo = False
+                Dim serializer As New XmlSerializer(TypeVal)
+                Try
+                    Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Create)
+                        serializer.Serialize(FS, ObjVal)
+                        FS.Close()
+                    End Using
+                Catch ex As Exception
+                    LngRCount += 1
+                    If LngRCount < IntPub_FileReadWriteRetryCount Then
+                        BlnWorkDo = True
+                        System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
+                    End If
+                End Try
+                serializer = Nothing
+            Loop While BlnWorkDo
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class
