@@ -6,8 +6,8 @@ Public Class Dialog_Color
     Inherits Form
 
     Private Lbl_Item(3) As Label
-    Private Btn_Color(3) As Button
-    Private WithEvents OK_Button As New Button
+    Friend Btn_Color(3) As Button
+    Friend WithEvents OK_Button As New Button
     Private WithEvents Cancel_Button As New Button
 
     Public Sub New()

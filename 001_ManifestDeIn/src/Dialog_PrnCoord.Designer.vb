@@ -101,7 +101,6 @@ Partial Class Dialog_PrnCoord
         Me.Nud_X.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.Nud_X.Location = New System.Drawing.Point(440, 98)
         Me.Nud_X.Size = New System.Drawing.Size(80, 19)
-        Me.Nud_X.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.Nud_X.Name = "Nud_X"
         Me.Nud_X.TabIndex = 6
         '
@@ -121,7 +120,6 @@ Partial Class Dialog_PrnCoord
         Me.Nud_Y.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.Nud_Y.Location = New System.Drawing.Point(440, 126)
         Me.Nud_Y.Size = New System.Drawing.Size(80, 19)
-        Me.Nud_Y.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.Nud_Y.Name = "Nud_Y"
         Me.Nud_Y.TabIndex = 8
         '
@@ -145,7 +143,7 @@ Partial Class Dialog_PrnCoord
         'Btn_Font
         '
         Me.Btn_Font.Location = New System.Drawing.Point(330, 182)
-        Me.Btn_Font.Size = New System.Drawing.Size(90, 21)
+        Me.Btn_Font.Size = New System.Drawing.Size(100, 25)
         Me.Btn_Font.Text = "フォント..."
         Me.Btn_Font.Name = "Btn_Font"
         Me.Btn_Font.TabIndex = 11
@@ -153,7 +151,7 @@ Partial Class Dialog_PrnCoord
         'Btn_FontClear
         '
         Me.Btn_FontClear.Location = New System.Drawing.Point(426, 182)
-        Me.Btn_FontClear.Size = New System.Drawing.Size(150, 21)
+        Me.Btn_FontClear.Size = New System.Drawing.Size(146, 25)
         Me.Btn_FontClear.Text = "全体のフォントにする"
         Me.Btn_FontClear.Name = "Btn_FontClear"
         Me.Btn_FontClear.TabIndex = 12
@@ -178,7 +176,7 @@ Partial Class Dialog_PrnCoord
         'Btn_AllFont
         '
         Me.Btn_AllFont.Location = New System.Drawing.Point(330, 250)
-        Me.Btn_AllFont.Size = New System.Drawing.Size(90, 21)
+        Me.Btn_AllFont.Size = New System.Drawing.Size(100, 25)
         Me.Btn_AllFont.Text = "フォント..."
         Me.Btn_AllFont.Name = "Btn_AllFont"
         Me.Btn_AllFont.TabIndex = 15
@@ -186,7 +184,7 @@ Partial Class Dialog_PrnCoord
         'Btn_Init
         '
         Me.Btn_Init.Location = New System.Drawing.Point(330, 300)
-        Me.Btn_Init.Size = New System.Drawing.Size(120, 21)
+        Me.Btn_Init.Size = New System.Drawing.Size(120, 25)
         Me.Btn_Init.Text = "初期値に戻す"
         Me.Btn_Init.Name = "Btn_Init"
         Me.Btn_Init.TabIndex = 16
@@ -194,15 +192,15 @@ Partial Class Dialog_PrnCoord
         'Btn_Preview
         '
         Me.Btn_Preview.Location = New System.Drawing.Point(12, 438)
-        Me.Btn_Preview.Size = New System.Drawing.Size(90, 21)
+        Me.Btn_Preview.Size = New System.Drawing.Size(100, 25)
         Me.Btn_Preview.Text = "プレビュー"
         Me.Btn_Preview.Name = "Btn_Preview"
         Me.Btn_Preview.TabIndex = 17
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(436, 438)
-        Me.OK_Button.Size = New System.Drawing.Size(67, 21)
+        Me.OK_Button.Location = New System.Drawing.Point(420, 438)
+        Me.OK_Button.Size = New System.Drawing.Size(75, 25)
         Me.OK_Button.Text = "OK"
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.TabIndex = 18
@@ -210,8 +208,8 @@ Partial Class Dialog_PrnCoord
         'Cancel_Button
         '
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Cancel_Button.Location = New System.Drawing.Point(509, 438)
-        Me.Cancel_Button.Size = New System.Drawing.Size(67, 21)
+        Me.Cancel_Button.Location = New System.Drawing.Point(501, 438)
+        Me.Cancel_Button.Size = New System.Drawing.Size(75, 25)
         Me.Cancel_Button.Text = "キャンセル"
         Me.Cancel_Button.Name = "Cancel_Button"
         Me.Cancel_Button.TabIndex = 19

@@ -43,23 +43,22 @@ Partial Class Dialog_SelectPrintCount
         Me.Nud_PrintCount.Name = "Nud_PrintCount"
         Me.Nud_PrintCount.Size = New System.Drawing.Size(60, 19)
         Me.Nud_PrintCount.TabIndex = 1
-        Me.Nud_PrintCount.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.Nud_PrintCount.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(60, 48)
+        Me.OK_Button.Location = New System.Drawing.Point(40, 48)
         Me.OK_Button.Name = "OK_Button"
-        Me.OK_Button.Size = New System.Drawing.Size(67, 21)
+        Me.OK_Button.Size = New System.Drawing.Size(75, 25)
         Me.OK_Button.TabIndex = 2
         Me.OK_Button.Text = "OK"
         '
         'Cancel_Button
         '
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Cancel_Button.Location = New System.Drawing.Point(133, 48)
+        Me.Cancel_Button.Location = New System.Drawing.Point(121, 48)
         Me.Cancel_Button.Name = "Cancel_Button"
-        Me.Cancel_Button.Size = New System.Drawing.Size(67, 21)
+        Me.Cancel_Button.Size = New System.Drawing.Size(75, 25)
         Me.Cancel_Button.TabIndex = 3
         Me.Cancel_Button.Text = "キャンセル"
         '
@@ -69,7 +68,7 @@ Partial Class Dialog_SelectPrintCount
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button
-        Me.ClientSize = New System.Drawing.Size(212, 81)
+        Me.ClientSize = New System.Drawing.Size(212, 85)
         Me.Controls.Add(Me.Lbl_PrintCount)
         Me.Controls.Add(Me.Nud_PrintCount)
         Me.Controls.Add(Me.OK_Button)

@@ -44,7 +44,6 @@ Partial Class Dialog_SelectPrintPage
         Me.Nud_StartNo.Name = "Nud_StartNo"
         Me.Nud_StartNo.Size = New System.Drawing.Size(70, 19)
         Me.Nud_StartNo.TabIndex = 1
-        Me.Nud_StartNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Lbl_EndNo
         '
@@ -61,22 +60,21 @@ Partial Class Dialog_SelectPrintPage
         Me.Nud_EndNo.Name = "Nud_EndNo"
         Me.Nud_EndNo.Size = New System.Drawing.Size(70, 19)
         Me.Nud_EndNo.TabIndex = 3
-        Me.Nud_EndNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(50, 76)
+        Me.OK_Button.Location = New System.Drawing.Point(36, 76)
         Me.OK_Button.Name = "OK_Button"
-        Me.OK_Button.Size = New System.Drawing.Size(67, 21)
+        Me.OK_Button.Size = New System.Drawing.Size(75, 25)
         Me.OK_Button.TabIndex = 4
         Me.OK_Button.Text = "OK"
         '
         'Cancel_Button
         '
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Cancel_Button.Location = New System.Drawing.Point(123, 76)
+        Me.Cancel_Button.Location = New System.Drawing.Point(117, 76)
         Me.Cancel_Button.Name = "Cancel_Button"
-        Me.Cancel_Button.Size = New System.Drawing.Size(67, 21)
+        Me.Cancel_Button.Size = New System.Drawing.Size(75, 25)
         Me.Cancel_Button.TabIndex = 5
         Me.Cancel_Button.Text = "キャンセル"
         '

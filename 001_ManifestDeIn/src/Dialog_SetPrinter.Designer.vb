@@ -95,24 +95,24 @@ Partial Class Dialog_SetPrinter
         '
         Me.Btn_Preview.Location = New System.Drawing.Point(12, 156)
         Me.Btn_Preview.Name = "Btn_Preview"
-        Me.Btn_Preview.Size = New System.Drawing.Size(90, 21)
+        Me.Btn_Preview.Size = New System.Drawing.Size(100, 25)
         Me.Btn_Preview.TabIndex = 7
         Me.Btn_Preview.Text = "プレビュー"
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(270, 156)
+        Me.OK_Button.Location = New System.Drawing.Point(254, 156)
         Me.OK_Button.Name = "OK_Button"
-        Me.OK_Button.Size = New System.Drawing.Size(67, 21)
+        Me.OK_Button.Size = New System.Drawing.Size(75, 25)
         Me.OK_Button.TabIndex = 8
         Me.OK_Button.Text = "OK"
         '
         'Cancel_Button
         '
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Cancel_Button.Location = New System.Drawing.Point(343, 156)
+        Me.Cancel_Button.Location = New System.Drawing.Point(335, 156)
         Me.Cancel_Button.Name = "Cancel_Button"
-        Me.Cancel_Button.Size = New System.Drawing.Size(67, 21)
+        Me.Cancel_Button.Size = New System.Drawing.Size(75, 25)
         Me.Cancel_Button.TabIndex = 9
         Me.Cancel_Button.Text = "キャンセル"
         '

@@ -548,7 +548,7 @@ Partial Public Class SFrm_Main
                         ClsLoc_TextDI.Int_ItemIndex = .Int_MIndex
                         ClsLoc_TextDI.Int_CtrlStyle = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_CTRL_STYLE.Style_TextBox
                         ClsLoc_TextDI.Cls_TextList = .Cls_DKind.Cls_TextBoxList
-                        ClsLoc_TextDI.Cls_Item = .Cls_DKind.Cls_Read_FileInfo.Cls_Csv_Info.Cls_DataChangeInfo.Cls_ItemList(.Int_TxtBoxIndex)
+                        ClsLoc_TextDI.Cls_Item = .Cls_DKind.Cls_Read_FileInfo.Cls_Csv_Info.Cls_DataChangeInfo.Cls_ItemList(.Int_MIndex)
                         ' The text box carries its own item information, including the shared text
                         ' box list and control list.
                         .Cls_DKind.Cls_TextBox(.Int_TxtBoxIndex).SetObject = ClsLoc_TextDI

@@ -90,7 +90,7 @@ Partial Public Class SFrm_Main
                             ' built from their updated values rather than old ones.
                             For IntCnt = 0 To ClsText_ItemInfo.Int_AutoCalcSourceIndexNo.Length - 1
                                 Dim ClsTextInfo As NSDTextBox
-                                ClsTextInfo = CType(ClsText_Info.Cls_TextList(ClsText_ItemInfo.Int_AutoCalcSourceIndexNo(IntCnt)), NSDTextBox)
+                                ClsTextInfo = CType(ClsText_Info.Cls_CtrlList(ClsText_ItemInfo.Int_AutoCalcSourceIndexNo(IntCnt)), NSDTextBox)
                                 '自動計算コントロールのテキスト変更をする
                                 TextBox_TextChanged(ClsTextInfo, e)
                             Next
@@ -110,7 +110,7 @@ Partial Public Class SFrm_Main
                             Dim BlnnResult As Boolean = True
 
                             '１つめのコントロール位置
-                            Dim FirstData As Object = CType(ClsText_Info.Cls_TextList(ClsText_ItemInfo.Int_AutoCalcItemIndex(0)), NSDTextBox).SetTextBox.Text
+                            Dim FirstData As Object = CType(ClsText_Info.Cls_CtrlList(ClsText_ItemInfo.Int_AutoCalcItemIndex(0)), NSDTextBox).SetTextBox.Text
                             If (Mdl_Common.NSDIsNullOrEmpty(CStr(FirstData)) = False) Then
                                 BlnnResult = False
                             End If
@@ -131,7 +131,7 @@ Partial Public Class SFrm_Main
                                 TextBoxItemData = ClsText_ItemInfo.Str_AutoCalcItemValue(IntCnt)
 
                                 If (TextBoxItemData Is Nothing) Then
-                                    TextBoxItemData = CType(ClsText_Info.Cls_TextList(ClsText_ItemInfo.Int_AutoCalcItemIndex(IntCnt)), NSDTextBox).SetTextBox.Text
+                                    TextBoxItemData = CType(ClsText_Info.Cls_CtrlList(ClsText_ItemInfo.Int_AutoCalcItemIndex(IntCnt)), NSDTextBox).SetTextBox.Text
                                 End If
 
                                 '計算対象かどうか

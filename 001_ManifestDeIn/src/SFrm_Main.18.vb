@@ -236,6 +236,8 @@ Partial Public Class SFrm_Main
     Private Sub CheckBox_Validated(sender As Object, e As EventArgs)
         Try
             CheckBoxChange_BorderColor(sender, False)
+            '書込みボタン使用可にする（テキストボックスの TextBox_LostFocus と同じ）
+            If Is_ChangeInputData(CType(sender, NSDCheckBox)) Then SetEnabled_WriteButton(True)
         Catch ex As Exception
 
         End Try

@@ -156,7 +156,7 @@ Partial Public Class SFrm_Main
                 Next
                 'チェックボックス
                 Dim L As Integer = 0
-                If Cls_DKind.Cls_CheckBox IsNot Nothing Then
+                If Bln_ChangeData = False AndAlso Cls_DKind.Cls_CheckBox IsNot Nothing Then
                     For L = 0 To Cls_DKind.Cls_CheckBox.Length - 1
                         Bln_ChangeData = Is_ChangeInputData(Cls_DKind.Cls_CheckBox(L))
                         If Bln_ChangeData Then
@@ -344,6 +344,7 @@ Partial Public Class SFrm_Main
                     ' From here on the form treats the slip as a stored record. The label shows
                     ' edit mode and printing is allowed.
                     IntCls64_ReadDataID = WrtDenpyouData.Int64_HeaderRecodeNo(0)
+                    Int32Cls_ChangeCount = WrtDenpyouData.Int32_HeaderChangeCount(0)
 
                     SetEnabled_PrintButton()
                     NSDMsgBox("登録しました。" & vbCrLf & vbCrLf & "自社伝票№：" & Str_DenpyouNo, MessageBoxButtons.OK, Nothing, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, Nothing)

@@ -232,6 +232,8 @@ Partial Public Class SFrm_Main
                                 Form_Height = myInfoData0.State.Height
                                 Form_Width = myInfoData0.State.Width
 
+                                ' Mono applies CenterScreen after Load; Manual keeps the restored position.
+                                Me.StartPosition = FormStartPosition.Manual
                                 Me.Top = myInfoData0.State.Top
                                 Me.Left = myInfoData0.State.Left
                                 ' Fixed-border forms keep their designed size. Only sizable forms

@@ -2,6 +2,9 @@ Partial Public Class SFrm_Main
     Inherits System.Windows.Forms.Form
 
 #Region "伝票種類コンボボックス"
+    'デザイナーの AutoScaleDimensions（NSD_PG_Denpyou_Location はこの単位）
+    Private ReadOnly CstSngCls_DesignScaleDimensions As New SizeF(6.0!, 12.0!)
+
     '********************************************************************************
     '機能：伝票種類コンボボックスの作成
     '備考：伝票仕様（1～5）の順に５項目。各項目にグループボックスと１ページ印刷の処理を持たせ、
@@ -41,8 +44,9 @@ Partial Public Class SFrm_Main
                     ClsLoc_DKind.Str_Name = StrLoc_Name(IntLoc_Count)
                     ClsLoc_DKind.Cls_GB = Cls_GB_Denpyou(IntLoc_Count)
                     ClsLoc_DKind.Int_Instance_Event_PrintPreviewShow = EvtLoc_PrintPage(IntLoc_Count)
-                    '伝票の表示位置
-                    Cls_GB_Denpyou(IntLoc_Count).Location = New Point(NSD_PG_Denpyou_Location.X, NSD_PG_Denpyou_Location.Y)
+                    '伝票の表示位置（デザイナーの単位。フォントにより拡大されたデザイナーの位置と同じ倍率にする）
+                    Cls_GB_Denpyou(IntLoc_Count).Location = New Point(CInt(NSD_PG_Denpyou_Location.X * Me.CurrentAutoScaleDimensions.Width / CstSngCls_DesignScaleDimensions.Width), _
+                                                                      CInt(NSD_PG_Denpyou_Location.Y * Me.CurrentAutoScaleDimensions.Height / CstSngCls_DesignScaleDimensions.Height))
                     .Items.Add(ClsLoc_DKind)
                 Next
                 .SelectedIndex = -1

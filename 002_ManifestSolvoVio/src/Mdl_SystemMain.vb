@@ -2797,11 +2797,212 @@ Module Mdl_SystemMain
 
 
     '事務系
-    ' INTERIM (kinds): the full Init_ManifestClericalWastes waits for NSDManifest_ClericalWastes' members.
     Public ClsPub_ManifestClericalWastes As NSDManifest.NSDManifest_ClericalWastes = Nothing
     Public ClsPub_ManifestClericalWastes_Data As NSDSystemTable.NSDTbl_Manifest_ClericalWastes_Info = Nothing
     Public ClsPub_ManifestClericalWastes_FileData As NSDSystemTable.NSDTbl_Manifest_ClericalWastes_Info = Nothing
+
+    Private CstIntMdl_PicNo_ManifestClericalWastes As Integer = 9
+
+    '******************************************************************************
+    '機能:         事務系マニフェスト情報の初期化
+    '
+    '返り値:       なし
+    '
+    '機能説明:     各コントロールのデフォルト値を設定する。
+    '******************************************************************************
     Public Sub Init_ManifestClericalWastes(ByRef ClsRef_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo, ByVal StrVal_ImageFileName() As String)
-        'SKELETON
+        ' Same steps for style 5, with one image and the auto-sum on item 24.
+        Dim IntDStyleNo As Integer = CstIntPub_DStyle_ManifestClericalWastes
+
+        Dim ClsManifestClericalWastes As NSDManifest.NSDManifest_ClericalWastes
+        Dim DStyleCount As Integer
+        Dim ClsPrinterInfo As NSDPrinterInfo
+
+        Dim ClsReadDataInfo As NSD_Denpyo_ReadData_Info
+
+        Dim ClsDenpyoDataInfo As NSD_DenpyoDataInfo
+
+        Dim CountAddress As Integer
+
+
+        Try
+            If ClsPub_ManifestClericalWastes Is Nothing Then
+                ClsPub_ManifestClericalWastes = New NSDManifest.NSDManifest_ClericalWastes
+            End If
+
+            'データファイル格納先のフォルダーを設定
+            ClsRef_DKind.Str_DenpyoReadStructureInfoInformationFolder = ClsPub_ManifestClericalWastes.DenpyoReadStructureInfoInformationFolder
+            '伝票の最も大切なデータ部分への参照情報
+            Init_DenpyouKind(ClsRef_DKind)
+
+
+            If ClsPub_ManifestClericalWastes_Data Is Nothing Then
+                ClsPub_ManifestClericalWastes_Data = New NSDSystemTable.NSDTbl_Manifest_ClericalWastes_Info
+            End If
+
+            If ClsRef_DKind.Cls_PPI_InitData Is Nothing Then
+                ClsRef_DKind.Cls_PPI_InitData = New NSDPrinterPrintInfo.NSD_P_LayoutInfo
+            End If
+
+            'ＰＲＵＮ情報
+            Init_DenpyouPRunInfo(IntDStyleNo)
+
+            'プリンタ設定とプリンタレイアウト情報
+            ReDim Preserve ClsRef_DKind.Cls_PPI_List(10)
+            ReDim Preserve ClsRef_DKind.Cls_Printer_SettingInfoList(10)
+
+
+            '****************************************************************************************
+            '事前準備
+            ClsManifestClericalWastes = New NSDManifest.NSDManifest_ClericalWastes
+            '印刷位置の格納フォルダをコピー
+            ClsRef_DKind.Str_PrinterInformationFolder = ClsManifestClericalWastes.PrinterInformationFolder
+            '****************************************************************************************
+
+            'リンタ設定とプリンタレイアウト情報
+            ClsPrinterInfo = New NSDPrinterInfo()
+            Using PrinterLayoutStdInfo As New NSDClass.NSD_PrinterInfo.NSD_PrinterLayoutStdInfo
+                '初期化用の情報を設定（全部一緒）
+                ClsManifestClericalWastes.Init_ManifestClericalWastes_Item(ClsRef_DKind.Cls_PPI_InitData)
+
+                For DStyleCount = 0 To ClsRef_DKind.Cls_PPI_List.Length - 1
+                    ClsManifestClericalWastes.Init_ManifestClericalWastes_Item(ClsRef_DKind.Cls_PPI_List(DStyleCount))
+
+                    'プリンタレイアウトのデータを読込む
+                    ClsPrinterInfo.ReadInfo_PrinterLayOut(ClsManifestClericalWastes.PrinterInformationFolder, _
+                                          DStyleCount, ClsRef_DKind.Cls_PPI_List, ClsRef_DKind.Cls_PPI_InitData, BlnPub_ResetStarting)
+
+                    'プリンター設定情報もそのまま設定
+                    ClsRef_DKind.Cls_Printer_SettingInfoList(DStyleCount) = New NSDPrinterInfo.SettingInfo
+                    ClsPrinterInfo.ReadInfo_PrinterSetting(ClsManifestClericalWastes.PrinterInformationFolder, _
+                                          DStyleCount, ClsRef_DKind.Cls_Printer_SettingInfoList, BlnPub_ResetStarting)
+
+                    ClsRef_DKind.Cls_PPI_List(DStyleCount).Str_Name = _
+                            PrinterLayoutStdInfo.GetStdPattenName(DStyleCount)
+                    ClsRef_DKind.Cls_Printer_SettingInfoList(DStyleCount).Str_Name = _
+                            PrinterLayoutStdInfo.GetStdPattenName(DStyleCount)
+                Next
+            End Using
+            ClsPrinterInfo = Nothing
+            '**************************************************
+            'ＰＲＵＮ情報
+            With ClsPub_Denpyou_PRunInfo(IntDStyleNo)
+                .Str_DenpyouPaperName = "一般廃棄物管理票（事務系）"
+
+                ReDim .Str_DenpyouPictureFileName(0)
+
+                .Str_DenpyouPictureFileName(0) = StrVal_ImageFileName(CstIntMdl_PicNo_ManifestClericalWastes)
+
+                '一列の標準レイアウト（52 行目まで）が入る高さ
+                .Sng_PaperSize_Inch_Width = 9.0!          'デフォルト伝票サイズ幅
+                .Sng_PaperSize_Inch_Height = 9.0!          'デフォルト伝票サイズ長さ
+
+                .Sng_Picture_PaperSize_Inch_Width = 8.5!  'デフォルトイメージ部分幅
+                .Sng_Picture_PaperSize_Inch_Height = 9.0! 'デフォルトイメージ部分高さ
+
+                ReDim .Sng_Preview_Margin_Left(0)
+                .Sng_Preview_Margin_Left(0) = 0.0!
+
+                ReDim .Sng_Preview_Margin_Top(0)
+                .Sng_Preview_Margin_Top(0) = 0.0!
+
+                ReDim .Sng_ImageRotate(0)
+                .Sng_ImageRotate(0) = 0.0!
+                '----------------------------------------------------
+                .Obj_Info = ClsRef_DKind
+            End With
+
+            'クラスデータのＲＵＮ情報を更新
+            ClsRef_DKind.Cls_RunInfo = ClsPub_Denpyou_PRunInfo(IntDStyleNo)
+
+            For CountAddress = 0 To 1
+                ClsReadDataInfo = Nothing
+                Select Case CountAddress
+                    Case 0
+                        'データ読取情報  - 初期画面
+                        If ClsRef_DKind.Cls_Read_InitFileInfo Is Nothing Then
+                            ClsRef_DKind.Cls_Read_InitFileInfo = New NSD_Denpyo_ReadData_Info
+                        End If
+                        ClsReadDataInfo = ClsRef_DKind.Cls_Read_InitFileInfo
+
+                    Case 1
+                        'データ読取情報  - ファイル情報
+                        If ClsRef_DKind.Cls_Read_FileInfo Is Nothing Then
+                            ClsRef_DKind.Cls_Read_FileInfo = New NSD_Denpyo_ReadData_Info
+                        End If
+                        ClsReadDataInfo = ClsRef_DKind.Cls_Read_FileInfo
+                End Select
+
+                If ClsPub_SystemTableWrite Is Nothing = False Then
+                    '最も大切なデータ欄のＣＳＶ関連情報
+                    Init_CSVInfo(ClsReadDataInfo, IntDStyleNo, _
+                                 ClsPub_SystemTableWrite.GetTableFieldMaxCount(NSDSystemTable.TableNo.Tbl_Denpyou, 5, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_All))
+                End If
+
+                Select Case CountAddress
+                    Case 0
+                        '****************************************************************************************
+                        '事前準備
+                        '初期値の設定を行う
+                    Case 1
+                        '****************************************************************************************
+                        '最も大切なデータ欄設定情報を読込する。
+                        'データ読取情報を設定
+                        ClsDenpyoDataInfo = New NSD_DenpyoDataInfo
+                        ClsDenpyoDataInfo.ReadInfo_DenpyouReadData(ClsManifestClericalWastes.DenpyoReadStructureInfoInformationFolder, _
+                                                                    ClsReadDataInfo, BlnPub_ResetStarting, False)
+
+                        'クラスデータに設定
+                        ClsRef_DKind.Cls_Read_FileInfo = ClsReadDataInfo
+                        ClsDenpyoDataInfo = Nothing
+                End Select
+
+                If ClsReadDataInfo.Cls_Csv_Info Is Nothing = False Then
+                    For CountInfo As Integer = 0 To ClsReadDataInfo.Cls_Csv_Info.Cls_DataChangeInfo.Cls_ItemList.Length - 1
+                        If ClsReadDataInfo.Cls_Csv_Info.Cls_DataChangeInfo.Cls_ItemList(CountInfo) Is Nothing Then
+                            ClsReadDataInfo.Cls_Csv_Info.Cls_DataChangeInfo.Cls_ItemList(CountInfo) = New NSD_DenpyoDataInfo.NSD_DDI_DCI_Item
+                        End If
+                        With ClsReadDataInfo.Cls_Csv_Info.Cls_DataChangeInfo.Cls_ItemList(CountInfo)
+                            Select Case CountInfo
+                                ' Item 24 (全体量) is the total of items 15 to 19, 21 and 23, as
+                                ' item 34 is for style 1.
+                                Case 24
+                                    .Bln_AutoCalc = True
+                                    .Bln_SetConditions = False
+                                    ReDim .Int_AutoCalcItemIndex(6)
+                                    ReDim .Int_AutoCalcItemFormulaNo(.Int_AutoCalcItemIndex.Length - 1)
+                                    .Int_AutoCalcItemIndex(0) = 15
+                                    .Int_AutoCalcItemFormulaNo(0) = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Plus
+                                    .Int_AutoCalcItemIndex(1) = 16
+                                    .Int_AutoCalcItemFormulaNo(1) = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Plus
+                                    .Int_AutoCalcItemIndex(2) = 17
+                                    .Int_AutoCalcItemFormulaNo(2) = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Plus
+                                    .Int_AutoCalcItemIndex(3) = 18
+                                    .Int_AutoCalcItemFormulaNo(3) = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Plus
+                                    .Int_AutoCalcItemIndex(4) = 19
+                                    .Int_AutoCalcItemFormulaNo(4) = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Plus
+                                    .Int_AutoCalcItemIndex(5) = 21
+                                    .Int_AutoCalcItemFormulaNo(5) = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Plus
+                                    .Int_AutoCalcItemIndex(6) = 23
+                                    .Int_AutoCalcItemFormulaNo(6) = NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Plus
+
+                                Case 15, 16, 17, 18, 19, 21, 23
+                                    .Bln_SetConditions = False
+                                    ReDim .Int_AutoCalcSourceIndexNo(0)
+                                    .Int_AutoCalcSourceIndexNo(0) = 24
+                            End Select
+
+                            If .Int_AutoCalcItemIndex Is Nothing = False Then
+                                ReDim Preserve .Str_AutoCalcItemValue(.Int_AutoCalcItemIndex.Length - 1)
+                            End If
+                        End With
+                    Next
+                End If
+            Next
+
+        Catch ex As Exception
+
+        End Try
+
     End Sub
 End Module

@@ -139,7 +139,7 @@ Partial Public Class NSDClass
         End Sub
 
         '**************************************************************
-        '機能） サイズ変更を行わないコントロールを追加する（位置のみ倍率に合わせる）
+        '機能） サイズ変更を行わないコントロールを追加する（位置のみ倍率に合わせ、大きさ・文字・中のコントロールはそのまま）
         '
         Public Sub AddNotSizeChangeCtrl(ByVal CtrlVal_Control As NumericUpDown)
             Try
@@ -168,7 +168,9 @@ Partial Public Class NSDClass
                             Dim RectLoc As Rectangle = .Rect_Bounds
                             Dim PntLoc As New Point(CInt(RectLoc.X * SngLoc_Rate), CInt(RectLoc.Y * SngLoc_Rate))
                             If Cls_NotSizeChangeList.Contains(.Ctrl) Then
-                                .Ctrl.Location = PntLoc
+                                .Ctrl.Bounds = New Rectangle(PntLoc, RectLoc.Size)
+                            ElseIf .Ctrl.Parent IsNot Nothing AndAlso IsNotSizeChangeChild(.Ctrl.Parent) Then
+                                'サイズ変更を行わないコントロールの中はそのまま
                             Else
                                 .Ctrl.Font = New Font(.Fnt_Font.FontFamily, .Fnt_Font.Size * SngLoc_Rate, .Fnt_Font.Style, .Fnt_Font.Unit, .Fnt_Font.GdiCharSet)
                                 'タブページの位置・大きさはタブコントロールが決める
@@ -185,6 +187,16 @@ Partial Public Class NSDClass
 
             End Try
         End Sub
+
+        'サイズ変更を行わないコントロール（またはその中）か
+        Private Function IsNotSizeChangeChild(ByVal CtrlVal_Control As Control) As Boolean
+            Dim CtrlLoc As Control = CtrlVal_Control
+            Do While CtrlLoc IsNot Nothing
+                If Cls_NotSizeChangeList.Contains(CtrlLoc) Then Return True
+                CtrlLoc = CtrlLoc.Parent
+            Loop
+            Return False
+        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Cls_StateList.Clear()

@@ -119,6 +119,9 @@ Public Class NSDDenpyouPrint
                 Using Dlg As New PrintPreviewDialog
                     Dlg.Document = Doc
                     Dlg.Text = ClsVal_RunInfo.Str_DenpyouPaperName
+                    '画面の大きさに合わせる
+                    Dlg.StartPosition = FormStartPosition.CenterScreen
+                    Dlg.Size = New Size(CInt(Screen.PrimaryScreen.WorkingArea.Width * 0.8), CInt(Screen.PrimaryScreen.WorkingArea.Height * 0.9))
                     Dlg.ShowDialog(ClsVal_Owner)
                 End Using
             End Using

@@ -120,6 +120,7 @@ Public Class NSDTextBox
     Private ColorCls_ComboBackColor As Color = Color.Empty
     Private BlnCls_DialogShowing As Boolean = False
     Private BlnCls_ComboSync As Boolean = False
+    Private BlnCls_Enabled As Boolean = True
 #End Region
 
 #Region "コントロールの設定"
@@ -189,13 +190,16 @@ Public Class NSDTextBox
         End Set
     End Property
 
+    ''' <summary>
+    ''' False:この入力欄としては動作しない（イベントを通知しない）。自社伝票№のテキストボックスは全伝票種類で
+    ''' 共用するので、選ばれていない伝票種類の側を止める（SFrm_Main.20.vb）。TextBox の Enabled は変えない。
+    ''' </summary>
     Public Property Enabled As Boolean
         Get
-            If TxtCls_TextBox Is Nothing Then Return False
-            Return TxtCls_TextBox.Enabled
+            Return BlnCls_Enabled
         End Get
         Set(value As Boolean)
-            If TxtCls_TextBox IsNot Nothing Then TxtCls_TextBox.Enabled = value
+            BlnCls_Enabled = value
         End Set
     End Property
 
@@ -270,6 +274,7 @@ Public Class NSDTextBox
 
 #Region "TextBoxのイベント"
     Private Sub TextBox_GotFocus(sender As Object, e As EventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         Try
             ChangeColor(True)
             If CmbCls_ComboBox IsNot Nothing AndAlso GotFocus_ComboBoxColor.IsEmpty = False Then
@@ -289,6 +294,7 @@ Public Class NSDTextBox
     End Sub
 
     Private Sub TextBox_LostFocus(sender As Object, e As EventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         Try
             '値を整える
             If String.IsNullOrEmpty(TxtCls_TextBox.Text) Then
@@ -311,6 +317,7 @@ Public Class NSDTextBox
     End Sub
 
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         Try
             'コンボボックスを値（選択キー）に合わせる
             If CmbCls_ComboBox IsNot Nothing AndAlso BlnCls_ComboSync = False Then
@@ -331,6 +338,7 @@ Public Class NSDTextBox
     End Sub
 
     Private Sub TextBox_KeyDown(sender As Object, e As KeyEventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         Try
             'ヘルプキー：一覧・カレンダーを開く
             If HelpOnKey <> Keys.None AndAlso e.KeyData = HelpOnKey AndAlso SetDialogForm IsNot Nothing Then
@@ -355,6 +363,7 @@ Public Class NSDTextBox
     End Sub
 
     Private Sub TextBox_KeyPress(sender As Object, e As KeyPressEventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         Try
             If Char.IsControl(e.KeyChar) Then Exit Sub
             If CmbCls_ComboBox IsNot Nothing AndAlso SelectKeyCodes IsNot Nothing Then
@@ -369,14 +378,17 @@ Public Class NSDTextBox
     End Sub
 
     Private Sub TextBox_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         RaiseEvent Event_TextPreviewKeyDown(Me, e)
     End Sub
 
     Private Sub Button_Click(sender As Object, e As EventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         ShowDialogForm()
     End Sub
 
     Private Sub ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+        If BlnCls_Enabled = False Then Exit Sub
         Try
             'テキストボックスを選んだ項目の選択キーにする
             If BlnCls_ComboSync = False AndAlso TxtCls_TextBox IsNot Nothing AndAlso CmbCls_ComboBox.SelectedIndex <> -1 Then

@@ -4,11 +4,13 @@ Imports Manifest_SolvoVio
 ''' <summary>
 ''' The input control wrappers (NSDTextBox, NSDControlMove, screen size) on a bare form, and the main
 ''' form's copy between controls and slip records and its change tracking.
+''' In "Globals" so that no other window test runs beside these focus checks.
 ''' </summary>
+<Collection("Globals")>
 Public Class ControlTests
 
     ''' <summary>Raises KeyDown on a control as a key press would.</summary>
-    Private Shared Sub Press(ByVal Ctrl As Control, ByVal KeyData As Keys)
+    Friend Shared Sub Press(ByVal Ctrl As Control, ByVal KeyData As Keys)
         Dim Mth As MethodInfo = GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
         Mth.Invoke(Ctrl, New Object() {New KeyEventArgs(KeyData)})
         Application.DoEvents()
@@ -147,35 +149,179 @@ Public Class ControlTests
         End Using
     End Sub
 
+End Class
+
+''' <summary>
+''' The main form's copy between a slip's controls and its record (SetControlToBuff_Denpyou) and its change
+''' tracking (SetTextBoxChangeBeforeValue / Is_ChangeInputData), on the loaded main window.
+''' </summary>
+<Collection("Globals")>
+Public Class ControlFormTests
+
+    Private Shared Function Call_(ByVal Frm As SFrm_Main, ByVal StrName As String, ByVal Types() As Type, ByVal Args() As Object) As Object
+        Dim Mth As MethodInfo = GetType(SFrm_Main).GetMethod(StrName, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Types, Nothing)
+        Return Mth.Invoke(Frm, Args)
+    End Function
+
+    Private Shared Function LoadedForm(ByVal H As MainFormHarness) As SFrm_Main
+        Dim Frm As SFrm_Main = H.ShowMainForm()
+        H.Pump(200)
+        Assert.True(H.LoadCompleted, "Form1_Load did not finish")
+        Return Frm
+    End Function
+
+    ''' <summary>Control → record (created, typed fields) → cleared screen → record → control, for every kind.</summary>
     <Fact>
-    Public Sub ScreenSize_ScalesEveryControlAndFont_ExceptTheNotSizeChangeControlsSize_AndNormalRestores()
-        Dim Txt() As TextBox = Nothing
-        Using Frm As Form = NewForm(1, Txt)
-            Dim GB As New NSDGroupBox.NSDGroupBox With {.Location = New Point(10, 100), .Size = New Size(200, 80), .Text = "交付"}
-            Dim Lbl As New Label With {.Location = New Point(20, 30), .Size = New Size(60, 12), .AutoSize = False}
-            GB.Controls.Add(Lbl)
-            Dim NUD As New NumericUpDown With {.Location = New Point(220, 100), .Size = New Size(60, 19)}
-            Frm.Controls.Add(GB)
-            Frm.Controls.Add(NUD)
-            Dim SngFont As Single = Lbl.Font.Size
-            Dim SizeClient As Size = Frm.ClientSize
+    Public Sub SlipControls_CopyToARecordOfEachKind_AndBack_WithTheFieldTypes()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = LoadedForm(H)
+            Dim Tbl As NSDSystemTable.TableNo = NSDSystemTable.TableNo.Tbl_Denpyou
+            Dim TypesBuff() As Type = {GetType(NSDClass.NSD_PG_SetCtrlBuffStyle), GetType(Object).MakeByRefType, GetType(NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo).MakeByRefType, GetType(Integer)}
+            Dim RecordTypes() As Type = {GetType(NSDSystemTable.NSDTbl_Manifest_Wastes_Info), GetType(NSDSystemTable.NSDTbl_DManifest_IndustrialWaste_A_Nonstop_Info),
+                                         GetType(NSDSystemTable.NSDTbl_Manifest_IndustrialWaste_A_Transshipment_Info),
+                                         GetType(NSDSystemTable.NSDTbl_IndustrialWaste_Construction_Relation_Waste_Data_Info), GetType(NSDSystemTable.NSDTbl_Manifest_ClericalWastes_Info)}
+            For IntKind As Integer = 0 To 4
+                Frm.Cmb_DenpyouKind.SelectedIndex = IntKind
+                H.Pump(30)
+                Dim K As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = CType(Frm.Cmb_DenpyouKind.Items(IntKind), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
+                Dim IntStyle As Integer = IntKind + 1
+                Dim Inputs As NSDSystemTableWrite.NSDTableItemInputInfo = Mdl_Common.ClsPub_SystemTableWrite(Tbl, IntStyle)
+                Dim Slots As NSDSystemTableWrite.NSDTableItemIndexInfo = Mdl_Common.ClsPub_SystemTableWrite.TableCtrlIndex(Tbl, IntStyle)
 
-            Using State As New NSDClass.NSD_ControlStateInfo
-                State.GetInitState(Frm)
-                State.AddNotSizeChangeCtrl(NUD)
-                State.SetStateStyle(NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE.STATE_LARGE)
-                Assert.Equal(New Rectangle(15, 150, 300, 120), GB.Bounds)
-                Assert.Equal(New Rectangle(30, 45, 90, 18), Lbl.Bounds)
-                Assert.Equal(SngFont * 1.5!, Lbl.Font.Size, 2)
-                Assert.Equal(New Size(600, 450), Frm.ClientSize)
-                Assert.Equal(New Point(330, 150), NUD.Location)
-                Assert.Equal(New Size(60, NUD.Height), NUD.Size)
+                ' Fill every control with a value of its field's type.
+                Dim Fields(Inputs.Items.Length - 1) As FieldInfo
+                For Row As Integer = 0 To Inputs.Items.Length - 1
+                    Fields(Row) = RecordTypes(IntKind).GetField(Inputs.Items(Row).Str_FieldName)
+                    If Fields(Row) Is Nothing Then Continue For
+                    If Inputs.Items(Row).Int_ControlKind = NSDSystemTableWrite.NSD_INPUT_CONTROL_KIND.Kind_CheckBox Then
+                        K.Cls_CheckBox(Slots.Items(Row)).SetCheckBox.Checked = (Row Mod 2 = 0)
+                    Else
+                        Dim T As NSDTextBox = K.Cls_TextBox(Slots.Items(Row))
+                        If T.SetComboBox IsNot Nothing Then
+                            T.SetComboBox.SelectedIndex = T.SetComboBox.Items.Count - 1
+                        ElseIf Fields(Row).FieldType Is GetType(Date) Then
+                            T.SetTextBox.Text = "2024/3/" & (Row Mod 28 + 1)
+                        ElseIf Fields(Row).FieldType Is GetType(String) Then
+                            T.SetTextBox.Text = "値" & Row
+                        Else
+                            T.SetTextBox.Text = CStr(Row)
+                        End If
+                    End If
+                Next
+                H.Pump(30)
+                Dim Texts As New Dictionary(Of Integer, String), Checks As New Dictionary(Of Integer, Boolean)
+                For Row As Integer = 0 To Inputs.Items.Length - 1
+                    If Fields(Row) Is Nothing Then Continue For
+                    If Inputs.Items(Row).Int_ControlKind = NSDSystemTableWrite.NSD_INPUT_CONTROL_KIND.Kind_CheckBox Then
+                        Checks(Row) = K.Cls_CheckBox(Slots.Items(Row)).SetCheckBox.Checked
+                    Else
+                        Texts(Row) = K.Cls_TextBox(Slots.Items(Row)).SetTextBox.Text
+                    End If
+                Next
+                Assert.True(Texts.Count > 10)
 
-                State.SetStateStyle(NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE.STATE_NORMAL)
-                Assert.Equal(New Rectangle(10, 100, 200, 80), GB.Bounds)
-                Assert.Equal(SngFont, Lbl.Font.Size, 2)
-                Assert.Equal(SizeClient, Frm.ClientSize)
+                Dim Args() As Object = {NSDClass.NSD_PG_SetCtrlBuffStyle.CONtoTBL, Nothing, K, IntStyle}
+                Call_(Frm, "SetControlToBuff_Denpyou", TypesBuff, Args)
+                Dim Rec As Object = Args(1)
+                Assert.IsType(RecordTypes(IntKind), Rec)
+                For Each Row As Integer In Texts.Keys
+                    Dim Value As Object = Fields(Row).GetValue(Rec)
+                    Dim T As NSDTextBox = K.Cls_TextBox(Slots.Items(Row))
+                    If T.SetComboBox IsNot Nothing Then
+                        Assert.Equal(T.SetComboBox.Items.Count - 1, CInt(Value))
+                    ElseIf TypeOf Value Is Date Then
+                        Assert.Equal(If(Texts(Row) = "", Date.MinValue, Date.Parse(Texts(Row))), CDate(Value))
+                    ElseIf TypeOf Value Is String Then
+                        Assert.Equal(Texts(Row), CStr(Value))
+                    Else
+                        Assert.Equal(Val(Texts(Row)), CDbl(Value))
+                    End If
+                Next
+                For Each Row As Integer In Checks.Keys
+                    Assert.Equal(Checks(Row), CBool(Fields(Row).GetValue(Rec)))
+                Next
+
+                Frm.Btn_New.PerformClick()
+                H.Pump(30)
+                Args = New Object() {NSDClass.NSD_PG_SetCtrlBuffStyle.BufferToCtrl, Rec, K, IntStyle}
+                Call_(Frm, "SetControlToBuff_Denpyou", TypesBuff, Args)
+                For Each Row As Integer In Texts.Keys
+                    Dim StrText As String = K.Cls_TextBox(Slots.Items(Row)).SetTextBox.Text
+                    If Fields(Row).FieldType Is GetType(Date) AndAlso Texts(Row) <> "" Then
+                        Assert.Equal(Date.Parse(Texts(Row)).ToString("yyyy/MM/dd"), StrText)
+                    Else
+                        Assert.Equal(Texts(Row), StrText)
+                    End If
+                Next
+                For Each Row As Integer In Checks.Keys
+                    Assert.Equal(Checks(Row), K.Cls_CheckBox(Slots.Items(Row)).SetCheckBox.Checked)
+                Next
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Enter in the slip number box (one text box shared by all five kinds) moves to the next field of the
+    ''' chosen kind only.
+    ''' </summary>
+    <Fact>
+    Public Sub Enter_MovesFromTheSharedSlipNumberBox_ToTheChosenKindsNextField()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = LoadedForm(H)
+            Dim NextBox() As TextBox = {Frm.Txt_CreateDate, Frm.Txt_Nonstop_1}
+            For IntKind As Integer = 1 To 0 Step -1
+                Frm.Cmb_DenpyouKind.SelectedIndex = IntKind
+                H.Pump(30)
+                Frm.Txt_JisyaDenpyouNo.Focus()
+                Assert.Same(Frm.Txt_JisyaDenpyouNo, Frm.ActiveControl)
+                ControlTests.Press(Frm.Txt_JisyaDenpyouNo, Keys.Enter)
+                Assert.Same(NextBox(IntKind), Frm.ActiveControl)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>Screen size 大 (J22): the window and every control and font at 1.5 times, NUD_DispData keeps its size.</summary>
+    <Fact>
+    Public Sub ScreenSizeLarge_ScalesTheWindowAndItsControls_ExceptTheNumberBoxSize()
+        Using H As New MainFormHarness()
+            ReadProgramIni(Mdl_Common.StrPub_ProgramIniFileName, Mdl_Common.StrPub_SystemIniFileName, Mdl_Common.ClsPub_PgInfo)
+            Mdl_Common.ClsPub_PgInfo.Cls_SystemInfo.Cls_SystemCliantInfo.Cls_DispSize.Int_DispSize = NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE.STATE_LARGE
+            WriteProgramIni(Mdl_Common.ClsPub_PgInfo, Mdl_Common.StrPub_ProgramIniFileName, Mdl_Common.StrPub_SystemIniFileName, True)
+            Using Plain As New SFrm_Main
+                Dim Frm As SFrm_Main = LoadedForm(H)
+                Assert.Equal(New Size(CInt(Plain.ClientSize.Width * 1.5), CInt(Plain.ClientSize.Height * 1.5)), Frm.ClientSize)
+                Dim R As Rectangle = Plain.GB_DischargeOfficePerson.Bounds
+                Assert.Equal(New Rectangle(CInt(R.X * 1.5), CInt(R.Y * 1.5), CInt(R.Width * 1.5), CInt(R.Height * 1.5)), Frm.GB_DischargeOfficePerson.Bounds)
+                Assert.Equal(Plain.Lbl_CreateDate.Font.Size * 1.5, Frm.Lbl_CreateDate.Font.Size, 2)
+                Assert.Equal(Plain.NUD_DispData.Width, Frm.NUD_DispData.Width)
             End Using
+        End Using
+    End Sub
+
+    ''' <summary>A new slip is the baseline: no change before editing, a change after, none after a new baseline.</summary>
+    <Fact>
+    Public Sub ChangeCheck_SeesAnEditedTextOrCheckBox_AndNothingBefore()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = LoadedForm(H)
+            Frm.Cmb_DenpyouKind.SelectedIndex = 1                  ' A slip: text and check boxes
+            H.Pump(30)
+            Dim K As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = CType(Frm.Cmb_DenpyouKind.Items(1), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
+            Dim TxtType() As Type = {GetType(NSDTextBox)}, ChkType() As Type = {GetType(NSDCheckBox)}
+            Dim Changed = Function() K.Cls_TextBox.Count(Function(T) CBool(Call_(Frm, "Is_ChangeInputData", TxtType, {T}))) +
+                                     K.Cls_CheckBox.Count(Function(C) CBool(Call_(Frm, "Is_ChangeInputData", ChkType, {C})))
+
+            Assert.Equal(0, Changed())
+            Dim Txt As NSDTextBox = K.Cls_TextBox.First(Function(T) T.SetTextBox Is Frm.Txt_Nonstop_2)
+            Txt.SetTextBox.Text = "12"
+            Assert.True(CBool(Call_(Frm, "Is_ChangeInputData", TxtType, {Txt})))
+            Assert.Equal(1, Changed())
+            Txt.SetTextBox.Text = ""
+            Assert.Equal(0, Changed())
+            K.Cls_CheckBox(3).SetCheckBox.Checked = Not K.Cls_CheckBox(3).SetCheckBox.Checked
+            Assert.True(CBool(Call_(Frm, "Is_ChangeInputData", ChkType, {K.Cls_CheckBox(3)})))
+
+            Call_(Frm, "SetTextBoxChangeBeforeValue", Type.EmptyTypes, Nothing)
+            Assert.Equal(0, Changed())
         End Using
     End Sub
 

@@ -57,7 +57,8 @@ Public Class SlipKindTests
                 For J As Integer = 0 To 4
                     Assert.Equal(I = J, GB(J).Visible)
                 Next
-                Assert.Equal(New Point(8, 134), GB(I).Location)
+                ' at the slip location: left edge, below the slip-number bar
+                Assert.True(GB(I).Left < 20 AndAlso GB(I).Top >= Frm.GB_DenpyoNo.Bottom, GB(I).Bounds.ToString())
             Next
         End Using
     End Sub

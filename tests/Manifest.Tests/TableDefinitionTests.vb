@@ -76,7 +76,7 @@ Public Class TableDefinitionTests
                 Dim IntKindSlots As Integer() = Enumerable.Range(0, ClsItems.Length).Where(Function(R) ClsItems(R).Int_ControlKind = IntKind).Select(Function(R) IntSlots(R)).ToArray
                 Assert.Equal(Enumerable.Range(0, IntCount), IntKindSlots.OrderBy(Function(N) N))
             Next
-            'スリップ番号（行 0 = テキストボックス 0）が移動順の先頭（SFrm_Main.20.vb の Cls_CtrlMoveInfo(0)）
+            '自社伝票№（行 0 = テキストボックス 0）が移動順の先頭（SFrm_Main.20.vb の Cls_CtrlMoveInfo(0)）
             Assert.Equal(0, IntSlots(0))
             Dim IntMove As Integer() = ClsTables.DenpyouMoveInfo(IntStyle).List.Select(Function(M) M.IntCls_IndexNo).ToArray
             Assert.Equal(0, IntMove(0))

@@ -1,0 +1,60 @@
+''' <summary>
+''' The main window's menus and dialogs whose results are settings: they must be written and be in force
+''' at the next start.
+''' </summary>
+<Collection("Globals")>
+Public Class MenuDialogTests
+
+    Private Shared Function ReadClientInfo(ByVal H As MainFormHarness) As ClsSystemMain.NSDPgSystemCliantInfo
+        Dim ClsPgInfo As New ClsSystemMain.NSDPgInfo
+        ReadProgramIni(StrPub_ProgramIniFileName, StrPub_SystemIniFileName, ClsPgInfo)
+        Return ClsPgInfo.Cls_SystemInfo.Cls_SystemCliantInfo
+    End Function
+
+    <Fact>
+    Public Sub OptionsAndWindowPosition_AreInForceAtTheNextStart()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = H.ShowMainForm()
+            Assert.True(H.LoadCompleted)
+
+            Using Dlg As New Dialog_Option
+                Dlg.DenpyouComboBox = Frm.Cmb_DenpyouKind
+                Dlg.PrintPatternComboBox = Frm.Cmb_PrintPattern
+                Dlg.Show()
+                H.Pump(50)
+                Dlg.Cmb_DenpyouKind.SelectedIndex = 2
+                Dlg.Cmb_PrintPattern.SelectedIndex = 3
+                Dlg.OK_Button.PerformClick()
+            End Using
+            Frm.Location = New Point(Frm.Left + 31, Frm.Top + 17)
+            Dim PtMoved As Point = Frm.Location
+            Frm.Close()
+            H.Pump(100)
+
+            Frm = H.ShowMainForm()
+            Assert.True(H.LoadCompleted)
+            Assert.Equal(2, Frm.Cmb_DenpyouKind.SelectedIndex)
+            Assert.Equal(3, Frm.Cmb_PrintPattern.SelectedIndex)
+            Assert.Equal(PtMoved, Frm.Location)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ColourDialogAndTextSizeMenu_AreWrittenToTheClientSettings()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = H.ShowMainForm()
+            Assert.True(H.LoadCompleted)
+
+            Using Dlg As New Dialog_Color
+                Dlg.Show()
+                Dlg.Btn_Color(0).BackColor = Color.FromArgb(&H12, &H34, &H56)
+                Dlg.OK_Button.PerformClick()
+            End Using
+            Assert.Equal("#123456", ReadClientInfo(H).Cls_SystemColorInfo.Str_InputTextBackColor)
+
+            Frm.TSMI_InputTxtSize_04.PerformClick()
+            Assert.Equal(NSDTextBox.NSD_TEXT_INPUT_TEXT_SIZE.SIZE_03, ReadClientInfo(H).Cls_DispSize.Int_InputTextSize)
+        End Using
+    End Sub
+
+End Class
