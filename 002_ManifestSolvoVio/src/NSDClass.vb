@@ -1,4 +1,3 @@
-' SKELETON: generated declarations; every member marked 'SKELETON still needs its real body.
 Partial Public Class NSDClass
     ''' <summary>
     ''' 計算・変換用クラス
@@ -168,6 +167,8 @@ Partial Public Class NSDClass
                             Dim RectLoc As Rectangle = .Rect_Bounds
                             Dim PntLoc As New Point(CInt(RectLoc.X * SngLoc_Rate), CInt(RectLoc.Y * SngLoc_Rate))
                             If Cls_NotSizeChangeList.Contains(.Ctrl) Then
+                                '親から受け継ぐ文字も元のまま
+                                .Ctrl.Font = .Fnt_Font
                                 .Ctrl.Bounds = New Rectangle(PntLoc, RectLoc.Size)
                             ElseIf .Ctrl.Parent IsNot Nothing AndAlso IsNotSizeChangeChild(.Ctrl.Parent) Then
                                 'サイズ変更を行わないコントロールの中はそのまま

@@ -280,9 +280,9 @@ Public Class ControlFormTests
         End Using
     End Sub
 
-    ''' <summary>Screen size 大 (J22): the window and every control and font at 1.5 times, NUD_DispData keeps its size.</summary>
+    ''' <summary>Screen size 大 (J22): the window and every control and font at 1.5 times, except NUD_DispData.</summary>
     <Fact>
-    Public Sub ScreenSizeLarge_ScalesTheWindowAndItsControls_ExceptTheNumberBoxSize()
+    Public Sub ScreenSizeLarge_ScalesTheWindowAndItsControls_ExceptTheNumberBox()
         Using H As New MainFormHarness()
             ReadProgramIni(Mdl_Common.StrPub_ProgramIniFileName, Mdl_Common.StrPub_SystemIniFileName, Mdl_Common.ClsPub_PgInfo)
             Mdl_Common.ClsPub_PgInfo.Cls_SystemInfo.Cls_SystemCliantInfo.Cls_DispSize.Int_DispSize = NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE.STATE_LARGE
@@ -293,7 +293,7 @@ Public Class ControlFormTests
                 Dim R As Rectangle = Plain.GB_DischargeOfficePerson.Bounds
                 Assert.Equal(New Rectangle(CInt(R.X * 1.5), CInt(R.Y * 1.5), CInt(R.Width * 1.5), CInt(R.Height * 1.5)), Frm.GB_DischargeOfficePerson.Bounds)
                 Assert.Equal(Plain.Lbl_CreateDate.Font.Size * 1.5, Frm.Lbl_CreateDate.Font.Size, 2)
-                Assert.Equal(Plain.NUD_DispData.Width, Frm.NUD_DispData.Width)
+                Assert.Equal(Plain.NUD_DispData.Font.Size, Frm.NUD_DispData.Font.Size, 2)   ' docked: only its own font stays
             End Using
         End Using
     End Sub
