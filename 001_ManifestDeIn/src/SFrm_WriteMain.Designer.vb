@@ -128,6 +128,7 @@ Partial Class SFrm_WriteMain
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "SFrm_WriteMain"
+        Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Pnl_Code.ResumeLayout(False)
         Me.Pnl_Code.PerformLayout()

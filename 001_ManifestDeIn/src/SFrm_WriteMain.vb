@@ -11,7 +11,7 @@
 Public Class SFrm_WriteMain
 
 #Region "呼出し側が設定する項目"
-    '伝票入力から呼ばれた（タスクバーに出さない）
+    '伝票入力から呼ばれた（SFrm_Main が ShowDialog の前に True にする）
     Public CallDenpyouIn As Boolean = False
     '登録する台帳
     Public StartTableNo As NSDSystemTable.TableNo
@@ -45,7 +45,6 @@ Public Class SFrm_WriteMain
     Private Sub SFrm_WriteMain_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         Try
             If Me.Visible = False Then Exit Sub
-            Me.ShowInTaskbar = Not CallDenpyouIn
             If IntCls_TableNo <> CInt(StartTableNo) Then
                 InitControl(StartTableNo)
             End If
@@ -89,7 +88,7 @@ Public Class SFrm_WriteMain
             For IntRow As Integer = 0 To IntMax
                 Dim StrField As String = ClsPub_SystemTableWrite.GetTableFieldName(IntVal_TableNo, IntRow, CstIntCls_StyleNo)
                 Dim ClsItem As NSDSystemTableWrite.NSDTableItemInputInfo_Entry = Cls_TableWrite.Items(IntRow)
-                Dim StrItemName As String = ClsItem.Str_DispName
+                Dim StrItemName As String = ClsItem.Str_Name
                 If NSDIsNullOrEmpty(StrItemName) Then StrItemName = StrField
                 ' The code has its own box at the top and the use-kind is written as in use; rows
                 ' without a field of the record get no box.
@@ -130,6 +129,8 @@ Public Class SFrm_WriteMain
                 Pnl_Field.Controls.Add(Cls_FieldCtrl(IntRow))
                 IntTop += 26
             Next
+            '入力欄が収まる高さ（多い時はスクロール）
+            Me.ClientSize = New Size(Me.ClientSize.Width, Math.Min(Pnl_Code.Height + IntTop + 8 + Pnl_Button.Height, 720))
         Catch ex As Exception
 
         Finally

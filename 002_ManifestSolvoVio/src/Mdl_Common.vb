@@ -75,4 +75,75 @@ Public Module Mdl_Common
         Return SngResult
     End Function
 
+    '**************************************************************
+    '機能） ＸＭＬファイル読込（Mdl_SystemMain の設定ファイルと同じ手順・リトライ）
+    '
+    '返り値） 読み込んだ情報（ファイルがない・空・読めない時は Nothing）
+    '
+    Friend Function ReadXmlFile(ByVal StrVal_FileName As String, ByVal TypeVal As Type) As Object
+        Dim ObjRead As Object = Nothing
+        Try
+            If System.IO.File.Exists(StrVal_FileName) = True Then
+                Dim BlnWorkDo As Boolean = False
+                Dim LngRCount As Integer = 0
+                Do
+                    BlnWorkDo = False
+                    Dim serializer As New System.Xml.Serialization.XmlSerializer(TypeVal)
+                    Try
+                        Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                            If FS.Length Then
+                                ObjRead = serializer.Deserialize(FS)
+                            End If
+                            FS.Close()
+                        End Using
+                    Catch ex As Exception
+                        LngRCount += 1
+                        If LngRCount < IntPub_FileReadWriteRetryCount Then
+                            BlnWorkDo = True
+                            System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
+                        End If
+                    End Try
+                    serializer = Nothing
+                Loop While BlnWorkDo
+            End If
+        Catch ex As Exception
+
+        End Try
+        Return ObjRead
+    End Function
+
+    '**************************************************************
+    '機能） ＸＭＬファイル書込（フォルダがなければ作成する）
+    '
+    Friend Sub WriteXmlFile(ByVal StrVal_FileName As String, ByVal TypeVal As Type, ByVal ObjVal As Object)
+        Try
+            Dim StrFolder As String = System.IO.Path.GetDirectoryName(StrVal_FileName)
+            If String.IsNullOrEmpty(StrFolder) = False AndAlso System.IO.Directory.Exists(StrFolder) = False Then
+                System.IO.Directory.CreateDirectory(StrFolder)
+            End If
+
+            Dim BlnWorkDo As Boolean = False
+            Dim LngRCount As Integer = 0
+            Do
+                BlnWorkDo = False
+                Dim serializer As New System.Xml.Serialization.XmlSerializer(TypeVal)
+                Try
+                    Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Create)
+                        serializer.Serialize(FS, ObjVal)
+                        FS.Close()
+                    End Using
+                Catch ex As Exception
+                    LngRCount += 1
+                    If LngRCount < IntPub_FileReadWriteRetryCount Then
+                        BlnWorkDo = True
+                        System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
+                    End If
+                End Try
+                serializer = Nothing
+            Loop While BlnWorkDo
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
 End Module

@@ -163,14 +163,7 @@ Public Module Mdl_RegKey
                 StrFileName = System.IO.Path.Combine(DataFolderInfo.GetDataFolder(False), StrMdl_RegKeyFileName)
             End Using
 
-            If System.IO.File.Exists(StrFileName) = True Then
-                Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(NSD_RegKeyInfo))
-                Using FS As New System.IO.FileStream(StrFileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                    If FS.Length Then
-                        ClsResult = DirectCast(serializer.Deserialize(FS), NSD_RegKeyInfo)
-                    End If
-                End Using
-            End If
+            ClsResult = DirectCast(ReadXmlFile(StrFileName, GetType(NSD_RegKeyInfo)), NSD_RegKeyInfo)
         Catch ex As Exception
 
         End Try

@@ -67,13 +67,6 @@ Public Class NSDSystemTableWrite
         Public Str_InitValue As String = Nothing
         'カーソル移動の読み飛ばしグループ（-1:なし）
         Public Int_SkipGroupNo As Integer = -1
-
-        '項目名（Str_Name と同じ）
-        Public ReadOnly Property Str_DispName As String
-            Get
-                Return Str_Name
-            End Get
-        End Property
     End Class
 
     ''' <summary>GetTableFieldName が返す項目の情報</summary>

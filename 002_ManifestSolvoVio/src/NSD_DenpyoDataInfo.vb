@@ -322,61 +322,6 @@ Public Class NSD_DenpyoDataInfo
         Return System.IO.Path.Combine(StrVal_Folder, StrVal_FileName)
     End Function
 
-    'XMLファイルを読む（ファイルがない、空の場合は Nothing）
-    Private Function ReadXmlFile(ByVal StrVal_FileName As String, ByVal TypVal_Type As Type) As Object
-        Dim ObjResult As Object = Nothing
-        Dim BlnWorkDo As Boolean = False
-        Dim LngRCount As Integer = 0
-
-        If System.IO.File.Exists(StrVal_FileName) = False Then Return Nothing
-        Do
-            BlnWorkDo = False
-            Dim serializer As New System.Xml.Serialization.XmlSerializer(TypVal_Type)
-            Try
-                Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                    If FS.Length Then
-                        ObjResult = serializer.Deserialize(FS)
-                    End If
-                    FS.Close()
-                End Using
-            Catch ex As Exception
-                LngRCount += 1
-                If LngRCount < IntPub_FileReadWriteRetryCount Then
-                    BlnWorkDo = True
-                    System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
-                End If
-            End Try
-            serializer = Nothing
-        Loop While BlnWorkDo
-        Return ObjResult
-    End Function
-
-    'XMLファイルに書く（フォルダがなければ作成する）
-    Private Sub WriteXmlFile(ByVal StrVal_FileName As String, ByVal TypVal_Type As Type, ByVal ObjVal_Data As Object)
-        Dim BlnWorkDo As Boolean = False
-        Dim LngRCount As Integer = 0
-
-        If System.IO.Directory.Exists(System.IO.Path.GetDirectoryName(StrVal_FileName)) = False Then
-            System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(StrVal_FileName))
-        End If
-        Do
-            BlnWorkDo = False
-            Dim serializer As New System.Xml.Serialization.XmlSerializer(TypVal_Type)
-            Try
-                Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Create)
-                    serializer.Serialize(FS, ObjVal_Data)
-                    FS.Close()
-                End Using
-            Catch ex As Exception
-                LngRCount += 1
-                If LngRCount < IntPub_FileReadWriteRetryCount Then
-                    BlnWorkDo = True
-                    System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
-                End If
-            End Try
-            serializer = Nothing
-        Loop While BlnWorkDo
-    End Sub
 #End Region
 
 End Class

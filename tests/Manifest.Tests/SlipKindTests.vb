@@ -45,6 +45,7 @@ Public Class SlipKindTests
                                    Frm.GB_Manifest_IndustrialWaste_Construction_Relation_Waste, Frm.GB_Manifest_ClericalWastes}
 
             Assert.Equal(5, Frm.Cmb_DenpyouKind.Items.Count)
+            Assert.Equal(0, Frm.Cmb_DenpyouKind.SelectedIndex)          ' the start kind of the default settings
             For I As Integer = 0 To 4
                 Assert.Equal(I + 1, Kind(Frm, I).Int_Kind)
                 Assert.Same(GB(I), Kind(Frm, I).Cls_GB)
