@@ -5,7 +5,7 @@ Public Module Mdl_PgCommon
     '伝票データの自社伝票№のフィールド名
     Public StrPub_Field_Name_JisyaDenpyouNo As String = "Str_JisyaDenpyouNo"
     'ホームページのアドレス
-    Public StrPub_CYRIBEX_WebAddress As String = "http://www.vendor-site.example/"
+    Public StrPub_CYRIBEX_WebAddress As String = "http://www.vendor-site.example/products/"
     'コマンド実行中（終了時の確認をしない）
     Public BlnPub_Command_Run As Boolean = False
 

@@ -26,6 +26,7 @@ Public Class MenuDialogTests
                 Dlg.Cmb_PrintPattern.SelectedIndex = 3
                 Dlg.OK_Button.PerformClick()
             End Using
+            Frm.Cmb_SearchKeyName.SelectedIndex = 1
             Frm.Location = New Point(Frm.Left + 31, Frm.Top + 17)
             Dim PtMoved As Point = Frm.Location
             Frm.Close()
@@ -35,12 +36,13 @@ Public Class MenuDialogTests
             Assert.True(H.LoadCompleted)
             Assert.Equal(2, Frm.Cmb_DenpyouKind.SelectedIndex)
             Assert.Equal(3, Frm.Cmb_PrintPattern.SelectedIndex)
+            Assert.Equal(1, Frm.Cmb_SearchKeyName.SelectedIndex)
             Assert.Equal(PtMoved, Frm.Location)
         End Using
     End Sub
 
     <Fact>
-    Public Sub ColourDialogAndTextSizeMenu_AreWrittenToTheClientSettings()
+    Public Sub ColourDialogTextSizeAndScreenSizeMenus_AreWrittenToTheClientSettings()
         Using H As New MainFormHarness()
             Dim Frm As SFrm_Main = H.ShowMainForm()
             Assert.True(H.LoadCompleted)
@@ -54,6 +56,11 @@ Public Class MenuDialogTests
 
             Frm.TSMI_InputTxtSize_04.PerformClick()
             Assert.Equal(NSDTextBox.NSD_TEXT_INPUT_TEXT_SIZE.SIZE_03, ReadClientInfo(H).Cls_DispSize.Int_InputTextSize)
+
+            ' Yes to the change, No to the restart: the size is written for the next start.
+            H.Answer = Function(StrMsg, Buttons) If(StrMsg.Contains("再起動します。"), DialogResult.No, DialogResult.Yes)
+            Frm.TSMI_Size_Large.PerformClick()
+            Assert.Equal(NSDClass.NSD_ControlStateInfo.NSD_CONTROL_STATE_STYLE.STATE_LARGE, ReadClientInfo(H).Cls_DispSize.Int_DispSize)
         End Using
     End Sub
 
