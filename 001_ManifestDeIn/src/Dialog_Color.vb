@@ -8,7 +8,7 @@ Public Class Dialog_Color
     Private Lbl_Item(3) As Label
     Friend Btn_Color(3) As Button
     Friend WithEvents OK_Button As New Button
-    Private WithEvents Cancel_Button As New Button
+    Private Cancel_Button As New Button
 
     Public Sub New()
         Dim StrItemName() As String = {"入力中の背景色", "入力文字の色", "項目名の文字色", "変更項目の背景色"}

@@ -36,9 +36,7 @@ Public Class Dialog_PrnCoord
 
             '渡された一覧は配列の複写なので、レイアウトも複写してから変更する（キャンセル時に元が変わらないように）
             For IntCount As Integer = 0 To PrintLayOutInfoList.Length - 1
-                If PrintLayOutInfoList(IntCount) Is Nothing = False Then
-                    PrintLayOutInfoList(IntCount) = CType(PrintLayOutInfoList(IntCount).Clone, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
-                End If
+                PrintLayOutInfoList(IntCount) = CType(PrintLayOutInfoList(IntCount).Clone, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
             Next
 
             Cmb_PrintPattern.Items.Clear()

@@ -31,11 +31,7 @@ Public Class Dialog_SetPrinter
 
             '渡された一覧は配列の複写なので、項目も複写してから変更する（キャンセル時に元が変わらないように）
             For IntCount As Integer = 0 To PrintSettingInfoList.Length - 1
-                If PrintSettingInfoList(IntCount) Is Nothing Then
-                    PrintSettingInfoList(IntCount) = New NSDPrinterInfo.SettingInfo
-                Else
-                    PrintSettingInfoList(IntCount) = CType(PrintSettingInfoList(IntCount).Clone, NSDPrinterInfo.SettingInfo)
-                End If
+                PrintSettingInfoList(IntCount) = CType(PrintSettingInfoList(IntCount).Clone, NSDPrinterInfo.SettingInfo)
             Next
 
             'インストールされているプリンタ

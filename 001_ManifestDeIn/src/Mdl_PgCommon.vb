@@ -106,8 +106,9 @@ Public Module Mdl_PgCommon
     '
     '返り値） <フォルダ>\<StrVal_ClassName><StrVal_SubName>.Info
     '
-    '機能説明) BlnVal_AllClient が False ならクライアント用データフォルダ、True ならデータ用フォルダ。
-    '          フォルダが未設定ならユーザー別データフォルダ。
+    '引数） BlnVal_AllClient : 呼び出し側はすべて False（使わない）
+    '
+    '機能説明) クライアント用データフォルダ。フォルダが未設定ならユーザー別データフォルダ。
     '
     Public Function GetMyClassInfoFileName(ByVal StrVal_ClassName As String, ByVal StrVal_SubName As String, _
                                            ByVal BlnVal_AllClient As Boolean) As String
@@ -115,11 +116,7 @@ Public Module Mdl_PgCommon
         Try
             Dim StrFolder As String = Nothing
             If Mdl_Common.ClsPub_PgInfo Is Nothing = False Then
-                If BlnVal_AllClient = True Then
-                    StrFolder = Mdl_Common.ClsPub_PgInfo.Str_SystemDataFolder
-                Else
-                    StrFolder = Mdl_Common.ClsPub_PgInfo.Str_SystemClientDataFolder
-                End If
+                StrFolder = Mdl_Common.ClsPub_PgInfo.Str_SystemClientDataFolder
             End If
             If String.IsNullOrEmpty(StrFolder) = True OrElse System.IO.Directory.Exists(StrFolder) = False Then
                 StrFolder = GetAppDataFolder()

@@ -7,7 +7,7 @@ Public Class SFrm_About
     Private Lbl_Product As New Label
     Private Lbl_Version As New Label
     Private Lbl_Copyright As New Label
-    Private WithEvents Btn_OK As New Button
+    Private Btn_OK As New Button
 
     Public Sub New()
         Me.Text = "バージョン情報"

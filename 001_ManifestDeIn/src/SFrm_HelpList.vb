@@ -26,7 +26,7 @@ Public Class SFrm_HelpList
     Public SearchInfoNo As Integer = 0
     '複数選択
     Public MultiSelect As Boolean = False
-    'True：使用中（USE_OK）のレコードのみ　False：すべて
+    '使用区分で絞る（呼出し側はすべて False：すべてのレコードを並べる）
     Public UseKind As Boolean = False
     '入力文字サイズごとの文字幅の比（SFrm_Main.SngCls_FontRate）
     Public FontSizeRate As Single() = Nothing
@@ -44,10 +44,6 @@ Public Class SFrm_HelpList
 
     '今回の表示で結果を返したか（閉じる時に二重に返さない）
     Private BlnCls_ResultSet As Boolean = False
-
-    Public Sub New()
-        InitializeComponent()
-    End Sub
 
 #Region "表示"
     Private Sub SFrm_HelpList_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
@@ -111,15 +107,7 @@ Public Class SFrm_HelpList
             Dim IntInfoNo As Integer = SearchInfoNo
             If IntInfoNo < 0 OrElse IntInfoNo >= FileInfo.SearchInfo.Length Then IntInfoNo = 0
             Dim ClsSearchInfo As NSDDataFile.NSD_SEARCH_DATA_NAME_INFO = FileInfo.SearchInfo(IntInfoNo)
-            Dim ObjStartKey As Object = Nothing
-            Dim ObjEndKey As Object = Nothing
-            If UseKind = True Then
-                ' In-use master records carry the mark "10", so the range "10" up to "11" holds
-                ' exactly them.
-                ObjStartKey = GetKeyRange(ClsSearchInfo, NSDDataFile.NSD_DATA_USE_KIND.USE_OK)
-                ObjEndKey = GetKeyRange(ClsSearchInfo, NSDDataFile.NSD_DATA_USE_KIND.USE_STOP)
-            End If
-            Dim Cls_Argument As NSDDataFile.NSD_SEARCH_ARGUMENT_INFO = ClsPub_DataFile.GetArgumentInfo(FileInfo, IntInfoNo, 0, ObjStartKey, ClsSearchInfo, ObjEndKey, -1)
+            Dim Cls_Argument As NSDDataFile.NSD_SEARCH_ARGUMENT_INFO = ClsPub_DataFile.GetArgumentInfo(FileInfo, IntInfoNo, 0, Nothing, ClsSearchInfo, Nothing, -1)
             Dim IntGetStyle(ClsSearchInfo.FieldNames.Length - 1) As NSDDataFile.NSD_SEARCH_GET_STYLE
             For IntCnt As Integer = 0 To IntGetStyle.Length - 1
                 IntGetStyle(IntCnt) = NSDDataFile.NSD_SEARCH_GET_STYLE.GET_GT_EQUAL
@@ -176,18 +164,6 @@ Public Class SFrm_HelpList
             LV_List.EndUpdate()
         End Try
     End Sub
-
-    '使用区分マークだけの検索キー（項目ごと）
-    Private Function GetKeyRange(ByVal ClsVal_SearchInfo As NSDDataFile.NSD_SEARCH_DATA_NAME_INFO, ByVal IntVal_UseKind As NSDDataFile.NSD_DATA_USE_KIND) As Object
-        Dim ClsKeyFields As New NSDDataFile.NSD_SEARCH_KEY_FIELDS_INFO
-        ReDim ClsKeyFields.Item(ClsVal_SearchInfo.FieldNames.Length - 1)
-        For IntCnt As Integer = 0 To ClsKeyFields.Item.Length - 1
-            ClsKeyFields.Item(IntCnt) = New NSDDataFile.NSD_SEARCH_KEY_FIELD_INFO
-            ClsKeyFields.Item(IntCnt).FieldName = ClsVal_SearchInfo.FieldNames(IntCnt)
-            ClsKeyFields.Item(IntCnt).SearchData = New String() {CInt(IntVal_UseKind).ToString("00")}
-        Next
-        Return ClsPub_DataFile.SetDataClassSearchKeyData(FileInfo, ClsKeyFields)
-    End Function
 #End Region
 
 #Region "決定・取消"
@@ -217,11 +193,7 @@ Public Class SFrm_HelpList
 
     Private Sub SFrm_HelpList_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' A master list is kept for the next show: closed by the user while shown modeless,
-            ' it is only hidden. Closing without a choice answers Cancel.
-            If Me.Modal = False AndAlso e.CloseReason = CloseReason.UserClosing Then
-                e.Cancel = True
-            End If
+            ' Closing without a choice answers Cancel.
             If BlnCls_ResultSet = False AndAlso Me.Visible Then
                 SetResult(NSD_HELPLIST_RESULT_STYLE.Style_Cancel)
             End If
@@ -249,14 +221,10 @@ Public Class SFrm_HelpList
         End If
         BlnCls_ResultSet = True
 
-        If Me.Modal = True Then
-            If IntVal_Result = NSD_HELPLIST_RESULT_STYLE.Style_OK Then
-                Me.DialogResult = DialogResult.OK
-            Else
-                Me.DialogResult = DialogResult.Cancel
-            End If
+        If IntVal_Result = NSD_HELPLIST_RESULT_STYLE.Style_OK Then
+            Me.DialogResult = DialogResult.OK
         Else
-            Me.Hide()
+            Me.DialogResult = DialogResult.Cancel
         End If
         RaiseEvent Event_HelpListResult(Me, IntVal_Result)
     End Sub

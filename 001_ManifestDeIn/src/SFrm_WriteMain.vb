@@ -37,10 +37,6 @@ Public Class SFrm_WriteMain
     Private StrCls_ReadCode As String = Nothing
 #End Region
 
-    Public Sub New()
-        InitializeComponent()
-    End Sub
-
 #Region "表示"
     Private Sub SFrm_WriteMain_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         Try

@@ -5,6 +5,8 @@
 ''' </summary>
 Public NotInheritable Class SplashScreen1
 
+    Private BlnCls_HiddenByMessage As Boolean = False
+
     Public Sub SetInitMessage(ByVal StrVal_Message As String)
         Try
             ' The application framework shows the splash on its own thread.
@@ -19,9 +21,12 @@ Public NotInheritable Class SplashScreen1
                 Case "IMAGE ON"
                     Me.Pic_Image.Visible = True
                 Case "VISIBLE OFF"
+                    BlnCls_HiddenByMessage = Me.Visible
                     Me.Visible = False
                 Case "VISIBLE ON"
-                    Me.Visible = True
+                    ' Only a splash that "VISIBLE OFF" hid is shown again.
+                    If BlnCls_HiddenByMessage = True Then Me.Visible = True
+                    BlnCls_HiddenByMessage = False
                 Case Else
                     Me.Lbl_Message.Text = StrVal_Message
             End Select

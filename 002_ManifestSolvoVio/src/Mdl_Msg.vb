@@ -17,8 +17,7 @@ Public Module Mdl_Msg
     '
     '返り値） 押されたボタン
     '
-    '機能説明) ObjVal_Owner はオーナーウインドウ（IWin32Window）、ObjVal_Options は MessageBoxOptions。
-    '          どちらも Nothing なら指定しない。
+    '引数） ObjVal_Owner・ObjVal_Options : 呼び出し側はすべて Nothing（使わない）
     '
     Public Function NSDMsgBox(ByVal StrVal_Msg As String, ByVal IntVal_Buttons As MessageBoxButtons, ByVal ObjVal_Owner As Object, _
                               ByVal IntVal_Icon As MessageBoxIcon, ByVal IntVal_DefaultButton As MessageBoxDefaultButton, _
@@ -30,16 +29,7 @@ Public Module Mdl_Msg
                 Return FncPub_TestMsgAnswer(StrVal_Msg, IntVal_Buttons)
             End If
 
-            Dim IntOptions As MessageBoxOptions = 0
-            If ObjVal_Options Is Nothing = False Then
-                IntOptions = CType(ObjVal_Options, MessageBoxOptions)
-            End If
-
-            If TypeOf ObjVal_Owner Is IWin32Window Then
-                IntResult = MessageBox.Show(CType(ObjVal_Owner, IWin32Window), StrVal_Msg, StrPub_MsgAppTitleName, IntVal_Buttons, IntVal_Icon, IntVal_DefaultButton, IntOptions)
-            Else
-                IntResult = MessageBox.Show(StrVal_Msg, StrPub_MsgAppTitleName, IntVal_Buttons, IntVal_Icon, IntVal_DefaultButton, IntOptions)
-            End If
+            IntResult = MessageBox.Show(StrVal_Msg, StrPub_MsgAppTitleName, IntVal_Buttons, IntVal_Icon, IntVal_DefaultButton)
         Catch ex As Exception
 
         End Try

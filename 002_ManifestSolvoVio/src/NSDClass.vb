@@ -13,12 +13,8 @@ Partial Public Class NSDClass
             Try
                 If String.IsNullOrEmpty(StrVal_Value) = False Then
                     StrVal_Value = StrVal_Value.Trim
-                    If Boolean.TryParse(StrVal_Value, BlnResult) = False Then
-                        If IsNumeric(StrVal_Value) Then
-                            BlnResult = (CDec(StrVal_Value) <> 0)
-                        Else
-                            BlnResult = False
-                        End If
+                    If Boolean.TryParse(StrVal_Value, BlnResult) = False AndAlso IsNumeric(StrVal_Value) Then
+                        BlnResult = (CDec(StrVal_Value) <> 0)
                     End If
                 End If
             Catch ex As Exception

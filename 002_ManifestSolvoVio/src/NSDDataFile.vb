@@ -117,8 +117,6 @@ Public Class NSDDataFile
         Public FieldNames As String()
         Public SearchHelpDispInfo As NSDDataFile.NSD_SearchHelpDispInfo
 
-        Public Sub New()
-        End Sub
         Public Sub New(ByVal StrVal_Name As String, ByVal StrVal_FieldNames As String(), ByVal BlnVal_DispHelpList As Boolean)
             Name = StrVal_Name
             FieldNames = StrVal_FieldNames
@@ -145,8 +143,6 @@ Public Class NSDDataFile
     ''' <summary>検索の引数（GetArgumentInfo で作る）</summary>
     Public Class NSD_SEARCH_ARGUMENT_INFO
         Public FileInfo As NSDDataFile.NSD_DataFileInfo
-        Public SearchInfoNo As Integer
-        Public SearchInfo As NSDDataFile.NSD_SEARCH_DATA_NAME_INFO
         '開始キー（項目ごと）
         Public StartKey As String()
         '終了キー（項目ごと、Nothing：なし）。昇順ではこのキー未満、降順ではこのキー以上までを取得する
@@ -194,10 +190,9 @@ Public Class NSDDataFile
         Public Record As System.Xml.XmlElement
     End Class
 
-    '検索用：レコード№・使用区分・キー
+    '検索用：レコード№・キー
     Private Class NSD_KeyRecord
         Public Int64_RecodeNo As Long
-        Public Int_UseKind As Integer
         Public Str_Key As String()
     End Class
 #End Region
@@ -277,8 +272,6 @@ Public Class NSDDataFile
                                     ByVal ObjVal_EndKey As Object, ByVal IntVal_DetailIndex As Integer) As NSD_SEARCH_ARGUMENT_INFO
         Dim ClsArg As New NSD_SEARCH_ARGUMENT_INFO
         ClsArg.FileInfo = ClsVal_FileInfo
-        ClsArg.SearchInfoNo = IntVal_SearchInfoNo
-        ClsArg.SearchInfo = ClsVal_SearchInfo
         ClsArg.StartKey = TryCast(ObjVal_StartKey, String())
         ClsArg.EndKey = TryCast(ObjVal_EndKey, String())
         Return ClsArg
@@ -297,7 +290,6 @@ Public Class NSDDataFile
         ClsRef_SearchKey = Nothing
         Try
             ResetErr()
-            If ClsVal_SearchInfo Is Nothing Then ClsVal_SearchInfo = ClsVal_Argument.SearchInfo
 
             Dim BlnDescending As Boolean = False
             If IntVal_GetStyle Is Nothing = False AndAlso IntVal_GetStyle.Length <> 0 Then
@@ -363,14 +355,14 @@ Public Class NSDDataFile
         Return BlnResult
     End Function
 
-    ''' <summary>検索キー順で最初のレコード（使用区分 USE_UNKNOWN：すべて）</summary>
+    ''' <summary>検索キー順で最初のレコード</summary>
     Public Function GetFirstSearchKeyData(ByVal ClsVal_SearchInfo As NSD_SEARCH_DATA_NAME_INFO, ByVal IntVal_UseKind As NSD_DATA_USE_KIND, _
                                           ByVal IntVal_SearchInfoNo As Integer, ByVal ClsVal_FileInfo As NSD_DataFileInfo, _
                                           ByRef ClsRef_SearchKey As NSD_DATA_SearchKeyInfo) As Boolean
         Return GetSelectNoSearchKeyData(ClsVal_SearchInfo, IntVal_UseKind, IntVal_SearchInfoNo, ClsVal_FileInfo, 1, ClsRef_SearchKey)
     End Function
 
-    ''' <summary>検索キー順で最後のレコード（使用区分 USE_UNKNOWN：すべて）</summary>
+    ''' <summary>検索キー順で最後のレコード</summary>
     Public Function GetLastSearchKeyData(ByVal ClsVal_SearchInfo As NSD_SEARCH_DATA_NAME_INFO, ByVal IntVal_UseKind As NSD_DATA_USE_KIND, _
                                          ByVal IntVal_SearchInfoNo As Integer, ByVal ClsVal_FileInfo As NSD_DataFileInfo, _
                                          ByRef ClsRef_SearchKey As NSD_DATA_SearchKeyInfo) As Boolean
@@ -378,7 +370,7 @@ Public Class NSDDataFile
     End Function
 
     ''' <summary>
-    ''' 検索キー順で IntVal_DataNo 番目（1ベース、検索バーの番号と同じ）のレコード（使用区分 USE_UNKNOWN：すべて）。
+    ''' 検索キー順で IntVal_DataNo 番目（1ベース、検索バーの番号と同じ）のレコード（使用区分は未使用、呼出し側は USE_UNKNOWN）。
     ''' -1 は最後。範囲外は False。
     ''' </summary>
     Public Function GetSelectNoSearchKeyData(ByVal ClsVal_SearchInfo As NSD_SEARCH_DATA_NAME_INFO, ByVal IntVal_UseKind As NSD_DATA_USE_KIND, _
@@ -388,13 +380,7 @@ Public Class NSDDataFile
         ClsRef_SearchKey = Nothing
         Try
             ResetErr()
-            If ClsVal_SearchInfo Is Nothing Then ClsVal_SearchInfo = ClsVal_FileInfo.SearchInfo(IntVal_SearchInfoNo)
-            Dim Cls_List As New List(Of NSD_KeyRecord)
-            For Each ClsKey As NSD_KeyRecord In GetKeyRecords(ClsVal_FileInfo, ClsVal_SearchInfo)
-                If IntVal_UseKind = NSD_DATA_USE_KIND.USE_UNKNOWN OrElse ClsKey.Int_UseKind = IntVal_UseKind Then
-                    Cls_List.Add(ClsKey)
-                End If
-            Next
+            Dim Cls_List As List(Of NSD_KeyRecord) = GetKeyRecords(ClsVal_FileInfo, ClsVal_SearchInfo)
             SortKeyRecords(Cls_List)
             If IntVal_DataNo = -1 Then IntVal_DataNo = Cls_List.Count
             If IntVal_DataNo >= 1 AndAlso IntVal_DataNo <= Cls_List.Count Then
@@ -579,7 +565,7 @@ Public Class NSDDataFile
         Return BlnResult
     End Function
 
-    ''' <summary>レコードを削除する（使用区分 USE_UNKNOWN：区分を問わない、それ以外はその区分のレコードのみ）</summary>
+    ''' <summary>レコードを削除する（使用区分は未使用、呼出し側は USE_UNKNOWN）</summary>
     Public Function Delete_DataFile(ByVal IntVal_FileNo As Integer, ByVal Int64Val_RecodeNo As Long, ByVal IntVal_UseKind As NSD_DATA_USE_KIND) As Boolean
         Dim BlnResult As Boolean = False
         Try
@@ -588,10 +574,6 @@ Public Class NSDDataFile
             If System.IO.File.Exists(StrFile) = False Then Return False
             Using FS_Lock As System.IO.FileStream = OpenNextNoFile(IntVal_FileNo)
                 If FS_Lock Is Nothing Then Return False
-                If IntVal_UseKind <> NSD_DATA_USE_KIND.USE_UNKNOWN Then
-                    Dim ClsRec As NSD_DataRecordInfo = ReadRecordInfo(StrFile)
-                    If ClsRec Is Nothing OrElse ClsRec.UseKind <> IntVal_UseKind Then Return False
-                End If
                 System.IO.File.Delete(StrFile)
                 BlnResult = True
             End Using
@@ -736,7 +718,6 @@ Public Class NSDDataFile
             If ObjRecord Is Nothing Then Continue For
             Dim ClsKey As New NSD_KeyRecord
             ClsKey.Int64_RecodeNo = ClsRec.RecordNo
-            ClsKey.Int_UseKind = ClsRec.UseKind
             ReDim ClsKey.Str_Key(ClsVal_SearchInfo.FieldNames.Length - 1)
             Dim StrMark As String = ClsRec.UseKind.ToString("00")
             For IntCnt As Integer = 0 To ClsVal_SearchInfo.FieldNames.Length - 1
@@ -769,24 +750,7 @@ Public Class NSDDataFile
     End Function
 
     Private Function ReadRecordInfo(ByVal StrVal_FileName As String) As NSD_DataRecordInfo
-        Dim ClsRec As NSD_DataRecordInfo = Nothing
-        If System.IO.File.Exists(StrVal_FileName) = False Then Return Nothing
-        Dim LngRCount As Integer = 0
-        Do
-            Try
-                Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
-                    ClsRec = DirectCast(ClsShr_RecordInfoSerializer.Deserialize(FS), NSD_DataRecordInfo)
-                End Using
-                Exit Do
-            Catch ex As System.IO.FileNotFoundException
-                Exit Do
-            Catch ex As Exception
-                LngRCount += 1
-                If LngRCount >= IntPub_FileReadWriteRetryCount Then Exit Do
-                System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
-            End Try
-        Loop
-        Return ClsRec
+        Return TryCast(ReadXmlFile(StrVal_FileName, GetType(NSD_DataRecordInfo)), NSD_DataRecordInfo)
     End Function
 
     Private Function WriteRecordInfo(ByVal StrVal_FileName As String, ByVal ClsVal_Rec As NSD_DataRecordInfo) As Boolean

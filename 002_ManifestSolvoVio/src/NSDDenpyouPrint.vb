@@ -31,8 +31,6 @@ Public Class NSDDenpyouPrint
 
     '設定画面（印刷設定・レイアウト設定）を表示中 : 見本データを印字する
     Private BlnCls_SettingMode As Boolean = False
-    '印刷済みページ数（KeysList の何件目まで印刷したか）
-    Private IntCls_PrintPageCount As Integer = 0
 
     '**************************************************************
     '機能） 印刷するプリンタが設定されているか
@@ -65,10 +63,6 @@ Public Class NSDDenpyouPrint
     '
     Public Sub SetDenpyouName_PRunInfo(ByVal BlnVal_Setting As Boolean)
         BlnCls_SettingMode = BlnVal_Setting
-        If BlnVal_Setting = False Then
-            ClsCls_PreviewLayOutInfo = Nothing
-            IntCls_ImageIndex = 0
-        End If
     End Sub
 
     '**************************************************************
@@ -77,7 +71,7 @@ Public Class NSDDenpyouPrint
     '引数） ClsVal_DKind     : 印刷する伝票
     '       IntVal_PatternNo : 印刷パターン番号
     '
-    '機能説明) KeysList の伝票を、パターンのプリンタ・伝票の用紙サイズで印刷する。
+    '機能説明) KeysList の伝票（画面の伝票１件）を、パターンのプリンタ・伝票の用紙サイズで印刷する。
     '          ページの印字は伝票別の印刷ページ処理が行う（部数もそこで増やす）。
     '
     Public Sub DispDenpyou_Print(ByVal ClsVal_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo, ByVal IntVal_PatternNo As Integer)
@@ -90,7 +84,6 @@ Public Class NSDDenpyouPrint
 
             Using Doc As PrintDocument = GetPrintDocument(ClsVal_DKind.Cls_RunInfo, ClsVal_DKind.Cls_Printer_SettingInfoList(IntVal_PatternNo), _
                                                           ClsVal_DKind.Int_Instance_Event_PrintPreviewShow)
-                IntCls_PrintPageCount = 0
                 Doc.Print()
             End Using
         Catch ex As Exception
@@ -146,7 +139,7 @@ Public Class NSDDenpyouPrint
         Dim Doc As New PrintDocument
 
         Doc.DocumentName = ClsVal_RunInfo.Str_DenpyouPaperName
-        If ClsVal_Setting Is Nothing = False AndAlso String.IsNullOrEmpty(ClsVal_Setting.Str_PrinterName) = False Then
+        If String.IsNullOrEmpty(ClsVal_Setting.Str_PrinterName) = False Then
             Doc.PrinterSettings.PrinterName = ClsVal_Setting.Str_PrinterName
         End If
 
@@ -212,7 +205,6 @@ Public Class NSDDenpyouPrint
     '       BlnVal_PageCheck : PrintPage_Start の結果
     '
     '機能説明) 印字する項目の印字データを、位置・フォント・揃えに従って描く。
-    '          次の伝票があれば次のページを印刷する。
     '
     Public Sub PrintPage_End(ByVal sender As Object, ByVal e As PrintPageEventArgs, _
                              ByVal ClsVal_DKind As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo, ByVal BlnVal_PageCheck As Boolean)
@@ -234,12 +226,6 @@ Public Class NSDDenpyouPrint
                     End If
                 Next
             End With
-
-            '次の伝票
-            IntCls_PrintPageCount += 1
-            If BlnCls_SettingMode = False AndAlso KeysList Is Nothing = False AndAlso IntCls_PrintPageCount < KeysList.Count Then
-                e.HasMorePages = True
-            End If
         Catch ex As Exception
 
         End Try

@@ -23,7 +23,6 @@ Partial Public Class NSDManifest
     ''' 事務系一般廃棄物管理票
     ''' </summary>
     Partial Public Class NSDManifest_ClericalWastes
-        Implements IDisposable
 
         Private Const StrCstCls_MyName As String = "ManifestClericalWastes" '自クラス名称
 
@@ -91,7 +90,6 @@ Partial Public Class NSDManifest
             DischargeSeal               '検印(排出業者)
             Total_Company               '累計(社)
             Total_Kg                    '累計(Kg)
-            StartIndex = JisyaDenpyouNo
             MaxIndex = Total_Kg
         End Enum
 
@@ -100,7 +98,7 @@ Partial Public Class NSDManifest
         ''' </summary>
         Public Sub New()
             Try
-                If Cls_PrinterInfo Is Nothing Then Cls_PrinterInfo = New NSDClass.NSD_PrinterInfo
+                Cls_PrinterInfo = New NSDClass.NSD_PrinterInfo
                 Cls_PrinterInfo.SetInfomation(StrCstCls_MyName, True)
 
                 '伝票帳票スタイル情報セット - スタイル 5 がない場合
@@ -108,7 +106,7 @@ Partial Public Class NSDManifest
                     Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, 5, True)
                 End If
 
-                If Cls_DenpyoReadStructureInfo Is Nothing Then Cls_DenpyoReadStructureInfo = New NSDClass.NSD_DenpyoReadStructureInfo
+                Cls_DenpyoReadStructureInfo = New NSDClass.NSD_DenpyoReadStructureInfo
                 Cls_DenpyoReadStructureInfo.SetInfomation(StrCstCls_MyName, True)
             Catch ex As Exception
                 '失敗。何もしない
@@ -116,38 +114,21 @@ Partial Public Class NSDManifest
         End Sub
 
         ''' <summary>
-        ''' デストラクタ
-        ''' </summary>
-        Public Overridable Sub Dispose() Implements IDisposable.Dispose
-            Try
-                If Cls_PrinterInfo IsNot Nothing Then Cls_PrinterInfo = Nothing
-                If Cls_DenpyoReadStructureInfo IsNot Nothing Then Cls_DenpyoReadStructureInfo = Nothing
-            Catch ex As Exception
-            End Try
-        End Sub
-
-        ''' <summary>
         ''' プリンター情報 - 設定ファイルフォルダ
         ''' </summary>
-        Public Property PrinterInformationFolder() As String
+        Public ReadOnly Property PrinterInformationFolder() As String
             Get
                 Return Cls_PrinterInfo.InformationFolder
             End Get
-            Set(ByVal Value As String)
-                Cls_PrinterInfo.InformationFolder = Value
-            End Set
         End Property
 
         ''' <summary>
         ''' 伝票読込構造体情報 - 設定ファイルフォルダ
         ''' </summary>
-        Public Property DenpyoReadStructureInfoInformationFolder() As String
+        Public ReadOnly Property DenpyoReadStructureInfoInformationFolder() As String
             Get
                 Return Cls_DenpyoReadStructureInfo.StdInformationFolder
             End Get
-            Set(ByVal Value As String)
-                Cls_DenpyoReadStructureInfo.StdInformationFolder = Value
-            End Set
         End Property
 
         ''' <summary>

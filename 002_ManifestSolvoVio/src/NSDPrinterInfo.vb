@@ -1,7 +1,5 @@
 Option Explicit On
 
-Imports System.Xml.Serialization
-
 ''' <summary>
 ''' 伝票のプリンタ情報（印刷実行情報・プリンタ設定）と、印刷パターン毎の
 ''' 印字レイアウト・プリンタ設定ファイルの読込／書込
@@ -37,7 +35,7 @@ Public Class NSDPrinterInfo
         Public Sng_Preview_Margin_Top As Single()
         Public Sng_ImageRotate As Single()
         'この印刷実行情報を持つ伝票（NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo）
-        <XmlIgnore()> Public Obj_Info As Object
+        Public Obj_Info As Object
         '今回の印刷パターン番号
         Public Int_PatternNo As Integer
         '伝票イメージを印刷する
@@ -85,30 +83,20 @@ Public Class NSDPrinterInfo
             If BlnVal_Reset = True Then Exit Sub
 
             For Each IntIndex As Integer In GetIndexList(IntVal_Index, ClsRef_PPIList.Length)
-                Dim ClsPPI As NSDPrinterPrintInfo.NSD_P_LayoutInfo = Nothing
                 Dim ObjRead As Object = ReadXmlFile(GetFileName(StrVal_Folder, CstStrCls_LayOutFileName, IntIndex), GetType(NSDPrinterPrintInfo.NSD_P_LayoutInfo))
                 If ObjRead Is Nothing = False Then
-                    ClsPPI = DirectCast(ObjRead, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
-                    If ClsRef_InitPPI Is Nothing = False Then
-                        '初期レイアウトにしかない部分を補う
-                        If ClsPPI.Cls_AllFont Is Nothing Then
-                            ClsPPI.Cls_AllFont = DirectCast(ClsRef_InitPPI.Cls_AllFont.Clone, NSDClass.NSD_FontInfo.NSDFontInfo)
-                        End If
-                        If ClsRef_InitPPI.EntryItems Is Nothing = False Then
-                            Dim IntOldCount As Integer = 0
-                            If ClsPPI.EntryItems Is Nothing = False Then IntOldCount = ClsPPI.EntryItems.Length
-                            If IntOldCount < ClsRef_InitPPI.EntryItems.Length Then
-                                ReDim Preserve ClsPPI.EntryItems(ClsRef_InitPPI.EntryItems.Length - 1)
-                            End If
-                            For IntItem As Integer = 0 To ClsRef_InitPPI.EntryItems.Length - 1
-                                If ClsPPI.EntryItems(IntItem) Is Nothing AndAlso ClsRef_InitPPI.EntryItems(IntItem) Is Nothing = False Then
-                                    ClsPPI.EntryItems(IntItem) = DirectCast(ClsRef_InitPPI.EntryItems(IntItem).Clone, NSDPrinterPrintInfo.NSDPPI_ItemInfo)
-                                End If
-                            Next
-                        End If
+                    Dim ClsPPI As NSDPrinterPrintInfo.NSD_P_LayoutInfo = DirectCast(ObjRead, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
+                    '保存時より増えた項目を初期レイアウトから補う
+                    Dim IntOldCount As Integer = 0
+                    If ClsPPI.EntryItems Is Nothing = False Then IntOldCount = ClsPPI.EntryItems.Length
+                    If IntOldCount < ClsRef_InitPPI.EntryItems.Length Then
+                        ReDim Preserve ClsPPI.EntryItems(ClsRef_InitPPI.EntryItems.Length - 1)
+                        For IntItem As Integer = IntOldCount To ClsRef_InitPPI.EntryItems.Length - 1
+                            ClsPPI.EntryItems(IntItem) = DirectCast(ClsRef_InitPPI.EntryItems(IntItem).Clone, NSDPrinterPrintInfo.NSDPPI_ItemInfo)
+                        Next
                     End If
                     ClsRef_PPIList(IntIndex) = ClsPPI
-                ElseIf ClsRef_PPIList(IntIndex) Is Nothing AndAlso ClsRef_InitPPI Is Nothing = False Then
+                ElseIf ClsRef_PPIList(IntIndex) Is Nothing Then
                     'ファイルがなく、レイアウトもない場合は初期レイアウト
                     ClsRef_PPIList(IntIndex) = DirectCast(ClsRef_InitPPI.Clone, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
                 End If

@@ -109,7 +109,8 @@ Partial Public Class NSDSystemTable
     '**************************************************************
     Public Class NSDDenpyouNo_Info
         '採番様式（NSDDataFile.NSD_DENPYOU_NO_STYLE、下位16ビットは入力時の0埋め桁の区分）
-        Public Int_DenpyoNoStyle As Integer = 0
+        'DenpyouNoInfo.NSD がない時は８桁の通し番号（番号の並びと検索キーの並びが合う）
+        Public Int_DenpyoNoStyle As Integer = NSDDataFile.NSD_DENPYOU_NO_STYLE.STYLE_NO
         '年月で採番する時の日付項目（Str_YmdFieldName の番号、-1:なし）
         Public Int_YmdFieldNo As Integer = -1
         '日付項目のレコードフィールド名（全伝票種類とも交付日）

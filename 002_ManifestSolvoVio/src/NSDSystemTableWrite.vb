@@ -220,21 +220,15 @@ Public Class NSDSystemTableWrite
 
 #Region "項目表の作成"
     '**************************************************************
-    '機能） 項目表を作成する（SFrm_Main.8.vb の起動時に (Nothing, -1, -1) で全部）
-    '引数） ObjVal_Owner    : 未使用
-    '       IntVal_TableNo  : 台帳番号（-1:全台帳）
-    '       IntVal_KindNo   : 伝票種類（-1:全種類）
+    '機能） 全台帳・全伝票種類の項目表を作成する
+    '引数） 未使用（SFrm_Main.8.vb の起動時に (Nothing, -1, -1)）
     '**************************************************************
     Public Sub Init_InputInfo(ByVal ObjVal_Owner As Object, ByVal IntVal_TableNo As Integer, ByVal IntVal_KindNo As Integer)
         Try
-            If Cls_InputInfo Is Nothing Then
-                ReDim Cls_InputInfo(NSDSystemTable.TableNo.Tbl_MAX - 1, CstIntCls_DenpyouStyleMax)
-                ReDim Cls_CtrlIndex(NSDSystemTable.TableNo.Tbl_MAX - 1, CstIntCls_DenpyouStyleMax)
-            End If
+            ReDim Cls_InputInfo(NSDSystemTable.TableNo.Tbl_MAX - 1, CstIntCls_DenpyouStyleMax)
+            ReDim Cls_CtrlIndex(NSDSystemTable.TableNo.Tbl_MAX - 1, CstIntCls_DenpyouStyleMax)
             For IntTable As Integer = 0 To NSDSystemTable.TableNo.Tbl_MAX - 1
-                If IntVal_TableNo <> -1 AndAlso IntVal_TableNo <> IntTable Then Continue For
                 For IntStyle As Integer = 0 To CstIntCls_DenpyouStyleMax
-                    If IntVal_KindNo <> -1 AndAlso IntVal_KindNo <> IntStyle Then Continue For
                     Dim ClsList As ArrayList = GetTableItemList(CType(IntTable, NSDSystemTable.TableNo), IntStyle)
                     If ClsList Is Nothing Then Continue For
 
@@ -264,20 +258,13 @@ Public Class NSDSystemTableWrite
     End Sub
 
     '**************************************************************
-    '機能） 伝票のカーソル移動順を作成する（項目表の作成後）
-    '引数） ObjVal_Owner    : 未使用
-    '       IntVal_KindNo   : 伝票種類（-1:全種類）
-    '       BlnVal_Reset    : 作成済みでも作り直す
+    '機能） 全伝票種類のカーソル移動順を作成する（項目表の作成後）
+    '引数） 未使用（SFrm_Main.8.vb の起動時に (Nothing, -1, False)）
     '**************************************************************
     Public Sub Init_DenpyouMoveInfo(ByVal ObjVal_Owner As Object, ByVal IntVal_KindNo As Integer, ByVal BlnVal_Reset As Boolean)
         Try
-            If Cls_MoveInfo Is Nothing Then
-                ReDim Cls_MoveInfo(CstIntCls_DenpyouStyleMax)
-            End If
+            ReDim Cls_MoveInfo(CstIntCls_DenpyouStyleMax)
             For IntStyle As Integer = 1 To CstIntCls_DenpyouStyleMax
-                If IntVal_KindNo <> -1 AndAlso IntVal_KindNo <> IntStyle Then Continue For
-                If Cls_MoveInfo(IntStyle) IsNot Nothing AndAlso BlnVal_Reset = False Then Continue For
-
                 Dim IntLast As Integer = GetTableFieldMaxCount(NSDSystemTable.TableNo.Tbl_Denpyou, IntStyle, NSD_MAX_INDEX_STYLE.Style_All)
                 Dim ClsList As New ArrayList
                 Select Case IntStyle

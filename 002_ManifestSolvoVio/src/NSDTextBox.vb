@@ -13,10 +13,8 @@ Public Class NSDTextBox
     Public Enum INPUT_STRING
         ''' <summary>すべて</summary>
         ALL = 0
-        ''' <summary>数字のみ</summary>
-        Number = 1
         ''' <summary>数字のみ（未入力でフォーカスを失うと 0）</summary>
-        Number_Null_Equal_Zero = 2
+        Number_Null_Equal_Zero = 1
     End Enum
 
     ''' <summary>入力値で他のテキストボックスを変更する種類</summary>
@@ -369,7 +367,7 @@ Public Class NSDTextBox
             If CmbCls_ComboBox IsNot Nothing AndAlso SelectKeyCodes IsNot Nothing Then
                 '選択キー以外は入力しない（選択キーは KeyDown で処理済み）
                 e.Handled = True
-            ElseIf InputString = INPUT_STRING.Number OrElse InputString = INPUT_STRING.Number_Null_Equal_Zero Then
+            ElseIf InputString = INPUT_STRING.Number_Null_Equal_Zero Then
                 If e.KeyChar < "0"c OrElse e.KeyChar > "9"c Then e.Handled = True
             End If
         Catch ex As Exception

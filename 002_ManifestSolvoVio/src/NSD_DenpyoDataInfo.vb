@@ -5,9 +5,7 @@ Public Class NSD_DenpyoDataInfo
 
     '読取データ構造の設定ファイル名（伝票クラスごとのフォルダに格納）
     Private Const StrCstCls_ReadDataFileName As String = "DenpyouReadData.NSD"
-    Private Const StrCstCls_ReadDataInitFileName As String = "DenpyouReadData_Init.NSD"
     Private Const StrCstCls_ReadDataFileInfoFileName As String = "DenpyouReadDataFile.NSD"
-    Private Const StrCstCls_ReadDataFileInfoInitFileName As String = "DenpyouReadDataFile_Init.NSD"
     '設定ファイル名一覧
     Private Const StrCstCls_SettingFileListFileName As String = "DenpyouSettingFileList.NSD"
 
@@ -203,7 +201,7 @@ Public Class NSD_DenpyoDataInfo
     '機能説明)フォルダの設定ファイルを読み、ClsRef_ReadDataInfo の項目に重ねる。
     '         項目数は ClsRef_ReadDataInfo のまま（フィールド表の項目数）。
     '         BlnVal_Reset が True（リセット起動）の場合は読まない。
-    '         BlnVal_InitInfo が True の場合は初期画面用のファイル。
+    '         BlnVal_InitInfo は未使用（呼出し側は False）。
     '
     Public Sub ReadInfo_DenpyouReadData(ByVal StrVal_Folder As String, ByRef ClsRef_ReadDataInfo As NSD_Denpyo_ReadData_Info, _
                                         ByVal BlnVal_Reset As Boolean, ByVal BlnVal_InitInfo As Boolean)
@@ -211,8 +209,7 @@ Public Class NSD_DenpyoDataInfo
         Dim IntCount As Integer
         Try
             If BlnVal_Reset = True Then Exit Sub
-            ClsWork = ReadXmlFile(GetFileName(StrVal_Folder, If(BlnVal_InitInfo, StrCstCls_ReadDataInitFileName, StrCstCls_ReadDataFileName)), _
-                                  GetType(NSD_Denpyo_ReadData_Info))
+            ClsWork = ReadXmlFile(GetFileName(StrVal_Folder, StrCstCls_ReadDataFileName), GetType(NSD_Denpyo_ReadData_Info))
             If ClsWork Is Nothing Then Exit Sub
 
             If ClsRef_ReadDataInfo Is Nothing OrElse ClsRef_ReadDataInfo.Cls_Csv_Info Is Nothing _
@@ -245,8 +242,7 @@ Public Class NSD_DenpyoDataInfo
     '
     Public Sub WriteInfo_DenpyouReadData(ByVal StrVal_Folder As String, ByVal ClsVal_ReadDataInfo As NSD_Denpyo_ReadData_Info, ByVal BlnVal_InitInfo As Boolean)
         Try
-            WriteXmlFile(GetFileName(StrVal_Folder, If(BlnVal_InitInfo, StrCstCls_ReadDataInitFileName, StrCstCls_ReadDataFileName)), _
-                         GetType(NSD_Denpyo_ReadData_Info), ClsVal_ReadDataInfo)
+            WriteXmlFile(GetFileName(StrVal_Folder, StrCstCls_ReadDataFileName), GetType(NSD_Denpyo_ReadData_Info), ClsVal_ReadDataInfo)
         Catch ex As Exception
 
         End Try
@@ -256,14 +252,14 @@ Public Class NSD_DenpyoDataInfo
     '機能） 伝票データ読取ファイル情報読込
     '
     '機能説明)ファイルがない場合、リセット起動の場合は ClsRef_FileInfo をそのままにする。
-    '         BlnVal_InitInfo が True の場合は初期画面用のファイル。
+    '         BlnVal_InitInfo は未使用（呼出し側は False）。
     '
     Public Sub ReadInfo_DenpyouReadDataFileInfo(ByVal StrVal_Folder As String, ByRef ClsRef_FileInfo As NSD_Denpyou_ReadDataFile_Info, _
                                                 ByVal BlnVal_Reset As Boolean, ByVal BlnVal_InitInfo As Boolean)
         Dim ClsWork As NSD_Denpyou_ReadDataFile_Info
         Try
             If BlnVal_Reset = True Then Exit Sub
-            ClsWork = ReadXmlFile(GetFileName(StrVal_Folder, If(BlnVal_InitInfo, StrCstCls_ReadDataFileInfoInitFileName, StrCstCls_ReadDataFileInfoFileName)), GetType(NSD_Denpyou_ReadDataFile_Info))
+            ClsWork = ReadXmlFile(GetFileName(StrVal_Folder, StrCstCls_ReadDataFileInfoFileName), GetType(NSD_Denpyou_ReadDataFile_Info))
             If ClsWork Is Nothing = False Then
                 ClsRef_FileInfo = ClsWork
             End If
@@ -277,7 +273,7 @@ Public Class NSD_DenpyoDataInfo
     '
     Public Sub WriteInfo_DenpyouReadDataFileInfo(ByVal StrVal_Folder As String, ByVal ClsVal_FileInfo As NSD_Denpyou_ReadDataFile_Info, ByVal BlnVal_InitInfo As Boolean)
         Try
-            WriteXmlFile(GetFileName(StrVal_Folder, If(BlnVal_InitInfo, StrCstCls_ReadDataFileInfoInitFileName, StrCstCls_ReadDataFileInfoFileName)), GetType(NSD_Denpyou_ReadDataFile_Info), ClsVal_FileInfo)
+            WriteXmlFile(GetFileName(StrVal_Folder, StrCstCls_ReadDataFileInfoFileName), GetType(NSD_Denpyou_ReadDataFile_Info), ClsVal_FileInfo)
         Catch ex As Exception
 
         End Try

@@ -170,7 +170,7 @@ Public Class ControlFormTests
         Return Frm
     End Function
 
-    ''' <summary>Control → record (created, typed fields) → cleared screen → record → control, for every kind.</summary>
+    ''' <summary>Every kind's screen has a control in each slot; control → record (created, typed fields) → cleared screen → record → control.</summary>
     <Fact>
     Public Sub SlipControls_CopyToARecordOfEachKind_AndBack_WithTheFieldTypes()
         Using H As New MainFormHarness()
@@ -187,6 +187,18 @@ Public Class ControlFormTests
                 Dim IntStyle As Integer = IntKind + 1
                 Dim Inputs As NSDSystemTableWrite.NSDTableItemInputInfo = Mdl_Common.ClsPub_SystemTableWrite(Tbl, IntStyle)
                 Dim Slots As NSDSystemTableWrite.NSDTableItemIndexInfo = Mdl_Common.ClsPub_SystemTableWrite.TableCtrlIndex(Tbl, IntStyle)
+
+                ' InitControl_* wraps a designer control in every slot (a row whose kind disagrees with the screen's Case stops the build there).
+                Dim IntTexts As Integer = Mdl_Common.ClsPub_SystemTableWrite.GetTableFieldMaxCount(Tbl, IntStyle, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_TextBoxCount)
+                Dim IntChecks As Integer = Mdl_Common.ClsPub_SystemTableWrite.GetTableFieldMaxCount(Tbl, IntStyle, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_CheckBoxCount)
+                Assert.Equal(IntTexts, K.Cls_TextBox.Length)
+                Assert.True(K.Cls_TextBox.All(Function(T) T IsNot Nothing AndAlso T.SetTextBox IsNot Nothing), "style " & IntStyle & ": text box slot without a control")
+                If IntChecks > 0 Then
+                    Assert.Equal(IntChecks, K.Cls_CheckBox.Length)
+                    Assert.True(K.Cls_CheckBox.All(Function(C) C IsNot Nothing AndAlso C.SetCheckBox IsNot Nothing), "style " & IntStyle & ": check box slot without a control")
+                End If
+                Assert.Same(Frm.Txt_JisyaDenpyouNo, K.Cls_TextBox(K.IntCls_JisyaDenpyouNo_TextBoxIndex).SetTextBox)
+                Assert.Equal(IntTexts + IntChecks, K.Cls_CtrlList.Count)
 
                 ' Fill every control with a value of its field's type.
                 Dim Fields(Inputs.Items.Length - 1) As FieldInfo

@@ -112,7 +112,7 @@ Public Class DataFileTests
                 C("Txt_DOP_EName").Text = "事業者" & IntCnt
                 Click("Btn_Write")
             Next
-            Assert.Contains("登録しました。" & vbCrLf & vbCrLf & "自社伝票№：3", H.Messages)
+            Assert.Contains("登録しました。" & vbCrLf & vbCrLf & "自社伝票№：00000003", H.Messages)
             Assert.Equal("/3", C("Lbl_MaxDataCount").Text)
             Click("Btn_FirstData")
             Assert.Equal("事業者1", C("Txt_DOP_EName").Text)
@@ -120,12 +120,27 @@ Public Class DataFileTests
             Assert.Equal("事業者2", C("Txt_DOP_EName").Text)
             Click("Btn_LastData")
             Assert.Equal("事業者3", C("Txt_DOP_EName").Text)
-            Assert.Equal("3", C("Txt_JisyaDenpyouNo").Text)
-            Assert.True(CBool(GetType(SFrm_Main).GetMethod("GetSearchOneDataNo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Frm, New Object() {"2"})))
+            Assert.Equal("00000003", C("Txt_JisyaDenpyouNo").Text)
 
-            '検索バー：伝票№ 2 以上 → 2件、1件目を表示
+            '新規で伝票№を入力して Enter → その伝票（見つからずに一覧が開いたら閉じる）
+            Click("Btn_New")
+            C("Txt_JisyaDenpyouNo").Focus()
+            H.Pump(30)
+            C("Txt_JisyaDenpyouNo").Text = "1"
+            Using TmrList As New Timer With {.Interval = 200}
+                AddHandler TmrList.Tick, Sub() Application.OpenForms.OfType(Of SFrm_HelpList)().Where(Function(F) F.Visible).ToList().ForEach(Sub(F) F.Close())
+                TmrList.Start()
+                ControlTests.Press(C("Txt_JisyaDenpyouNo"), Keys.Enter)
+                H.Pump(100)
+            End Using
+            Assert.Equal("00000001", C("Txt_JisyaDenpyouNo").Text)
+            Assert.Equal("事業者1", C("Txt_DOP_EName").Text)
+
+            '検索バー：伝票№ 2 以上で Enter → 2件、1件目を表示
+            C("Txt_Search01").Focus()
+            H.Pump(30)
             C("Txt_Search01").Text = "2"
-            GetType(SFrm_Main).GetMethod("GetSearchDataList", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Frm, Nothing)
+            ControlTests.Press(C("Txt_Search01"), Keys.Enter)
             H.Pump(100)
             Assert.Equal("/2", C("Lbl_MaxDataCount").Text)
             Assert.Equal("事業者2", C("Txt_DOP_EName").Text)

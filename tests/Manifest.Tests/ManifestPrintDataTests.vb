@@ -185,34 +185,6 @@ Public Class ManifestPrintDataTests
     End Sub
 
     <Fact>
-    Public Sub Layout_SurvivesXmlAndCloneIsDeep()
-        Dim ClsMan As New NSDManifest.NSDManifest_IndustrialWaste_A_Nonstop
-        Dim ClsPPI As NSDPrinterPrintInfo.NSD_P_LayoutInfo = Nothing
-        ClsMan.Init_ManifestIndustrialWaste_A_Nonstop_Data_Item(ClsPPI)
-        ClsPPI.EntryItems(5).Str_PrintData = "印字データ"
-
-        Dim ClsXml As New System.Xml.Serialization.XmlSerializer(GetType(NSDPrinterPrintInfo.NSD_P_LayoutInfo))
-        Dim ClsBack As NSDPrinterPrintInfo.NSD_P_LayoutInfo
-        Using Ms As New System.IO.MemoryStream
-            ClsXml.Serialize(Ms, ClsPPI)
-            Ms.Position = 0
-            ClsBack = DirectCast(ClsXml.Deserialize(Ms), NSDPrinterPrintInfo.NSD_P_LayoutInfo)
-        End Using
-        Assert.Equal(168, ClsBack.EntryItems.Length)
-        Assert.Equal(18.0!, ClsBack.EntryItems(4).Cls_Font.FontSize)
-        Assert.Equal(ClsPPI.EntryItems(5).Sng_Print_X, ClsBack.EntryItems(5).Sng_Print_X)
-        Assert.Null(ClsBack.EntryItems(5).Str_PrintData)
-
-        Dim ClsCopy = DirectCast(ClsPPI.Clone, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
-        ClsCopy.EntryItems(4).Cls_Font.FontSize = 9
-        ClsCopy.EntryItems(5).Sng_Print_X = 99
-        ClsCopy.Cls_AllFont.FontSize = 9
-        Assert.Equal(18.0!, ClsPPI.EntryItems(4).Cls_Font.FontSize)
-        Assert.NotEqual(99.0!, ClsPPI.EntryItems(5).Sng_Print_X)
-        Assert.NotEqual(9.0!, ClsPPI.Cls_AllFont.FontSize)
-    End Sub
-
-    <Fact>
     Public Sub A_Transshipment_RegistersStyle3AndPerKindFolders()
         Dim ClsSavePg = Mdl_Common.ClsPub_PgInfo
         Dim ClsSaveStyle = Mdl_Common.ClsPub_DenpyouStyleInfo

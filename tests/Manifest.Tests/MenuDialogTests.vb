@@ -64,4 +64,26 @@ Public Class MenuDialogTests
         End Using
     End Sub
 
+    ''' <summary>J26: ヘルプ > バージョン情報 shows the program's version in a modal box.</summary>
+    <Fact>
+    Public Sub VersionMenu_ShowsTheProgramsVersion()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = H.ShowMainForm()
+            Assert.True(H.LoadCompleted)
+            Dim StrShown As String = Nothing
+            Using Tmr As New Timer With {.Interval = 50}
+                AddHandler Tmr.Tick, Sub()
+                                         Dim Dlg As SFrm_About = Application.OpenForms.OfType(Of SFrm_About)().FirstOrDefault(Function(F) F.Visible)
+                                         If Dlg Is Nothing Then Exit Sub
+                                         Tmr.Stop()
+                                         StrShown = String.Join(" ", Dlg.Controls.OfType(Of Label)().Select(Function(L) L.Text))
+                                         Dlg.Close()
+                                     End Sub
+                Tmr.Start()
+                Frm.ToolStripMenuItem2.PerformClick()
+            End Using
+            Assert.Contains("Version " & GetType(SFrm_Main).Assembly.GetName().Version.ToString(), StrShown)
+        End Using
+    End Sub
+
 End Class

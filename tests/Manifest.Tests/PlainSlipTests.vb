@@ -75,7 +75,7 @@ Public Class PlainSlipTests
             H.Pump(100)
             Frm.Btn_FirstData.PerformClick()
             H.Pump(100)
-            Assert.Equal("1", Frm.Txt_JisyaDenpyouNo.Text)
+            Assert.Equal("00000001", Frm.Txt_JisyaDenpyouNo.Text)
             Assert.False(Frm.Btn_Write.Enabled)
 
             ShowTabOf(H, Frm.Chk_IndustrialWaste_Kind1_1)

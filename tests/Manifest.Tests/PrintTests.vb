@@ -244,17 +244,25 @@ Public Class PrintTests
     Public Sub PrinterInfo_ReadRules_ResetKeepsTheLayout_MissingFileKeepsIt_ShortFileIsFilledFromTheInitialLayout()
         Dim StrFolder As String = Path.Combine(Path.GetTempPath(), "PrintTests_" & Guid.NewGuid().ToString("N"))
         Try
-            Dim ClsMan As New NSDManifest.NSDManifest_Wastes
+            Dim ClsMan As New NSDManifest.NSDManifest_IndustrialWaste_A_Nonstop
             Dim ClsInit As NSDPrinterPrintInfo.NSD_P_LayoutInfo = Nothing
-            ClsMan.Init_ManifestWastes_Item(ClsInit)
+            ClsMan.Init_ManifestIndustrialWaste_A_Nonstop_Data_Item(ClsInit)
             Dim ClsList(10) As NSDPrinterPrintInfo.NSD_P_LayoutInfo
             Dim ClsSet(10) As NSDPrinterInfo.SettingInfo
             For I As Integer = 0 To 10
                 ClsList(I) = CType(ClsInit.Clone, NSDPrinterPrintInfo.NSD_P_LayoutInfo)
                 ClsSet(I) = New NSDPrinterInfo.SettingInfo With {.Str_PrinterName = "P" & I}
             Next
-            '保存したのは項目が少ない古いレイアウト（パターン 4 だけ）
-            ClsList(4).EntryItems(1).Sng_Print_X = 55
+            '保存したのは項目が少ない古いレイアウト（パターン 4 だけ）。複写は項目とフォントまで別物
+            With ClsList(4)
+                .EntryItems(1).Sng_Print_X = 55
+                .EntryItems(4).Cls_Font.FontSize = 9
+                .Cls_AllFont.FontSize = 9
+                .EntryItems(5).Str_PrintData = "印字データ"
+            End With
+            Assert.NotEqual(55.0!, ClsInit.EntryItems(1).Sng_Print_X)
+            Assert.Equal(18.0!, ClsInit.EntryItems(4).Cls_Font.FontSize)
+            Assert.NotEqual(9.0!, ClsInit.Cls_AllFont.FontSize)
             ReDim Preserve ClsList(4).EntryItems(9)
             Dim ClsPrn As New NSDPrinterInfo
             ClsPrn.WriteInfo_PrinterLayOut(StrFolder, 4, ClsList)
@@ -271,6 +279,8 @@ Public Class PrintTests
             ClsPrn.ReadInfo_PrinterLayOut(StrFolder, -1, ClsRead, ClsInit, False)
             ClsPrn.ReadInfo_PrinterSetting(StrFolder, -1, ClsReadSet, False)
             Assert.Equal(55.0!, ClsRead(4).EntryItems(1).Sng_Print_X)
+            Assert.Equal(9.0!, ClsRead(4).EntryItems(4).Cls_Font.FontSize)
+            Assert.Null(ClsRead(4).EntryItems(5).Str_PrintData)
             Assert.Equal(ClsInit.EntryItems.Length, ClsRead(4).EntryItems.Length)
             Assert.Equal(ClsInit.EntryItems(60).Str_ItemName, ClsRead(4).EntryItems(60).Str_ItemName)
             Assert.Same(ClsList(5), ClsRead(5))

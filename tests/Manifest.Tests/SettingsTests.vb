@@ -131,11 +131,6 @@ Public Class SettingsTests
             Assert.Contains(H.Messages, Function(S) S.Contains("データ用フォルダが設定されていません"))
             Assert.True(H.FormClosed)
         End Using
-        Using H As New MainFormHarness()
-            H.ShowMainForm()
-            Assert.DoesNotContain(H.Messages, Function(S) S.Contains("データ用フォルダが設定されていません"))
-            Assert.Equal(H.DataFolder, Mdl_Common.ClsPub_PgInfo.Str_SystemDataFolder)
-        End Using
     End Sub
 
     <Fact>

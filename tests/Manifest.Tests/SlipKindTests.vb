@@ -119,6 +119,29 @@ Public Class SlipKindTests
         End Using
     End Sub
 
+    ''' <summary>J2: a new A slip takes the field table's 旧/新様式, and switching it swaps the form's check boxes.</summary>
+    <Fact>
+    Public Sub ASlipVariant_NewSlipTakesTheInitialValue_AndSwitchingSwapsTheCheckBoxes()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = LoadedForm(H)
+            Frm.Cmb_DenpyouKind.SelectedIndex = 1
+            H.Pump(50)
+            Dim IntInit As Integer = CInt(Mdl_Common.ClsPub_SystemTableWrite(NSDSystemTable.TableNo.Tbl_Denpyou, 2).Items(145).Str_InitValue)
+            Frm.Cmb_DKind.SelectedIndex = 1 - IntInit
+            Frm.Btn_New.PerformClick()
+            H.Pump(50)
+            Assert.Equal(IntInit, Frm.Cmb_DKind.SelectedIndex)
+
+            For IntVariant As Integer = 0 To 1
+                Frm.Cmb_DKind.SelectedIndex = IntVariant
+                Assert.Equal(IntVariant = 0, Frm.Chk_IndustrialWaste_Kind2_19.Enabled)
+                Assert.Equal(IntVariant = 0, Frm.Txt_Nonstop_20.Enabled)
+                Assert.Equal(IntVariant = 1, Frm.Chk_IndustrialWaste_Kind2_7440.Enabled)
+                Assert.Equal(IntVariant = 1, Frm.Chk_IndustrialWaste_Kind3_1.Enabled)
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub StoredReadData_IsLaidOverTheFieldTableItems_AndNotReadOnResetStart()
         Dim StrFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "SlipKindTests_" & Guid.NewGuid().ToString("N"))

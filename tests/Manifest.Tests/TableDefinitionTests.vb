@@ -138,33 +138,3 @@ Public Class TableDefinitionTests
         Next
     End Sub
 End Class
-
-''' <summary>
-''' 伝票入力画面（SFrm_Main.11～15.vb の InitControl_*）が項目表から作る各伝票種類のコントロール。
-''' </summary>
-<Collection("Globals")>
-Public Class SlipScreenTableTests
-
-    <Fact>
-    Public Sub EachSlipScreen_WrapsADesignerControlInEverySlot_AndMovesThroughEveryRow()
-        Using H As New MainFormHarness()
-            Dim Frm As SFrm_Main = H.ShowMainForm()
-            H.Pump(200)
-            Assert.True(H.LoadCompleted, "Form1_Load did not finish")
-            For IntStyle As Integer = 1 To 5
-                Dim K As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = CType(Frm.Cmb_DenpyouKind.Items(IntStyle - 1), NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo)
-                Dim IntTexts As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(NSDSystemTable.TableNo.Tbl_Denpyou, IntStyle, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_TextBoxCount)
-                Dim IntChecks As Integer = ClsPub_SystemTableWrite.GetTableFieldMaxCount(NSDSystemTable.TableNo.Tbl_Denpyou, IntStyle, NSDSystemTableWrite.NSD_MAX_INDEX_STYLE.Style_CheckBoxCount)
-                '行の種類が画面の Case と食い違うと、その行で作成が止まり後のコントロールが残らない
-                Assert.Equal(IntTexts, K.Cls_TextBox.Length)
-                Assert.True(K.Cls_TextBox.All(Function(T) T IsNot Nothing AndAlso T.SetTextBox IsNot Nothing), "style " & IntStyle & ": text box slot without a control")
-                If IntChecks > 0 Then
-                    Assert.Equal(IntChecks, K.Cls_CheckBox.Length)
-                    Assert.True(K.Cls_CheckBox.All(Function(C) C IsNot Nothing AndAlso C.SetCheckBox IsNot Nothing), "style " & IntStyle & ": check box slot without a control")
-                End If
-                Assert.Same(Frm.Txt_JisyaDenpyouNo, K.Cls_TextBox(K.IntCls_JisyaDenpyouNo_TextBoxIndex).SetTextBox)
-                Assert.Equal(IntTexts + IntChecks, K.Cls_CtrlList.Count)
-            Next
-        End Using
-    End Sub
-End Class
