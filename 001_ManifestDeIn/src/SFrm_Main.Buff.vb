@@ -18,20 +18,9 @@ Partial Public Class SFrm_Main
         Try
             If ClsRef_DKind Is Nothing Then Exit Sub
             If ObjRef_Buff Is Nothing Then
-                Select Case IntVal_StyleNo
-                    Case 1
-                        ObjRef_Buff = New NSDSystemTable.NSDTbl_Manifest_Wastes_Info
-                    Case 2
-                        ObjRef_Buff = New NSDSystemTable.NSDTbl_DManifest_IndustrialWaste_A_Nonstop_Info
-                    Case 3
-                        ObjRef_Buff = New NSDSystemTable.NSDTbl_Manifest_IndustrialWaste_A_Transshipment_Info
-                    Case 4
-                        ObjRef_Buff = New NSDSystemTable.NSDTbl_IndustrialWaste_Construction_Relation_Waste_Data_Info
-                    Case 5
-                        ObjRef_Buff = New NSDSystemTable.NSDTbl_Manifest_ClericalWastes_Info
-                    Case Else
-                        Exit Sub
-                End Select
+                Dim TypLoc_Record As Type = NSDSystemTable.GetTableDataType(IntCls_MainTableNo, IntVal_StyleNo)
+                If TypLoc_Record Is Nothing Then Exit Sub
+                ObjRef_Buff = Activator.CreateInstance(TypLoc_Record)
             End If
 
             Dim ClsLoc_InputList As NSDSystemTableWrite.NSDTableItemInputInfo = ClsPub_SystemTableWrite(IntCls_MainTableNo, IntVal_StyleNo)
