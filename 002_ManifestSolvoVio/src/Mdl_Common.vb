@@ -115,7 +115,10 @@ Public Module Mdl_Common
     '**************************************************************
     '機能） ＸＭＬファイル書込（フォルダがなければ作成する）
     '
-    Friend Sub WriteXmlFile(ByVal StrVal_FileName As String, ByVal TypeVal As Type, ByVal ObjVal As Object)
+    '返り値） 書き込めた時 True
+    '
+    Friend Function WriteXmlFile(ByVal StrVal_FileName As String, ByVal TypeVal As Type, ByVal ObjVal As Object) As Boolean
+        Dim BlnResult As Boolean = False
         Try
             Dim StrFolder As String = System.IO.Path.GetDirectoryName(StrVal_FileName)
             If String.IsNullOrEmpty(StrFolder) = False AndAlso System.IO.Directory.Exists(StrFolder) = False Then
@@ -132,6 +135,7 @@ Public Module Mdl_Common
                         serializer.Serialize(FS, ObjVal)
                         FS.Close()
                     End Using
+                    BlnResult = True
                 Catch ex As Exception
                     LngRCount += 1
                     If LngRCount < IntPub_FileReadWriteRetryCount Then
@@ -144,6 +148,7 @@ Public Module Mdl_Common
         Catch ex As Exception
 
         End Try
-    End Sub
+        Return BlnResult
+    End Function
 
 End Module

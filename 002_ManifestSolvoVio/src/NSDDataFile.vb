@@ -25,7 +25,6 @@ Public Class NSDDataFile
     Private Cls_FileInfoList As New Dictionary(Of Integer, NSD_DataFileInfo)
     Private Cls_TableNameList As New Dictionary(Of Integer, NSD_UseTableNameInfo)
 
-    Private Shared ClsShr_RecordInfoSerializer As New System.Xml.Serialization.XmlSerializer(GetType(NSD_DataRecordInfo))
     Private Shared ClsShr_NextNoSerializer As New System.Xml.Serialization.XmlSerializer(GetType(Long))
     Private Shared ClsShr_RecordSerializer As New Dictionary(Of Type, System.Xml.Serialization.XmlSerializer)
 #End Region
@@ -754,19 +753,7 @@ Public Class NSDDataFile
     End Function
 
     Private Function WriteRecordInfo(ByVal StrVal_FileName As String, ByVal ClsVal_Rec As NSD_DataRecordInfo) As Boolean
-        Dim LngRCount As Integer = 0
-        Do
-            Try
-                Using FS As New System.IO.FileStream(StrVal_FileName, System.IO.FileMode.Create, System.IO.FileAccess.Write, System.IO.FileShare.None)
-                    ClsShr_RecordInfoSerializer.Serialize(FS, ClsVal_Rec)
-                End Using
-                Return True
-            Catch ex As Exception
-                LngRCount += 1
-                If LngRCount >= IntPub_FileReadWriteRetryCount Then Return False
-                System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
-            End Try
-        Loop
+        Return WriteXmlFile(StrVal_FileName, GetType(NSD_DataRecordInfo), ClsVal_Rec)
     End Function
 
     'レコードを XML 要素にして入れる
