@@ -107,6 +107,7 @@ Partial Public Class SFrm_Main
 
                             'それ以外なら新規情報へフォーカス設定
                         Else
+                            BlnCls_SearchKeyListClear = True
                             Btn_New_Click_Sub(True, True)
                         End If
 

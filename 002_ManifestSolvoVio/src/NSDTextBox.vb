@@ -335,8 +335,12 @@ Public Class NSDTextBox
         RaiseEvent Event_TextChanged(Me, e)
     End Sub
 
+    '伝票種類ごとのラッパーが同じテキストボックスを持つため、一つのキー押下は一度だけ処理する
+    Private Shared ObjCls_LastKeyDown As KeyEventArgs = Nothing
+
     Private Sub TextBox_KeyDown(sender As Object, e As KeyEventArgs)
-        If BlnCls_Enabled = False Then Exit Sub
+        If BlnCls_Enabled = False OrElse e Is ObjCls_LastKeyDown Then Exit Sub
+        ObjCls_LastKeyDown = e
         Try
             'ヘルプキー：一覧・カレンダーを開く
             If HelpOnKey <> Keys.None AndAlso e.KeyData = HelpOnKey AndAlso SetDialogForm IsNot Nothing Then

@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' Plain slips on the jobs' paths (JOBS.md §5), each driven through the loaded main form as a user does.
 ''' </summary>
@@ -97,6 +99,30 @@ Public Class PlainSlipTests
 
             Assert.Equal("15", Frm.Txt_IWCR_Waste_50.Text)     ' 数量 合計
             Assert.Equal("", Frm.Txt_IWCR_Waste_72.Text)       ' 最終処分の場所 所在地/名称
+        End Using
+    End Sub
+
+    ''' <summary>#17: after a search that finds nothing, navigation goes over all stored slips, not the earlier hits.</summary>
+    <Fact>
+    Public Sub SearchWithNoHit_NavigationGoesOverAllSlips()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = LoadedForm(H, 0)
+            For Each StrName As String In {"一", "二", "三"}
+                EnterAndLeave(H, Frm.Txt_DOP_EName, Sub() Frm.Txt_DOP_EName.Text = StrName, Frm.Txt_KQ_V_01)
+                Frm.Btn_Write.PerformClick()
+                H.Pump(100)
+            Next
+            For Each StrKey As String In {"2", "9"}      ' slips from 00000002 on: two hits; from 00000009 on: none
+                Frm.Txt_Search01.Text = StrKey
+                GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Frm.Txt_Search01, New Object() {New KeyEventArgs(Keys.Enter)})
+                H.Pump(100)
+            Next
+            Assert.Contains("検索データが見つかりません。", H.Messages)
+            Frm.Btn_FirstData.PerformClick()
+            H.Pump(100)
+
+            Assert.Equal("00000001", Frm.Txt_JisyaDenpyouNo.Text)
+            Assert.Equal("/3", Frm.Lbl_MaxDataCount.Text)
         End Using
     End Sub
 

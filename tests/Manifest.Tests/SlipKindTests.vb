@@ -64,6 +64,22 @@ Public Class SlipKindTests
         End Using
     End Sub
 
+    ''' <summary>PageDown and PageUp in the slip-number box (shared by the five kinds) step one kind per press.</summary>
+    <Fact>
+    Public Sub PageDownAndPageUp_InTheSlipNumberBox_StepOneKind()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = LoadedForm(H)
+            Frm.Cmb_DenpyouKind.SelectedIndex = 0
+            H.Pump(50)
+            Dim MthKeyDown As MethodInfo = GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
+
+            MthKeyDown.Invoke(Frm.Txt_JisyaDenpyouNo, New Object() {New KeyEventArgs(Keys.Next)})
+            Assert.Equal(1, Frm.Cmb_DenpyouKind.SelectedIndex)
+            MthKeyDown.Invoke(Frm.Txt_JisyaDenpyouNo, New Object() {New KeyEventArgs(Keys.PageUp)})
+            Assert.Equal(0, Frm.Cmb_DenpyouKind.SelectedIndex)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub NewSlip_ClearsTheFields_AndSetsFixedValuesAndTodaysDate()
         Using H As New MainFormHarness()
