@@ -11,10 +11,12 @@ Option Explicit On
 Public Class NSDDenpyouPrint
     Implements IDisposable
 
-    '印字位置の単位（印刷は GraphicsUnit.Display = 1/100 インチ）
+    '印字位置の単位（1/100 インチ。用紙サイズ・プレビューの GraphicsUnit.Display）
     Private Const CstSngCls_Unit_Inch As Single = 100.0!      '１インチ
     Private Const CstSngCls_Unit_X As Single = 10.0!          '１桁 = 1/10 インチ
     Private Const CstSngCls_Unit_Y As Single = 100.0! / 6.0!  '１行 = 1/6 インチ
+    '印字位置の倍率（プレビュー:1 印刷:0.72 = GraphicsUnit.Point。Mono のプリンタは文字の位置をページ単位によらずポイントで扱う）
+    Private SngCls_UnitScale As Single = 1.0!
 
     '印刷する伝票種類（伝票スタイル番号 1～ : ClsPub_Denpyou_PRunInfo の添字）
     Public DenpyouKind As Integer
@@ -184,7 +186,13 @@ Public Class NSDDenpyouPrint
                     .Cls_PPI = .Cls_PPI_List(.Cls_RunInfo.Int_PatternNo)
                 End If
 
-                e.Graphics.PageUnit = GraphicsUnit.Display
+                If CType(sender, PrintDocument).PrintController.IsPreview Then
+                    e.Graphics.PageUnit = GraphicsUnit.Display
+                    SngCls_UnitScale = 1.0!
+                Else
+                    e.Graphics.PageUnit = GraphicsUnit.Point
+                    SngCls_UnitScale = 0.72!
+                End If
 
                 If .Cls_RunInfo.Bln_PrintImage = True OrElse BlnRef_SampleDataCheck = True Then
                     DrawDenpyouImage(e.Graphics, .Cls_RunInfo, IntCls_ImageIndex)
@@ -247,10 +255,11 @@ Public Class NSDDenpyouPrint
 
                 Using Img As Image = Image.FromFile(StrFileName)
                     Dim ClsState As Drawing2D.GraphicsState = G.Save()
-                    G.TranslateTransform(.Sng_Preview_Margin_Left(IntVal_ImageIndex) * CstSngCls_Unit_Inch, _
-                                         .Sng_Preview_Margin_Top(IntVal_ImageIndex) * CstSngCls_Unit_Inch)
+                    G.TranslateTransform(.Sng_Preview_Margin_Left(IntVal_ImageIndex) * CstSngCls_Unit_Inch * SngCls_UnitScale, _
+                                         .Sng_Preview_Margin_Top(IntVal_ImageIndex) * CstSngCls_Unit_Inch * SngCls_UnitScale)
                     G.RotateTransform(.Sng_ImageRotate(IntVal_ImageIndex))
-                    G.DrawImage(Img, 0.0!, 0.0!, .Sng_Picture_PaperSize_Inch_Width * CstSngCls_Unit_Inch, .Sng_Picture_PaperSize_Inch_Height * CstSngCls_Unit_Inch)
+                    G.DrawImage(Img, 0.0!, 0.0!, .Sng_Picture_PaperSize_Inch_Width * CstSngCls_Unit_Inch * SngCls_UnitScale, _
+                                .Sng_Picture_PaperSize_Inch_Height * CstSngCls_Unit_Inch * SngCls_UnitScale)
                     G.Restore(ClsState)
                 End Using
             End With
@@ -268,10 +277,10 @@ Public Class NSDDenpyouPrint
     '
     Private Sub DrawItem(ByVal G As Graphics, ByVal ClsVal_Item As NSDPrinterPrintInfo.NSDPPI_ItemInfo, ByVal ClsVal_Font As NSDClass.NSD_FontInfo.NSDFontInfo)
         With ClsVal_Item
-            Dim SngX As Single = (.Sng_Print_X + .Sng_Print_Hosei_X) * CstSngCls_Unit_X
-            Dim SngY As Single = (.Sng_Print_Y + .Sng_Print_Hosei_Y) * CstSngCls_Unit_Y
-            Dim SngWidth As Single = .Sng_Print_Width_Count * CstSngCls_Unit_X
-            Dim SngHeight As Single = .Sng_Print_Row_Count * CstSngCls_Unit_Y
+            Dim SngX As Single = (.Sng_Print_X + .Sng_Print_Hosei_X) * CstSngCls_Unit_X * SngCls_UnitScale
+            Dim SngY As Single = (.Sng_Print_Y + .Sng_Print_Hosei_Y) * CstSngCls_Unit_Y * SngCls_UnitScale
+            Dim SngWidth As Single = .Sng_Print_Width_Count * CstSngCls_Unit_X * SngCls_UnitScale
+            Dim SngHeight As Single = .Sng_Print_Row_Count * CstSngCls_Unit_Y * SngCls_UnitScale
             Dim RectItem As New RectangleF(SngX, SngY, SngWidth, SngHeight)
 
             Select Case .Int_ItemStyle
@@ -327,7 +336,7 @@ Public Class NSDDenpyouPrint
                                 If .Int_Print_FixCount_Align = NSDClass.NSD_HorizontalAlignment.Right Then
                                     IntStart = .Int_Print_FixCount - StrData.Length
                                 End If
-                                Dim SngPitch As Single = .Sng_Print_Width_Space * CstSngCls_Unit_X
+                                Dim SngPitch As Single = .Sng_Print_Width_Space * CstSngCls_Unit_X * SngCls_UnitScale
                                 If SngPitch <= 0 Then
                                     SngPitch = G.MeasureString("0", FontItem, New PointF(0, 0), SF).Width
                                 End If

@@ -130,6 +130,50 @@ Public Class PrintTests
         End Using
     End Sub
 
+    ''' <summary>#18: a real print to the PDF printer (cups-pdf, into ~/PDF) puts a value at its layout position
+    ''' (X in tenths, Y in sixths of an inch; the page read with pdftotext -bbox, in points).</summary>
+    <Fact>
+    Public Sub PrintSlip_ToThePdfPrinter_PutsAValueAtItsLayoutPosition()
+        Using H As New MainFormHarness()
+            Dim Frm As SFrm_Main = LoadedForm(H)
+            Frm.Cmb_DenpyouKind.SelectedIndex = 0
+            H.Pump(50)
+            Dim K As NSD_DenpyoDataInfo.NSD_DenpyouKindCtrlInfo = Kind(Frm, 0)
+            ShowSlipValues(Frm, K, 1)
+            Frm.Btn_Write.PerformClick()
+            H.Pump(100)
+            K.Cls_Printer_SettingInfoList(1).Str_PrinterName = FirstPrinter()
+            Frm.Cmb_PrintPattern.SelectedIndex = 1
+            Dim StrPdfFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+            Dim DtStart As DateTime = DateTime.Now.AddSeconds(-1)
+            Frm.Btn_Print.PerformClick()
+
+            Dim ClsItem As NSDPrinterPrintInfo.NSDPPI_ItemInfo = K.Cls_PPI.EntryItems.Where(Function(It) It.Bln_Print AndAlso It.Int_ItemStyle = NSDClass.NSD_PrintOutItem_Style.Style_Data AndAlso
+                It.Int_HorizontalSettingStyle <> NSDClass.NSD_Print_Horizontal_Setting_Style.Style_FixInputCount AndAlso It.Int_Print_Width_Align <> NSDClass.NSD_HorizontalAlignment.Right AndAlso
+                It.Str_PrintData IsNot Nothing AndAlso It.Str_PrintData.StartsWith("P")).OrderBy(Function(It) It.Sng_Print_X + It.Sng_Print_Y).Last()
+            Dim StrPdf As String = Nothing
+            Dim Sw As Stopwatch = Stopwatch.StartNew()
+            Do While StrPdf Is Nothing AndAlso Sw.ElapsedMilliseconds < 60000
+                H.Pump(500)
+                If Directory.Exists(StrPdfFolder) Then
+                    StrPdf = New DirectoryInfo(StrPdfFolder).GetFiles("*.pdf").Where(Function(F) F.LastWriteTime > DtStart AndAlso F.Length > 0).Select(Function(F) F.FullName).FirstOrDefault()
+                End If
+            Loop
+            Assert.True(StrPdf IsNot Nothing, "no PDF in " & StrPdfFolder)
+            H.Pump(1000)
+            Dim Psi As New ProcessStartInfo("pdftotext", "-bbox """ & StrPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            Dim StrBox As String
+            Using P As Process = Process.Start(Psi)
+                StrBox = P.StandardOutput.ReadToEnd()
+                P.WaitForExit()
+            End Using
+            Dim M As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(StrBox, "xMin=""([\d.]+)"" yMin=""([\d.]+)""[^>]*>" & ClsItem.Str_PrintData & "</word>")
+            Assert.True(M.Success, ClsItem.Str_PrintData & " not on the page")
+            Assert.InRange(CDbl(M.Groups(1).Value), (ClsItem.Sng_Print_X + ClsItem.Sng_Print_Hosei_X) * 7.2 - 1, (ClsItem.Sng_Print_X + ClsItem.Sng_Print_Hosei_X) * 7.2 + 6)
+            Assert.InRange(CDbl(M.Groups(2).Value), (ClsItem.Sng_Print_Y + ClsItem.Sng_Print_Hosei_Y) * 12 - 1, (ClsItem.Sng_Print_Y + ClsItem.Sng_Print_Hosei_Y + ClsItem.Sng_Print_Row_Count) * 12)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrintSlip_ThePatternsNumberOfCopiesIsAskedAndHonoured_CancelPrintsNothing()
         Using H As New MainFormHarness()
