@@ -118,7 +118,7 @@ Public Class MasterDataTests
             Frm.Txt_DOP_J_No01.Focus()
             H.Pump(30)
             Frm.Txt_DOP_J_No01.Text = "7"
-            GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Frm.Txt_DOP_J_No01, New Object() {New KeyEventArgs(Keys.Enter)})
+            ControlTests.Press(Frm.Txt_DOP_J_No01, Keys.Enter)
             H.Pump(100)
 
             Assert.Equal("00007", Frm.Txt_DOP_J_No01.Text)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Plain slips on the jobs' paths (JOBS.md §5), each driven through the loaded main form as a user does.
 ''' </summary>
@@ -114,7 +112,7 @@ Public Class PlainSlipTests
             Next
             For Each StrKey As String In {"2", "9"}      ' slips from 00000002 on: two hits; from 00000009 on: none
                 Frm.Txt_Search01.Text = StrKey
-                GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Frm.Txt_Search01, New Object() {New KeyEventArgs(Keys.Enter)})
+                ControlTests.Press(Frm.Txt_Search01, Keys.Enter)
                 H.Pump(100)
             Next
             Assert.Contains("検索データが見つかりません。", H.Messages)

@@ -71,11 +71,10 @@ Public Class SlipKindTests
             Dim Frm As SFrm_Main = LoadedForm(H)
             Frm.Cmb_DenpyouKind.SelectedIndex = 0
             H.Pump(50)
-            Dim MthKeyDown As MethodInfo = GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
 
-            MthKeyDown.Invoke(Frm.Txt_JisyaDenpyouNo, New Object() {New KeyEventArgs(Keys.Next)})
+            ControlTests.Press(Frm.Txt_JisyaDenpyouNo, Keys.Next)
             Assert.Equal(1, Frm.Cmb_DenpyouKind.SelectedIndex)
-            MthKeyDown.Invoke(Frm.Txt_JisyaDenpyouNo, New Object() {New KeyEventArgs(Keys.PageUp)})
+            ControlTests.Press(Frm.Txt_JisyaDenpyouNo, Keys.PageUp)
             Assert.Equal(0, Frm.Cmb_DenpyouKind.SelectedIndex)
         End Using
     End Sub
