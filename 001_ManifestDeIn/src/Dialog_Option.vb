@@ -30,7 +30,7 @@ Public Class Dialog_Option
             Me.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
