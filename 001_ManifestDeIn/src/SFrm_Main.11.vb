@@ -520,7 +520,7 @@ Partial Public Class SFrm_Main
             ItmBuff.Cls_DKind.Cls_CtrlMoveInfo.SetSkipList()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
