@@ -1011,7 +1011,7 @@ Partial Public Class SFrm_Main
             ' Called after the loop, so every entry is registered before the skip list is set.
             Cls_PG_DCtrlInfo.Cls_DKind.Cls_CtrlMoveInfo.SetSkipList()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
