@@ -1085,7 +1085,7 @@ Partial Public Class SFrm_Main
             '============= コントロール移動に必要な情報を作成 =============
             ClsSettingInfo.Cls_DKind.Cls_CtrlMoveInfo.SetSkipList()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #End Region
