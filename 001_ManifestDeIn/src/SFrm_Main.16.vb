@@ -29,14 +29,16 @@ Partial Public Class SFrm_Main
             If e.Cls_Item.NSDControl Is Nothing Then Exit Sub
             Dim NSDTextBoxObject As NSDTextBox = e.Cls_Item.NSDControl
             With NSDTextBoxObject
+                Dim Bln_CheckStarted As Boolean = False
                 Try
                     ' Checks run only while SetCheckObject is Nothing. Setting it to
                     ' CstIntCls_ConditionsCheck marks a check in progress, so a nested call made
                     ' by the searches or focus changes below skips the checks. The Finally block
-                    ' sets it back to Nothing.
+                    ' of the call that set it sets it back to Nothing.
                     If .SetCheckObject Is Nothing Then
                         'チェックを実施する
                         .SetCheckObject = CstIntCls_ConditionsCheck
+                        Bln_CheckStarted = True
 
                         Dim SetTextBox As TextBox = .SetTextBox
                         Dim Str_InputCheckObject As String = Nothing
@@ -176,10 +178,11 @@ Partial Public Class SFrm_Main
 
                 Finally
                     '発生イベントを実行しない指定以外は、発生イベントを実行に戻す
-                    If Not (.SetCheckObject = CstIntCls_ConditionsNotRun) Then
+                    If Not (.SetCheckObject = CstIntCls_ConditionsNotRun) AndAlso (Bln_CheckStarted OrElse Not (.SetCheckObject = CstIntCls_ConditionsCheck)) Then
                         ' CstIntCls_ConditionsNotRun is the one marker that survives this reset.
-                        ' Every other value, including the in-progress marker, goes back to
-                        ' Nothing, even when an exception was swallowed above.
+                        ' A nested call leaves the outer call's in-progress marker in place.
+                        ' Every other value goes back to Nothing, even when an exception was
+                        ' swallowed above.
                         .SetCheckObject = Nothing
                     End If
                 End Try
