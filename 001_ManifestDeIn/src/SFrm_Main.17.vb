@@ -152,15 +152,15 @@ Partial Public Class SFrm_Main
                                         Case NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Multiplication
                                             FirstData = CType(FirstData, Decimal) * CType(TextBoxItemData, Decimal)
 
-                                        ' A zero divisor throws here. The inner Catch swallows it
-                                        ' and the target keeps its previous text.
+                                        ' A zero divisor throws here. The inner Catch clears the
+                                        ' target's text.
                                         Case NSD_DenpyoDataInfo.NSD_D_DDI_ITEM_FormulaNo.Formula_Division
                                             FirstData = CType(FirstData, Decimal) / CType(TextBoxItemData, Decimal)
                                     End Select
                                 End If
                             Next
 
-                            ' The result is cleared only when the first field and every operand
+                            ' The result is cleared here only when the first field and every operand
                             ' were empty. Any entered operand, even a non-numeric one, produces a
                             ' number.
                             If (BlnnResult) Then
@@ -171,6 +171,10 @@ Partial Public Class SFrm_Main
                                 ClsTextBox.SetTextBox.Text = CType(FirstData, String)
                             End If
                         End If
+
+                    Catch ex As DivideByZeroException
+                        '計算できないため未入力にする
+                        ClsTextBox.SetTextBox.Text = Nothing
 
                     Catch ex As Exception
 
