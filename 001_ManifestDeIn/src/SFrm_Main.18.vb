@@ -580,7 +580,7 @@ Partial Public Class SFrm_Main
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
