@@ -36,7 +36,7 @@ Partial Public Class SFrm_Main
             End If
 
             ' The chosen pattern index also picks the printer setting entry below. With no pattern
-            ' selected (-1) that lookup throws, and the outer Catch ends printing silently.
+            ' selected (-1) that lookup throws, and the outer Catch ends printing with an error message.
             Cls_DKind.Cls_RunInfo.Int_PatternNo = Cmb_PrintPattern.SelectedIndex
             'プリンタが定義されているか
             If Not ClsPub_DenpyouPrint.IsSettingOkPrinter(Cls_DKind, Cmb_PrintPattern.SelectedIndex) Then
@@ -116,7 +116,7 @@ Partial Public Class SFrm_Main
             ClsPub_DenpyouPrint.DispDenpyou_Print(Cls_DKind, Me.Cmb_PrintPattern.SelectedIndex)
 
         Catch ex As Exception
-
+            NSDMsgBox("印刷に失敗しました。" & vbCrLf & ex.Message, MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
         End Try
     End Sub
 #End Region
@@ -275,7 +275,7 @@ Partial Public Class SFrm_Main
                 If ClsPub_PgInfo.Cls_SystemInfo.Bln_ChangeWriteNewPrintData Then
                     ' Every record class written here must have a public field named
                     ' Bln_DenpyouPrint. Otherwise GetField returns Nothing, SetValue throws, and
-                    ' the outer Catch ends the write with no message. When this setting is on,
+                    ' the Catch below ends the write with an error message. When this setting is on,
                     ' every save stores the slip as not printed.
                     ClsWrite.GetType.GetField("Bln_DenpyouPrint").SetValue(ClsWrite, False)
                 Else
@@ -393,7 +393,7 @@ Partial Public Class SFrm_Main
                     End Select
                 End If
             Catch ex As Exception
-
+                NSDMsgBox("登録に失敗しました。" & vbCrLf & ex.Message, MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
             Finally
             End Try
 
