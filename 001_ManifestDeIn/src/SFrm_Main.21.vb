@@ -39,10 +39,12 @@ Partial Public Class SFrm_Main
                     '自社伝票№の色を赤にする。
                     Dim GB_DenpyoNo_BackColor As Color
                     Dim Lbl_JisyaTyokaDenpyouNo_BackColor As Color
+                    Dim Lbl_DenpyouKind_BackColor As Color
 
                     ' Saved before turning red so the Finally block can restore them.
                     GB_DenpyoNo_BackColor = GB_DenpyoNo.GBBackColor
                     Lbl_JisyaTyokaDenpyouNo_BackColor = Lbl_JisyaDenpyouNo.BackColor
+                    Lbl_DenpyouKind_BackColor = Lbl_DenpyouKind.BackColor
 
                     Try
                         GB_DenpyoNo.GBBackColor = Color.Red
@@ -69,7 +71,7 @@ Partial Public Class SFrm_Main
                         ' This block also runs when the user answers No and Return leaves early,
                         ' so the colours are always put back.
                         Lbl_JisyaDenpyouNo.BackColor = Lbl_JisyaTyokaDenpyouNo_BackColor
-                        Lbl_DenpyouKind.BackColor = Lbl_JisyaTyokaDenpyouNo_BackColor
+                        Lbl_DenpyouKind.BackColor = Lbl_DenpyouKind_BackColor
                         GB_DenpyoNo.GBBackColor = GB_DenpyoNo_BackColor
                         GB_DenpyoNo.Refresh()
 
@@ -510,6 +512,7 @@ Partial Public Class SFrm_Main
                     DialogInfo_SettingReadDataStyle.DenpyouDataItemInfo = CType(.Cls_DenpyouData_ItemInfo.Clone, NSD_DenpyoDataInfo.ItemInfo())
 
                     If DialogInfo_SettingReadDataStyle.ShowDialog(Me) = DialogResult.OK Then
+                        .Cls_Read_FileInfo = CType(DialogInfo_SettingReadDataStyle.ReadDataInfo.Clone, NSD_Denpyo_ReadData_Info)
                         Dim I As Integer
 
                         I = 0
