@@ -67,7 +67,7 @@ Partial Public Class SFrm_Main
                 End With
             End Using
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
         If ClsPub_DenpyouPrint IsNot Nothing Then
@@ -179,6 +179,7 @@ Partial Public Class SFrm_Main
                 Do
                     BlnReTry = False
                     Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(myInfoData.Info))
+                    Try
                     Using RFS As New System.IO.FileStream(StrFName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                         Dim myInfoData0 As myInfoData.Info =
                             DirectCast(serializer.Deserialize(RFS), myInfoData.Info)
@@ -221,6 +222,12 @@ Partial Public Class SFrm_Main
                                     BlnSet_OK = True
                                 End If
                                 If IntTop > myInfoData0.State.Top Then
+                                    BlnSet_OK = True
+                                End If
+                                If IntRight <= myInfoData0.State.Left Then
+                                    BlnSet_OK = True
+                                End If
+                                If IntBottom <= myInfoData0.State.Top Then
                                     BlnSet_OK = True
                                 End If
                             End If
@@ -276,6 +283,13 @@ Partial Public Class SFrm_Main
                             myInfoData0 = Nothing
                         End Try
                     End Using
+                    Catch ex As Exception
+                        IntCnt += 1
+                        If IntCnt < IntPub_FileReadWriteRetryCount Then
+                            BlnReTry = True
+                            System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
+                        End If
+                    End Try
                     serializer = Nothing
                 Loop While BlnReTry = True
                 '------------------------------------------
