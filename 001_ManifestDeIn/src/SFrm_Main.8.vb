@@ -39,8 +39,8 @@ Partial Public Class SFrm_Main
 
 #Region "Form_Load"
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any exception in this block is swallowed and loading stops where it was thrown, so later
-        ' steps are skipped and BlnCls_Start stays False.
+        ' Any exception in this block is reported and the form closes; loading stops where it was
+        ' thrown, so later steps are skipped and BlnCls_Start stays False.
         Try
             Call SetStartResetFlag()
             Call SetSystemLProgramName(CstClsStr_SystemName)
@@ -213,6 +213,12 @@ Partial Public Class SFrm_Main
             ' without an exception.
             BlnCls_Start = True
         Catch ex As Exception
+            BlnCls_Restart = True
+            BlnCls_WriteProgramIni_NotSave = True
+            SplashScreen1.SetInitMessage("VISIBLE OFF")
+            Call NSDMsgBox(ex.Message, MessageBoxButtons.OK, Nothing, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
+            SplashScreen1.SetInitMessage("VISIBLE ON")
+            Me.Close()
         End Try
     End Sub
 #End Region
