@@ -86,9 +86,9 @@ Partial Public Class NSDFile
                                 Read_Buffer(2) = FileEncode(2)
                                 Read_Buffer(3) = FileEncode(3)
                         End Select
-                        ' A read shorter than the line break itself is not scanned, so no line is
-                        ' counted in it.
-                        If Read_Length >= FileEncode.Length Then
+                        ' A read that, together with the carried bytes, is shorter than the line
+                        ' break itself is not scanned, so no line is counted in it.
+                        If Read_Length + Read_Encode_Size >= FileEncode.Length Then
                             Read_Encode_Size = 0
                             ' Checks whether the chunk ends with the start of a line break. The
                             ' longest match wins, and those bytes are cut off and carried into the
