@@ -599,8 +599,8 @@ Partial Public Class NSDManifest
         Public Sub New()
             ' The steps run in order: printer info, then the shared style entry, then the
             ' slip-reading structure. If one step throws, the later steps are skipped and
-            ' construction still completes. A field left as Nothing then makes the folder
-            ' properties throw NullReferenceException.
+            ' the exception is passed on to the caller, so no half-built object is
+            ' returned.
             Try
                 '//初期処理
 
@@ -635,6 +635,7 @@ Partial Public Class NSDManifest
 
             Catch ex As System.Exception
                 '例外らん
+                Throw
             End Try
         End Sub
 
