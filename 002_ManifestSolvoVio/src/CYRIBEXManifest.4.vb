@@ -10,8 +10,8 @@ Partial Public Class NSDManifest
 #Region "    印字位置初期設定 NSD_PrinterPrintInfoに設定"
 
         Public Sub Init_ManifestIndustrialWaste_Construction_Relation_Waste_Data_Item(ByRef ClsRef_PPI As NSD_P_LayoutInfo)
-            ' Any exception from here on is caught and discarded. The slot being built and every
-            ' later slot stay Nothing, and the caller gets no signal.
+            ' Any exception from here on is passed on to the caller. The slot being built and every
+            ' later slot stay Nothing.
             Try
 
                 ' ClsRef_PPI is ByRef, so a caller that passes Nothing gets this new layout back
@@ -2340,7 +2340,7 @@ Partial Public Class NSDManifest
 
                 Next
             Catch ex As Exception
-
+                Throw
             End Try
 
         End Sub
