@@ -186,9 +186,9 @@ Partial Public Class NSDFile
                 Dim IntLoc4 As Integer = 0
                 ' Each of the three passes counts bytes that form valid sequences for one
                 ' encoding, and skips past a match by advancing IntLoc1 inside the loop. Stopping
-                ' at Length - 3 keeps IntLoc1 + 2 in range, so the last two bytes never start a
-                ' sequence and input under 3 bytes scores zero everywhere.
-                For IntLoc1 = 0 To ByteVal_Data.Length - 3
+                ' at Length - 2 keeps IntLoc1 + 1 in range, three-byte sequences check that
+                ' IntLoc1 + 2 is in range first, and input under 2 bytes scores zero everywhere.
+                For IntLoc1 = 0 To ByteVal_Data.Length - 2
                     Select Case ByteVal_Data(IntLoc1)
                         Case &H81 To &H9F, &HE0 To &HFC
                             Dim BtLoc_Check As Byte = ByteVal_Data(IntLoc1 + 1)
@@ -201,7 +201,7 @@ Partial Public Class NSDFile
                     End Select
                 Next
 
-                For IntLoc1 = 0 To ByteVal_Data.Length - 3
+                For IntLoc1 = 0 To ByteVal_Data.Length - 2
                     Select Case ByteVal_Data(IntLoc1)
                         Case &H8E
                             Select Case ByteVal_Data(IntLoc1 + 1)
@@ -235,7 +235,7 @@ Partial Public Class NSDFile
                     End Select
                 Next
 
-                For IntLoc1 = 0 To ByteVal_Data.Length - 3
+                For IntLoc1 = 0 To ByteVal_Data.Length - 2
                     Select Case ByteVal_Data(IntLoc1)
                         Case &HC0 To &HDF
                             Select Case ByteVal_Data(IntLoc1 + 1)
