@@ -98,6 +98,9 @@ Partial Public Class NSDFile
             ' The return value is only the low 32 bits of the on-disk size. The high 32 bits come
             ' back through Int_FileSizeHigh, so it is zeroed first.
             Int_FileSizeLow = GetCompressedFileSizeW(Str_FileName, Int_FileSizeHigh)
+            If Int_FileSizeLow = -1 AndAlso Marshal.GetLastWin32Error() <> 0 Then
+                Return Lng_Answer
+            End If
 
 
             Try
