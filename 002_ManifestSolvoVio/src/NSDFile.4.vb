@@ -33,7 +33,7 @@ Partial Public Class NSDFile
             Bln_Attributes_OK = True
 
             ' An Int_Attributes value of 0 means no attribute filter is applied.
-            If (ClsVal_FolderGetInfo.Int_Attributes = 0) OrElse ((Not (Dir_Info.Attributes And ClsVal_FolderGetInfo.Int_Attributes)) = 0) Then
+            If (ClsVal_FolderGetInfo.Int_Attributes = 0) OrElse (((Not Dir_Info.Attributes) And ClsVal_FolderGetInfo.Int_Attributes) = 0) Then
             Else
                 Bln_Attributes_OK = False
             End If
@@ -313,7 +313,7 @@ Partial Public Class NSDFile
             If Not String.IsNullOrEmpty(StrLoc_Temp) Then
 
                 '区切り文字列で分離する
-                StrLoc_SearchPattern = StrLoc_Temp.Split(StrCls_SearchPatterndelimiter)
+                StrLoc_SearchPattern = StrLoc_Temp.Split(StrCls_SearchPatterndelimiter_FileFolderCount)
 
                 '空要素を削除
                 StrLoc_SearchPattern_Temp = Nothing
@@ -508,7 +508,7 @@ Partial Public Class NSDFile
 
                                 '属性チェック(必須)
                                 If (ClsVal_FileGetInfo.Int_Attributes) = 0 OrElse _
-                                (Not (File_Info_One.Attributes And ClsVal_FileGetInfo.Int_Attributes)) = 0 Then
+                                ((Not File_Info_One.Attributes) And ClsVal_FileGetInfo.Int_Attributes) = 0 Then
                                 Else
                                     'ファイル条件に合わない
                                     Continue For
