@@ -66,8 +66,8 @@ Partial Public Class NSDFile
         Public nFileSizeLow As Integer = Nothing
         Public dwReserved0 As Integer = Nothing
         Public dwReserved1 As Integer = Nothing
-        <MarshalAsAttribute(UnmanagedType.ByValTStr, SizeConst:=520)> Public fileName As String = Nothing
-        <MarshalAsAttribute(UnmanagedType.ByValTStr, SizeConst:=28)> Public alternateFileName As String = Nothing
+        <MarshalAsAttribute(UnmanagedType.ByValTStr, SizeConst:=260)> Public fileName As String = Nothing
+        <MarshalAsAttribute(UnmanagedType.ByValTStr, SizeConst:=14)> Public alternateFileName As String = Nothing
     End Class
 
     Public Class FindDataLib
@@ -553,6 +553,7 @@ Partial Public Class NSDFile
                             Exit Select
                         Case Else
                             Dim IntLoc_FindIndex As Integer = StrLoc_SourceString.IndexOf(StrLoc_WcArraySTring(IntLoc_Idx), IntLoc_FindPoint)
+                            If IntLoc_FindIndex <> -1 AndAlso IntLoc_Idx > 0 AndAlso StrLoc_WcArraySTring(IntLoc_Idx - 1) = "?" AndAlso IntLoc_FindIndex <> IntLoc_FindPoint Then IntLoc_FindIndex = -1
                             If IntLoc_FindIndex = -1 Then
                                 ' If the first literal is not found anywhere, no later start can
                                 ' match, so the whole search ends.
@@ -574,6 +575,8 @@ Partial Public Class NSDFile
                 Next
                 ' The result is True as soon as every token is placed in one pass.
                 If BlnLoc_Find Then
+                    IntRef_StartPoint = IntLoc_Strat
+                    IntRef_EndPoint = IntLoc_FindEndPoint
                     BlnLoc_Ret = True
                     Exit Do
                 End If
