@@ -84,10 +84,10 @@ Partial Public Class NSDFile
                     If IntCls_EndStyle = NSDFolderSize_EndStyle.NoErr Then IntCls_EndStyle = NSDFolderSize_EndStyle.ErrStop
                     'ファイル一覧クラスの生成が行われていない場合、ファイル一覧クラスのエンドは呼ばれないため
                     '本関数を抜ける際に、自クラスのエンドイベントを発生させる。
-                    If Cls_FileAndFolder_GetList Is Nothing = True Then
+                    If Cls_FileAndFolder_GetList Is Nothing = True OrElse IntCls_EndStyle = NSDFolderSize_EndStyle.NotSourceFolder Then
                         'エンドhandlerの設定
                         Call AddHandler_Event_GetFolderSizeEnd(EventVal_GetFolderSizeEnd)
-                        ' With no lister created, no end callback can come, so the end event is
+                        ' With no lister run for this call, no end callback can come, so the end event is
                         ' raised here. The end handler is attached just above because an early
                         ' exit may come before the handlers were attached. The file size in these
                         ' arguments is 0.
@@ -572,9 +572,9 @@ Partial Public Class NSDFile
                     If ((CType(Int_DispStyle, Integer) Mod 10000) - IntCls_Style) = 1000 Then
                         BlnCusr_Int = True
                     End If
-                    ' Units are used only when the style, taken below 100000, minus its low three
-                    ' digits equals 11000. So 10005 shows plain bytes, while 11005 scales them.
-                    If (CType(Int_DispStyle, Integer) Mod 100000) - IntCls_Style - 1000 = 10000 Then
+                    ' Units are used when the ten-thousands digit of the style is 1. So 10005
+                    ' scales them without grouping, while 11005 scales them with grouping.
+                    If (CType(Int_DispStyle, Integer) Mod 100000) - (CType(Int_DispStyle, Integer) Mod 10000) = 10000 Then
                         Select Case Data
                             ' Above 1,048,576 bytes the size in MiB is cut, not rounded, to two
                             ' decimals. For example, 5,000,000 bytes gives 4.768, which times 100
