@@ -90,6 +90,7 @@ Partial Public Class NSDFile
                         ObjCls_Control = New ArrayList()
                     End If
                     ObjCls_Control.Add(ObjCls_ListItem)
+                    BlnRtn = True
 
 
                 Catch ex As Exception
@@ -390,8 +391,8 @@ Partial Public Class NSDFile
                 LngFreeSpace = Cls_File.GetDriveFreeSpace(StrDestinationPath)
                 ' An existing destination will be replaced, so its size counts as free. For
                 ' example, 10 MB free, a 15 MB source and a 6 MB old file gives 16 MB, which
-                ' passes. A sum exactly equal to the source size still fails, but free space equal
-                ' to the source size passes this first test.
+                ' passes. A sum exactly equal to the source size also passes, as does free space
+                ' equal to the source size in this first test.
                 If LngFreeSpace < LngSourceSize Then
                     Dim BlnNotFreeSpace As Boolean = True
                     If Cls_File.IsFile(StrDestinationPath) Then
@@ -400,7 +401,7 @@ Partial Public Class NSDFile
                         ' counted.
                         If -1 <> LngDestinationSize Then
                             LngFreeSpace = LngFreeSpace + LngDestinationSize
-                            If LngFreeSpace > LngSourceSize Then
+                            If LngFreeSpace >= LngSourceSize Then
                                 BlnNotFreeSpace = False
                             End If
                         End If
@@ -415,11 +416,11 @@ Partial Public Class NSDFile
                 ' A separator is appended so the whole folder chain is created. An existing folder
                 ' is left as it is.
                 Directory.CreateDirectory(ObjDestinationFileInfo.DirectoryName & Path.DirectorySeparatorChar)
-                ' This copies the source file's attributes onto the destination folder; any
+                ' This copies the source folder's attributes onto the destination folder; any
                 ' failure is ignored and the copy goes on.
                 If BlnCls_CopySourceFolderAttributes Then
                     Try
-                        Dim ObjSourceAttributeInfo As New FileInfo(StrSourcePath)
+                        Dim ObjSourceAttributeInfo As New DirectoryInfo(Path.GetDirectoryName(StrSourcePath))
                         Dim ObjDestinationFolder As New DirectoryInfo(ObjDestinationFileInfo.DirectoryName & Path.DirectorySeparatorChar)
                         ObjDestinationFolder.Attributes = ObjSourceAttributeInfo.Attributes
                     Catch ex As Exception
@@ -490,11 +491,15 @@ Partial Public Class NSDFile
                             Dim StrSourceFolder As String = ClsFile.GetFolderPathName(StrSourcePath, True)
                             Directory.SetCurrentDirectory(StrSourceFolder)
                         End Using
-                        ObjSourceStream = New FileStream(ObjSourceNameInfo.Name, FileMode.Open, FileAccess.Read, FileShare.Read)
-                        Directory.SetCurrentDirectory(StrCurrentDirectory)
+                        Try
+                            ObjSourceStream = New FileStream(ObjSourceNameInfo.Name, FileMode.Open, FileAccess.Read, FileShare.Read)
+                        Finally
+                            Directory.SetCurrentDirectory(StrCurrentDirectory)
+                        End Try
                     Else
                         ObjSourceStream = New FileStream(StrSourcePath, FileMode.Open, FileAccess.Read, FileShare.Read)
                     End If
+                    ObjCopyFileInfo.FS_Source = ObjSourceStream
 
                     Dim ObjDestinationStream As FileStream = Nothing
                     ' The destination gets the same current-directory switch as the source when
@@ -505,8 +510,11 @@ Partial Public Class NSDFile
                             Dim StrDestinationFolder As String = ClsFile.GetFolderPathName(StrDestinationPath, True)
                             Directory.SetCurrentDirectory(StrDestinationFolder)
                         End Using
-                        ObjDestinationStream = New FileStream(ObjDestinationNameInfo.Name, FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.Read)
-                        Directory.SetCurrentDirectory(StrCurrentDirectory)
+                        Try
+                            ObjDestinationStream = New FileStream(ObjDestinationNameInfo.Name, FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.Read)
+                        Finally
+                            Directory.SetCurrentDirectory(StrCurrentDirectory)
+                        End Try
                     Else
                         ObjDestinationStream = New FileStream(StrDestinationPath, FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.Read)
                     End If
