@@ -374,7 +374,10 @@ Loop_for_TmpColCtl:
                                            IntVal_EndStyle, _
                                            obj_Tsource)
 
-                                    RaiseEvent Event_CopyFileEnd(Nothing, ClsTmpEvArgs)
+                                    Try
+                                        RaiseEvent Event_CopyFileEnd(Nothing, ClsTmpEvArgs)
+                                    Catch ex As Exception
+                                    End Try
 
                                     ClsTmpEvArgs = Nothing
                                     '--------------------------------------------------------------------------
