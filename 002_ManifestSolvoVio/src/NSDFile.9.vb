@@ -526,7 +526,7 @@ Partial Public Class NSDFile
 
         ''' <summary>
         ''' Works on the controls stored by the last CopyFolder call that received a control, and
-        ''' only on kinds NotSelect and SelectCopyFile. Before such a call it does nothing and still
+        ''' only on kinds NotSelect and SelectCopyFolder. Before such a call it does nothing and still
         ''' returns True. It returns False only when an exception occurs.
         ''' </summary>
         Public Function SetControl_Init(ByVal Val_Control As NSD_Asynchronization_DispControl) As Boolean
@@ -550,7 +550,7 @@ Partial Public Class NSDFile
                                 TmpCtl = DirectCast(TempControlArray.Item(Ct), NSD_DispControl)
 
                                 Select Case TmpCtl.Int_ControlKind
-                                    Case NSD_DispControl_ControlKind.NotSelect, NSD_DispControl_ControlKind.SelectCopyFile
+                                    Case NSD_DispControl_ControlKind.NotSelect, NSD_DispControl_ControlKind.SelectCopyFolder
                                         If TmpCtl.Obj_Control IsNot Nothing Then
                                             '最大値の初期化
                                             TmpCtl.Obj_Control.Parent.FindForm.Invoke(New SetControlCopyFolderHandler(AddressOf SetControlInit_CopyFolder_Sub), TempFileCopyInfo)
