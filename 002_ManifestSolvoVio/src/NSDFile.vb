@@ -359,7 +359,9 @@ Partial Public Class NSDFile
                     ' The image made by FromStream depends on its stream, so its Clone is what is
                     ' returned, and the stream is closed when the block ends. On any failure
                     ' ClsRef_Img is left unchanged and False is returned.
-                    ClsRef_Img = CType(Image.FromStream(ClsLcl_Stream).Clone(), Image)
+                    Using ClsLcl_Orig As Image = Image.FromStream(ClsLcl_Stream)
+                        ClsRef_Img = CType(ClsLcl_Orig.Clone(), Image)
+                    End Using
                     ClsLcl_Stream.Close()
                 End Using
                 BlnLcl_Ret = True
@@ -451,6 +453,8 @@ Partial Public Class NSDFile
                                 StrLcl_Result &= System.IO.Path.DirectorySeparatorChar
                             End If
                             StrLcl_Result &= ClsLcl_FindData.fileName
+                        Else
+                            StrLcl_Result = StrLcl_Search
                         End If
                     Catch exFind As Exception
                     Finally
@@ -709,11 +713,11 @@ Partial Public Class NSDFile
         Try
             Dim IntLcl_Index As Integer
             Dim StrLcl_FileName As String = GetRunFileName(StrVal_FileName)
-            ' When no dot is found, the input is returned as given, not the GetRunFileName result.
+            ' When the file name has no dot, the input is returned as given, not the GetRunFileName result.
             ' For example, "C:\a\b.txt" with "csv" gives "C:\a\b.csv". An empty new extension
             ' drops both the dot and the old extension.
             IntLcl_Index = StrLcl_FileName.LastIndexOf("."c)
-            If IntLcl_Index <> -1 Then
+            If IntLcl_Index <> -1 AndAlso IntLcl_Index > StrLcl_FileName.LastIndexOf(System.IO.Path.DirectorySeparatorChar) Then
                 StrLcl_Ret = StrLcl_FileName.Substring(0, IntLcl_Index)
                 If Not String.IsNullOrEmpty(StrVal_ExName) Then
                     StrLcl_Ret = StrLcl_Ret & "." & StrVal_ExName
