@@ -295,7 +295,7 @@ Partial Public Class NSDFile
                                                 Case NSD_DispControl_TextStyle.Int_Progress
                                                     '// 加算カウント対応
                                                     .Obj_Control.Text = .Str_SourceText & .Str_AddBeforeText & _
-                                                                        Fix((ClsVal_FolderInfo.Int_FileCount + ClsVal_FolderInfo.Int_SkipFileCount) / ClsVal_FolderInfo.Int_AllFileCount * 100) & .Str_AddAfterText
+                                                                        If(ClsVal_FolderInfo.Int_AllFileCount = 0, 0, Fix((ClsVal_FolderInfo.Int_FileCount + ClsVal_FolderInfo.Int_SkipFileCount) / ClsVal_FolderInfo.Int_AllFileCount * 100)) & .Str_AddAfterText
                                                 Case NSD_DispControl_TextStyle.OtherInfo
                                                     Dim Str_FolderName_Before As String = Str_FolderCountBeforeName
                                                     Dim Str_FolderName_After As String = Str_FolderCountAfterName
@@ -600,8 +600,8 @@ Partial Public Class NSDFile
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
 
             ' Compare reads Int_X_Small(0) and Int_Y_Small(0) on every call, and index 1 for
-            ' FileName_FileSize, so SetSortType must first be given at least one sort type (two
-            ' for FileName_FileSize). A Nothing x is checked before y and sorts as the smaller
+            ' FileName_FileSize and FullPathName_FileSize, so SetSortType must first be given at
+            ' least one sort type (two for those styles). A Nothing x is checked before y and sorts as the smaller
             ' item under key 0's direction.
             If x Is Nothing Then
                 Return Int_X_Small(0)
@@ -627,10 +627,21 @@ Partial Public Class NSDFile
                     If IntRet <> 0 Then
                         Return IntRet
                     End If
-                ' FileName_FileSize uses the full path as its first key and the size as its
+                ' FileName_FileSize uses the file name as its first key and the size as its
                 ' second, taken from index 1. Example: sizes 100 and 200 with DESC at index 1 give
                 ' Int_X_Small(1) = 1, so x sorts after y.
                 Case NSD_FILE_SEARCH_SORT_STYLE.FileName_FileSize
+                    IntRet = [String].Compare(x.Name, y.Name, Int_ComparisonType)
+                    If IntRet <> 0 Then
+                        Return IntRet
+                    End If
+                    If x.Length > y.Length Then
+                        Return Int_Y_Small(1)
+                    End If
+                    If x.Length < y.Length Then
+                        Return Int_X_Small(1)
+                    End If
+                Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName_FileSize
                     IntRet = [String].Compare(x.FullName, y.FullName, Int_ComparisonType)
                     If IntRet <> 0 Then
                         Return IntRet
