@@ -442,10 +442,6 @@ Partial Public Class NSDManifest
 
                         Case 113                      '   年跨り
                             If Not String.IsNullOrEmpty(Ary_Ptn(3)) Then
-                                Str_Out = Ary_Ptn(3).Substring(0, 2)
-                            End If
-                        Case 114                     '   年 
-                            If Not String.IsNullOrEmpty(Ary_Ptn(3)) Then
                                 Select Case ClsRef_PPI.Int_EraStyle
                                     Case NSDPrinterPrintInfo.NSD_P_LayoutInfo.NSD_ERA_STYLE.STYLE_JAPAN_2     '和暦yy.MM.dd    (08.01.30)
                                         Str_Out = Ary_Ptn(3).Substring(0, 2)
@@ -458,8 +454,11 @@ Partial Public Class NSDManifest
 
                                     Case NSDPrinterPrintInfo.NSD_P_LayoutInfo.NSD_ERA_STYLE.STYLE_Year_4     '年4桁           (2008.01.30)
                                         Str_Out = Ary_Ptn(3).Substring(0, 4)
-
                                 End Select
+                            End If
+                        Case 114                     '   月
+                            If Not String.IsNullOrEmpty(Ary_Ptn(3)) Then
+                                Str_Out = ClsVal_Data.Date_TrustOfConveyance_3_Date.Month.ToString.PadLeft(2, Space(1))
                             End If
 
 

@@ -120,6 +120,7 @@ Public Class ManifestPrintDataTests
         ClsRec.Str_Entrepreneur_Name = "排出事業者"
         ClsRec.Bln_ConveyanceTrustee_1_Syasen = True
         ClsRec.Date_CollationCheck_Date_E = New Date(2008, 12, 5)
+        ClsRec.Date_TrustOfConveyance_3_Date = New Date(2008, 2, 9)
         ClsMan.SetReadDataToPrintData(ClsRec, ClsPPI)
 
         Assert.Equal("20", Item(ClsPPI, 1))
@@ -131,6 +132,10 @@ Public Class ManifestPrintDataTests
         Assert.Equal("20", Item(ClsPPI, 145))
         Assert.Equal("12", Item(ClsPPI, 146))
         Assert.Equal(" 5", Item(ClsPPI, 147))
+        '区間3の運搬終了年月日
+        Assert.Equal("20", Item(ClsPPI, 113))
+        Assert.Equal(" 2", Item(ClsPPI, 114))
+        Assert.Equal(" 9", Item(ClsPPI, 115))
     End Sub
 
     <Fact>
