@@ -343,8 +343,8 @@ Partial Public Class NSDManifest
         ''' <summary>コンストラクタ</summary>
         Public Sub New()
             ' All three setup steps share this one Try, so an exception in the printer step
-            ' skips the style registration and the data-reading setup. The Catch is empty and
-            ' does not rethrow, so construction always completes even when a step fails.
+            ' skips the style registration and the data-reading setup. The Catch rethrows,
+            ' so construction fails when a step fails.
             Try
                 '起動時処理
                 '印字関連クラス　プリンタ
@@ -381,6 +381,7 @@ Partial Public Class NSDManifest
                 Call Cls_DenpyoReadStructureInfo.SetInfomation(StrCstCls_MyName, True)
 
             Catch ex As Exception
+                Throw
 
             Finally
             End Try
