@@ -25,10 +25,10 @@ Partial Public Class NSDManifest
 
             ' Fills ClsRef_PPI.EntryItems(0) to EntryItems(245) in layout order, one value per
             ' item, taken from the record or from each item's own sample text. EntryItems must
-            ' hold at least 246 items. Any exception is swallowed by the empty Catch, such as an
-            ' index past the end of EntryItems or a Substring on a date string that is too short.
-            ' The method then returns normally: items before the failing index hold new values and
-            ' the rest keep whatever they held before.
+            ' hold at least 246 items. Any exception is passed on to the caller by the Catch, such
+            ' as an index past the end of EntryItems or a Substring on a date string that is too
+            ' short. Items before the failing index then hold new values and the rest keep
+            ' whatever they held before.
             Try
                 Dim IntLoop As Integer = 0
 
@@ -1052,7 +1052,7 @@ Partial Public Class NSDManifest
 
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         End Sub
