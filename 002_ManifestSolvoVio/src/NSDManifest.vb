@@ -36,8 +36,8 @@ Partial Public Class NSDManifest
         ' 備考      : なし
         '----------------------------------------------------------------------------------
         Public Sub New()
-            ' Any exception during setup is swallowed and can leave a field Nothing. The two
-            ' folder properties then throw NullReferenceException when used.
+            ' Any exception during setup is passed on to the caller, so no half-built object is
+            ' returned.
             Try
                 If Cls_PrinterInfo Is Nothing Then
                     Cls_PrinterInfo = New NSDClass.NSD_PrinterInfo
@@ -56,6 +56,7 @@ Partial Public Class NSDManifest
                 Cls_DenpyoReadStructureInfo.SetInfomation(StrCstCls_MyName, True)
 
             Catch ex As Exception
+                Throw
             End Try
 
         End Sub
@@ -119,9 +120,9 @@ Partial Public Class NSDManifest
         ' 備考      : なし
         '----------------------------------------------------------------------------------
         Public Sub Init_ManifestWastes_Item(ByRef ClsRef_PPI As NSDPrinterPrintInfo.NSD_P_LayoutInfo)
-            ' The empty Catch ends the method without notice. If a step fails part way, the slots
-            ' already filled stay in place and every later slot is Nothing, so callers can meet
-            ' Nothing entries in EntryItems.
+            ' The Catch passes any exception on to the caller. If a step fails part way, the slots
+            ' already filled stay in place and every later slot is Nothing, but the caller is told
+            ' of the failure.
             Try
                 ' ClsRef_PPI is ByRef, so a layout created here replaces the caller's Nothing.
                 If ClsRef_PPI Is Nothing Then
@@ -135,8 +136,8 @@ Partial Public Class NSDManifest
                 ' 標準フォント
                 Dim ClsStdFont As New NSDClass.NSD_FontInfo.NSDFontInfo
                 ' Cloning here means Cls_AllFont is never touched when item fonts are changed
-                ' below. If Cls_AllFont is Nothing, this line throws, the Catch ends the method,
-                ' and EntryItems holds 61 Nothing entries.
+                ' below. If Cls_AllFont is Nothing, this line throws, the exception reaches the
+                ' caller, and EntryItems holds 61 Nothing entries.
                 ClsStdFont = DirectCast(ClsRef_PPI.Cls_AllFont.Clone, NSDClass.NSD_FontInfo.NSDFontInfo)
 
                 Dim Int_Cntr As Integer
@@ -635,7 +636,7 @@ Partial Public Class NSDManifest
                 Next
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         End Sub
