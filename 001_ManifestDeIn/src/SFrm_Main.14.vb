@@ -2040,7 +2040,7 @@ Partial Class SFrm_Main
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

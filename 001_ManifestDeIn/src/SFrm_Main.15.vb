@@ -565,8 +565,8 @@ Partial Public Class SFrm_Main
             Cls_SettingInfo.Cls_DKind.Cls_CtrlMoveInfo.SetSkipList()
 
         Catch ex As Exception
-
-            ' Any exception ends setup without a message. ClsRef_DKind then holds only what was
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Any exception ends setup with a message. ClsRef_DKind then holds only what was
             ' filled before the failure.
             Exit Sub
         End Try
