@@ -480,7 +480,7 @@ End_Function:
                                                         ' The percentage is truncated, so 4096 of 10000
                                                         ' bytes shows 40.
                                                         .Obj_Control.Text = .Str_SourceText + .Str_AddBeforeText + _
-                                                            CStr(Fix(CDbl(ClsVal_CopyInfo.Offset) / CDbl(ClsVal_CopyInfo.SourceFileSize) * 100)) + _
+                                                            CStr(If(ClsVal_CopyInfo.SourceFileSize = 0, 0, Fix(CDbl(ClsVal_CopyInfo.Offset) / CDbl(ClsVal_CopyInfo.SourceFileSize) * 100))) + _
                                                             .Str_AddAfterText
                                                 End Select
                                         End Select
