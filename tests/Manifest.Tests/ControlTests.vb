@@ -292,7 +292,7 @@ Public Class ControlFormTests
         End Using
     End Sub
 
-    ''' <summary>Screen size 大 (J22): the window and every control and font at 1.5 times, except NUD_DispData.</summary>
+    ''' <summary>Screen size 大: the window and every control and font at 1.5 times, except NUD_DispData.</summary>
     <Fact>
     Public Sub ScreenSizeLarge_ScalesTheWindowAndItsControls_ExceptTheNumberBox()
         Using H As New MainFormHarness()

@@ -97,7 +97,7 @@ Public Class DataFileTests
         Return ClsHit.Select(Function(C) C.Int64_RecodeNo).ToArray
     End Function
 
-    ''' <summary>主画面：登録した伝票を先頭・次・最終で呼び出し、番号で見つけ、検索し、削除する（J8-J10, J12, J13）</summary>
+    ''' <summary>主画面：登録した伝票を先頭・次・最終で呼び出し、番号で見つけ、検索し、削除する</summary>
     <Fact>
     Public Sub MainWindow_SavedSlipsAreShownAgainFoundSearchedAndDeleted()
         Using H As New MainFormHarness()

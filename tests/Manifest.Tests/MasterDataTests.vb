@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports Manifest_SolvoVio
 
 ''' <summary>
-''' Master data through the loaded main form: the slip list (J11), a master picked from a field's list (J5),
-''' a master registered from a field's write button (J7) and found by its code on leaving the field (J6).
+''' Master data through the loaded main form: the slip list, a master picked from a field's list,
+''' a master registered from a field's write button and found by its code on leaving the field.
 ''' </summary>
 <Collection("Globals")>
 Public Class MasterDataTests

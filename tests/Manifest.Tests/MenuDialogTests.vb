@@ -64,7 +64,7 @@ Public Class MenuDialogTests
         End Using
     End Sub
 
-    ''' <summary>J26: ヘルプ > バージョン情報 shows the program's version in a modal box.</summary>
+    ''' <summary>ヘルプ > バージョン情報 shows the program's version in a modal box.</summary>
     <Fact>
     Public Sub VersionMenu_ShowsTheProgramsVersion()
         Using H As New MainFormHarness()

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Manifest_SolvoVio
 
 ''' <summary>
-''' Printing a slip (J14, J15), the printer setting (J16) and the print layout (J17), through the loaded main form.
+''' Printing a slip, the printer setting and the print layout, through the loaded main form.
 ''' Pages are printed through a PreviewPrintController; under Mono that still needs an installed printer
 ''' (CUPS with cups-pdf: the tests use the first installed one).
 ''' </summary>
@@ -130,7 +130,7 @@ Public Class PrintTests
         End Using
     End Sub
 
-    ''' <summary>#18: a real print to the PDF printer (cups-pdf, into ~/PDF) puts a value at its layout position
+    ''' <summary>A real print to the PDF printer (cups-pdf, into ~/PDF) puts a value at its layout position
     ''' (X in tenths, Y in sixths of an inch; the page read with pdftotext -bbox, in points).</summary>
     <Fact>
     Public Sub PrintSlip_ToThePdfPrinter_PutsAValueAtItsLayoutPosition()

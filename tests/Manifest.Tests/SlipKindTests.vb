@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Manifest_SolvoVio
 
 ''' <summary>
-''' The five slip kinds of the main window (J1), a new blank slip (J3) and entering fields (J4),
+''' The five slip kinds of the main window, a new blank slip and entering fields,
 ''' through the loaded main form.
 ''' </summary>
 <Collection("Globals")>
@@ -134,7 +134,7 @@ Public Class SlipKindTests
         End Using
     End Sub
 
-    ''' <summary>J2: a new A slip takes the field table's 旧/新様式, and switching it swaps the form's check boxes.</summary>
+    ''' <summary>A new A slip takes the field table's 旧/新様式, and switching it swaps the form's check boxes.</summary>
     <Fact>
     Public Sub ASlipVariant_NewSlipTakesTheInitialValue_AndSwitchingSwapsTheCheckBoxes()
         Using H As New MainFormHarness()
