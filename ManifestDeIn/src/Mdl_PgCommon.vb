@@ -1,5 +1,5 @@
 ''' <summary>
-''' The main window's start calls (Form1_Load) and the program-wide globals of part 001.
+''' The main window's start calls (Form1_Load) and the program-wide globals of ManifestDeIn.
 ''' </summary>
 Public Module Mdl_PgCommon
     '伝票データの自社伝票№のフィールド名
