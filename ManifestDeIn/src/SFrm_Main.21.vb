@@ -38,12 +38,12 @@ Partial Public Class SFrm_Main
 
                     '自社伝票№の色を赤にする。
                     Dim GB_DenpyoNo_BackColor As Color
-                    Dim Lbl_JisyaTyokaDenpyouNo_BackColor As Color
+                    Dim Lbl_JisyaDenpyouNo_BackColor As Color
                     Dim Lbl_DenpyouKind_BackColor As Color
 
                     ' Saved before turning red so the Finally block can restore them.
                     GB_DenpyoNo_BackColor = GB_DenpyoNo.GBBackColor
-                    Lbl_JisyaTyokaDenpyouNo_BackColor = Lbl_JisyaDenpyouNo.BackColor
+                    Lbl_JisyaDenpyouNo_BackColor = Lbl_JisyaDenpyouNo.BackColor
                     Lbl_DenpyouKind_BackColor = Lbl_DenpyouKind.BackColor
 
                     Try
@@ -70,7 +70,7 @@ Partial Public Class SFrm_Main
                     Finally
                         ' This block also runs when the user answers No and Return leaves early,
                         ' so the colours are always put back.
-                        Lbl_JisyaDenpyouNo.BackColor = Lbl_JisyaTyokaDenpyouNo_BackColor
+                        Lbl_JisyaDenpyouNo.BackColor = Lbl_JisyaDenpyouNo_BackColor
                         Lbl_DenpyouKind.BackColor = Lbl_DenpyouKind_BackColor
                         GB_DenpyoNo.GBBackColor = GB_DenpyoNo_BackColor
                         GB_DenpyoNo.Refresh()
