@@ -2,7 +2,7 @@
 ''' The registration-key (licence) check at start. The key scheme of the product is not part of this
 ''' code, so Fnc_InputRegKeyCheck knows no key and refuses every one: without a verified registration
 ''' ClsPub_PG_RUN_INFO.Int32_Priority01 stays 0 and the main window shows its simple-edition message
-''' and closes (SFrm_Main.8.vb). Nothing in the program sets the verified state.
+''' and closes (SFrm_Main.FormLoad.vb). Nothing in the program sets the verified state.
 ''' </summary>
 Public Module Mdl_RegKey
 

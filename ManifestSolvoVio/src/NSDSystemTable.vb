@@ -4,8 +4,8 @@ Option Explicit On
 ''' 台帳（テーブル）の番号・名称と伝票番号の設定。各台帳のレコードクラスは NSDSystemTable.Records.vb。
 ''' </summary>
 ''' <remarks>
-''' 台帳番号は Tbl_ServerKanri から Tbl_MAX - 1 まで（SFrm_Main.8.vb の一覧・登録画面の作成ループ）。
-''' 伝票台帳は 13 番（SFrm_Main.20.vb の ClsPub_SystemTableWrite(13, 2) が番号で参照する）。
+''' 台帳番号は Tbl_ServerKanri から Tbl_MAX - 1 まで（SFrm_Main.FormLoad.vb の一覧・登録画面の作成ループ）。
+''' 伝票台帳は 13 番（SFrm_Main.NewRecordAndSearch.vb の ClsPub_SystemTableWrite(13, 2) が番号で参照する）。
 ''' </remarks>
 Partial Public Class NSDSystemTable
     Implements IDisposable

@@ -5,11 +5,11 @@ Option Explicit On
 ''' </summary>
 ''' <remarks>
 ''' 項目表は伝票台帳（TableNo.Tbl_Denpyou）が伝票種類 1～5 毎に１つ、その他の台帳が１つ（伝票種類の指定は問わない）。
-''' 行番号が項目番号で、SFrm_Main.11～15.vb の InitControl_* の Case 番号と同じ。Str_Name は画面に出す項目名
+''' 行番号が項目番号で、SFrm_Main.*ControlInit.vb の InitControl_* の Case 番号と同じ。Str_Name は画面に出す項目名
 ''' （入力時の案内・必須入力のメッセージ）、Str_FieldName は項目を保存するレコード（NSDSystemTable.Records.vb）の
 ''' フィールド名で、GetTableFieldName が返す。
 ''' 関連項目番号（Str_LinkFieldNo）は関連台帳（Int_LinkTableNo）の項目表の行番号を "+" で結合し、
-''' "O" で区切った候補を先頭から使う（SFrm_Main.18.vb SetData_AnyCtrl）。'～' は文字のまま付ける。
+''' "O" で区切った候補を先頭から使う（SFrm_Main.CheckBoxAndHelpListEvents.vb SetData_AnyCtrl）。'～' は文字のまま付ける。
 ''' </remarks>
 Public Class NSDSystemTableWrite
     Implements IDisposable
@@ -80,7 +80,7 @@ Public Class NSDSystemTableWrite
         Kind_CheckBox = 1
     End Enum
 
-    '値はビットで判定される（SFrm_Main.19.vb の And Style_SetComboBoxValue）
+    '値はビットで判定される（SFrm_Main.PrintAndWrite.vb の And Style_SetComboBoxValue）
     Public Enum NSD_INPUT_SPECIALLY_STYLE
         Style_Normal = 0
         'レコード№を TextBox.Tag に持つ
@@ -221,7 +221,7 @@ Public Class NSDSystemTableWrite
 #Region "項目表の作成"
     '**************************************************************
     '機能） 全台帳・全伝票種類の項目表を作成する
-    '引数） 未使用（SFrm_Main.8.vb の起動時に (Nothing, -1, -1)）
+    '引数） 未使用（SFrm_Main.FormLoad.vb の起動時に (Nothing, -1, -1)）
     '**************************************************************
     Public Sub Init_InputInfo(ByVal ObjVal_Owner As Object, ByVal IntVal_TableNo As Integer, ByVal IntVal_KindNo As Integer)
         Try
@@ -259,7 +259,7 @@ Public Class NSDSystemTableWrite
 
     '**************************************************************
     '機能） 全伝票種類のカーソル移動順を作成する（項目表の作成後）
-    '引数） 未使用（SFrm_Main.8.vb の起動時に (Nothing, -1, False)）
+    '引数） 未使用（SFrm_Main.FormLoad.vb の起動時に (Nothing, -1, False)）
     '**************************************************************
     Public Sub Init_DenpyouMoveInfo(ByVal ObjVal_Owner As Object, ByVal IntVal_KindNo As Integer, ByVal BlnVal_Reset As Boolean)
         Try
@@ -382,7 +382,7 @@ Public Class NSDSystemTableWrite
 
 #Region "伝票の項目表"
     '**************************************************************
-    '機能） 伝票種類 1 一般廃棄物管理票（SFrm_Main.11.vb InitControl_ManifestWastes）
+    '機能） 伝票種類 1 一般廃棄物管理票（SFrm_Main.WastesControlInit.vb InitControl_ManifestWastes）
     '**************************************************************
     Private Function InitItem_ManifestWastes() As ArrayList
         Dim ClsWk_List As New ArrayList
@@ -442,7 +442,7 @@ Public Class NSDSystemTableWrite
     End Function
 
     '**************************************************************
-    '機能） 伝票種類 2 産業廃棄物管理票 A票 直行用（SFrm_Main.12.vb）。行 145 は旧様式(0)／新様式(1)
+    '機能） 伝票種類 2 産業廃棄物管理票 A票 直行用（SFrm_Main.NonstopControlInit.vb）。行 145 は旧様式(0)／新様式(1)
     '**************************************************************
     Private Function InitItem_Manifest_IndustrialWaste_A_Nonstop() As ArrayList
         Dim ClsWk_List As New ArrayList
@@ -600,7 +600,7 @@ Public Class NSDSystemTableWrite
     End Function
 
     '**************************************************************
-    '機能） 伝票種類 3 産業廃棄物管理票 A票 積替用（SFrm_Main.13.vb）
+    '機能） 伝票種類 3 産業廃棄物管理票 A票 積替用（SFrm_Main.TransshipmentControlInit.vb）
     '**************************************************************
     Private Function InitItem_Manifest_IndustrialWaste_A_Transshipment() As ArrayList
         Dim ClsWk_List As New ArrayList
@@ -731,7 +731,7 @@ Public Class NSDSystemTableWrite
     End Function
 
     '**************************************************************
-    '機能） 伝票種類 4 建設系廃棄物管理票（SFrm_Main.14.vb）。行 72 は自動集計の合計
+    '機能） 伝票種類 4 建設系廃棄物管理票（SFrm_Main.ConstructionControlInit.vb）。行 72 は自動集計の合計
     '**************************************************************
     Private Function InitItem_Manifest_IndustrialWaste_Construction_Relation_Waste() As ArrayList
         Dim ClsWk_List As New ArrayList
@@ -947,7 +947,7 @@ Public Class NSDSystemTableWrite
     End Function
 
     '**************************************************************
-    '機能） 伝票種類 5 事務系一般廃棄物管理票（SFrm_Main.15.vb）
+    '機能） 伝票種類 5 事務系一般廃棄物管理票（SFrm_Main.ClericalControlInit.vb）
     '**************************************************************
     Private Function InitItem_ManifestClericalWastes() As ArrayList
         Dim ClsWk_List As New ArrayList

@@ -190,7 +190,7 @@ Public Class NSDTextBox
 
     ''' <summary>
     ''' False:この入力欄としては動作しない（イベントを通知しない）。自社伝票№のテキストボックスは全伝票種類で
-    ''' 共用するので、選ばれていない伝票種類の側を止める（SFrm_Main.20.vb）。TextBox の Enabled は変えない。
+    ''' 共用するので、選ばれていない伝票種類の側を止める（SFrm_Main.NewRecordAndSearch.vb）。TextBox の Enabled は変えない。
     ''' </summary>
     Public Property Enabled As Boolean
         Get

@@ -3,7 +3,7 @@ Imports Manifest_SolvoVio
 
 ''' <summary>
 ''' 台帳データファイル（Cls_Main_Init.InitDataFileInfo → Mdl_Common.ClsPub_DataFile）、各テストは一時データフォルダで。
-''' 書込・検索の呼び方は SFrm_Main.19.vb WriteData、20.vb GetSearchDataList / GetSearchOneDataNo と同じ。
+''' 書込・検索の呼び方は SFrm_Main.PrintAndWrite.vb WriteData、SFrm_Main.NewRecordAndSearch.vb GetSearchDataList / GetSearchOneDataNo と同じ。
 ''' </summary>
 <Collection("Globals")>
 Public Class DataFileTests

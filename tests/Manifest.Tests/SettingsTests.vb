@@ -153,7 +153,7 @@ Public Class SettingsTests
             Assert.Equal(CStr(C(2)), Txt.Text)
         Next
 
-        ' The search bar passes its NSDTextBox boxes (SFrm_Main.20.vb).
+        ' The search bar passes its NSDTextBox boxes (SFrm_Main.NewRecordAndSearch.vb).
         Dim TxtSearch() As NSDTextBox = {New NSDTextBox With {.SetTextBox = New TextBox With {.Text = "7"}}}
         SetAutoNoCount(Info, NSDSystemTable.TableNo.Tbl_Denpyou, 0,
                        New NSDSystemTable.NSDDenpyouNo_Info With {.Int_DenpyoNoStyle = NSDDataFile.NSD_DENPYOU_NO_STYLE.STYLE_NO}, TxtSearch)

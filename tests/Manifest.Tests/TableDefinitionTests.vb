@@ -8,7 +8,7 @@ Imports Manifest_SolvoVio
 ''' </summary>
 Public Class TableDefinitionTests
 
-    '伝票種類 1～5 の最後の行番号（SFrm_Main.11～15.vb の配列の上限）
+    '伝票種類 1～5 の最後の行番号（SFrm_Main.*ControlInit.vb の配列の上限）
     Private Shared ReadOnly IntLastRow As Integer() = {-1, 47, 145, 118, 203, 43}
 
     Private Shared Function NewTables() As NSDSystemTableWrite
@@ -25,7 +25,7 @@ Public Class TableDefinitionTests
     <Fact>
     Public Sub SlipTables_SizeTheFormBuffers_AndEveryRowStoresIntoItsRecordOnce()
         Dim ClsTables As NSDSystemTableWrite = NewTables()
-        '伝票台帳は 13 番（SFrm_Main.20.vb）、その行 145 は旧／新様式のコンボ
+        '伝票台帳は 13 番（SFrm_Main.NewRecordAndSearch.vb）、その行 145 は旧／新様式のコンボ
         Assert.Equal(13, CInt(NSDSystemTable.TableNo.Tbl_Denpyou))
         With ClsTables(13, 2).Items(145)
             Assert.Equal("Str_DenpyouSubKind", .Str_FieldName)
@@ -76,7 +76,7 @@ Public Class TableDefinitionTests
                 Dim IntKindSlots As Integer() = Enumerable.Range(0, ClsItems.Length).Where(Function(R) ClsItems(R).Int_ControlKind = IntKind).Select(Function(R) IntSlots(R)).ToArray
                 Assert.Equal(Enumerable.Range(0, IntCount), IntKindSlots.OrderBy(Function(N) N))
             Next
-            '自社伝票№（行 0 = テキストボックス 0）が移動順の先頭（SFrm_Main.20.vb の Cls_CtrlMoveInfo(0)）
+            '自社伝票№（行 0 = テキストボックス 0）が移動順の先頭（SFrm_Main.NewRecordAndSearch.vb の Cls_CtrlMoveInfo(0)）
             Assert.Equal(0, IntSlots(0))
             Dim IntMove As Integer() = ClsTables.DenpyouMoveInfo(IntStyle).List.Select(Function(M) M.IntCls_IndexNo).ToArray
             Assert.Equal(0, IntMove(0))
