@@ -147,7 +147,7 @@ Partial Public Class SFrm_Main
                                 ' only when its text box exists.
                                 If Cls_WorkDenpyoDataInfo.Int_Kind = NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop Then
                                     If IsNothing(Txt_IndustrialWaste_A_Nonstop_DKIND) = False Then
-                                        Txt_IndustrialWaste_A_Nonstop_DKIND.SetTextBox.Text = ClsPub_SystemTableWrite(13, 2).Items(145).Str_InitValue
+                                        Txt_IndustrialWaste_A_Nonstop_DKIND.SetTextBox.Text = ClsPub_SystemTableWrite(TableNo.Tbl_Denpyou, NSD_DenpyoDataInfo.NSD_DENPYOU_KIND.D_Manifest_IndustrialWaste_A_Nonstop).Items(145).Str_InitValue
                                     End If
                                 End If
                             End If

@@ -102,8 +102,8 @@ Partial Public Class NSDManifest
                 Cls_PrinterInfo.SetInfomation(StrCstCls_MyName, True)
 
                 '伝票帳票スタイル情報セット - スタイル 5 がない場合
-                If Not Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(5) Then
-                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, 5, True)
+                If Not Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(CstIntPub_DStyle_ManifestClericalWastes) Then
+                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, CstIntPub_DStyle_ManifestClericalWastes, True)
                 End If
 
                 Cls_DenpyoReadStructureInfo = New NSDClass.NSD_DenpyoReadStructureInfo

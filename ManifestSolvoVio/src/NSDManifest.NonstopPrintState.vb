@@ -618,10 +618,10 @@ Partial Public Class NSDManifest
                 ' tests only the style number and not the name, so if any caller has already
                 ' registered style 3, no entry is added under this class's name. Like its
                 ' siblings (1, 2, 4) it registers its own slip number, 3 (積替).
-                If Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(3) = False Then
+                If Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(CstIntPub_DStyle_ManifestIndustrialWaste_A_Transshipment) = False Then
                     ' The entry is added here and never removed by Dispose, so it lasts as long as
                     ' the shared registry.
-                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, 3, True)
+                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, CstIntPub_DStyle_ManifestIndustrialWaste_A_Transshipment, True)
                 End If
 
                 ' Same pattern as the printer info. It is reached only if the printer info and

@@ -362,10 +362,10 @@ Partial Public Class NSDManifest
                 ' is missing. Constructing this class again then does not register the same
                 ' number a second time. IsStyleNo and AddItem must use the same number, or the
                 ' check no longer guards the add.
-                If ClsPub_DenpyouStyleInfo.IsStyleNo(4) = False Then
+                If ClsPub_DenpyouStyleInfo.IsStyleNo(CstIntPub_DStyle_ManifestIndustrialWaste_Construction_Relation_Waste) = False Then
                     'RD(txtStyle1)に登録されていない場合
                     '帳票定義に登録されていなければ・・・
-                    ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, 4, True)
+                    ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, CstIntPub_DStyle_ManifestIndustrialWaste_Construction_Relation_Waste, True)
 
                 End If
 

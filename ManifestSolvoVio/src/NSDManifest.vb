@@ -46,8 +46,8 @@ Partial Public Class NSDManifest
 
                 ' The style list in Mdl_Common is shared by every instance. Checking for style 1
                 ' first stops a second instance from adding it again.
-                If Not Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(1) Then
-                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, 1, True)
+                If Not Mdl_Common.ClsPub_DenpyouStyleInfo.IsStyleNo(CstIntPub_DStyle_ManifestWastes) Then
+                    Mdl_Common.ClsPub_DenpyouStyleInfo.AddItem(StrCstCls_MyName, CstIntPub_DStyle_ManifestWastes, True)
                 End If
 
                 If Cls_DenpyoReadStructureInfo Is Nothing Then

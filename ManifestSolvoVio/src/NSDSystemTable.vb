@@ -5,7 +5,7 @@ Option Explicit On
 ''' </summary>
 ''' <remarks>
 ''' 台帳番号は Tbl_ServerKanri から Tbl_MAX - 1 まで（SFrm_Main.FormLoad.vb の一覧・登録画面の作成ループ）。
-''' 伝票台帳は 13 番（SFrm_Main.NewRecordAndSearch.vb の ClsPub_SystemTableWrite(13, 2) が番号で参照する）。
+''' 伝票台帳は 13 番（Tbl_Denpyou）。
 ''' </remarks>
 Partial Public Class NSDSystemTable
     Implements IDisposable
