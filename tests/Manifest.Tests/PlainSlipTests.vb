@@ -31,7 +31,7 @@ Public Class PlainSlipTests
         H.Pump(50)
     End Sub
 
-    ''' <summary>after saving an edited slip the change count follows the record, so it can be saved again and deleted.</summary>
+    ''' <summary>After saving an edited slip the change count follows the record, so it can be saved again and deleted.</summary>
     <Fact>
     Public Sub EditedSlip_CanBeSavedAgainAndDeleted()
         Using H As New MainFormHarness()
@@ -51,7 +51,7 @@ Public Class PlainSlipTests
         End Using
     End Sub
 
-    ''' <summary>on a kind with check boxes, a slip whose only change is in a text box is saved.</summary>
+    ''' <summary>On a kind with check boxes, a slip whose only change is in a text box is saved.</summary>
     <Fact>
     Public Sub KindWithCheckBoxes_TextOnlyChange_IsSaved()
         Using H As New MainFormHarness()
@@ -65,7 +65,7 @@ Public Class PlainSlipTests
         End Using
     End Sub
 
-    ''' <summary>ticking a check box of a loaded slip enables 登録 when the box is left, as a changed text box does.</summary>
+    ''' <summary>Ticking a check box of a loaded slip enables 登録 when the box is left, as a changed text box does.</summary>
     <Fact>
     Public Sub LoadedSlip_TickedCheckBox_EnablesWrite()
         Using H As New MainFormHarness()
@@ -86,7 +86,7 @@ Public Class PlainSlipTests
         End Using
     End Sub
 
-    ''' <summary>on the construction slip (check boxes between the fields) the automatic total of the
+    ''' <summary>On the construction slip (check boxes between the fields) the automatic total of the
     ''' quantities lands in its 数量 合計 box, not in the box at the same text-box position.</summary>
     <Fact>
     Public Sub ConstructionSlip_QuantityTotal_IsShownInItsTotalBox()
@@ -100,7 +100,7 @@ Public Class PlainSlipTests
         End Using
     End Sub
 
-    ''' <summary>after a search that finds nothing, navigation goes over all stored slips, not the earlier hits.</summary>
+    ''' <summary>After a search that finds nothing, navigation goes over all stored slips, not the earlier hits.</summary>
     <Fact>
     Public Sub SearchWithNoHit_NavigationGoesOverAllSlips()
         Using H As New MainFormHarness()
