@@ -270,13 +270,6 @@ Partial Public Class SFrm_Main
                                 Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
                             End If
 
-                        Catch ex As Exception
-                            'エラーが発生したら、読込みをリトライする
-                            IntCnt += 1
-                            If IntCnt < IntPub_FileReadWriteRetryCount Then
-                                BlnReTry = True
-                                System.Threading.Thread.Sleep(IntPub_FileReadWriteRetryTime)
-                            End If
                         Finally
                             RFS.Close()
                             myInfoData0.State = Nothing
@@ -284,6 +277,7 @@ Partial Public Class SFrm_Main
                         End Try
                     End Using
                     Catch ex As Exception
+                        'エラーが発生したら、読込みをリトライする
                         IntCnt += 1
                         If IntCnt < IntPub_FileReadWriteRetryCount Then
                             BlnReTry = True
