@@ -192,7 +192,8 @@ Partial Public Class NSDFile
 
                 If Not BlnCls_StopCopyFolder Then
 
-                    ' Set before the wait and cleared at the end of the file step.
+                    ' Set before the wait and cleared at the end of the file step, or in the
+                    ' Catch when the step fails.
                     ' CopyFolder_EndCallBack waits on this flag, so the end event cannot fire
                     ' while a file has been found but not yet counted in
                     ' IntCls_CopyFolder_CopyFileCounter.
@@ -307,6 +308,8 @@ Partial Public Class NSDFile
                 End If
 
             Catch ex As Exception
+
+                BlnCls_CopyFolder_WaiteCopyFile = False
 
             End Try
 

@@ -94,6 +94,13 @@ Public Class NSDFileTests
             Assert.Equal(3, LstAdded.Count)
             Assert.Equal(4, LstFolderEnd.Count)
         End Using
+
+        ' A handler that throws loses only its own file; the run still ends.
+        Using Cls As New NSDFile.NSDCopyFolder
+            Dim EvtEnd As New ManualResetEventSlim(False)
+            Cls.CopyFolder(P("src"), P("dst"), True, Sub(s, e) Throw New IOException(), Nothing, Nothing, Nothing, Sub(s, e) EvtEnd.Set(), Nothing)
+            WaitFor(EvtEnd)
+        End Using
     End Sub
 
     <Fact>
