@@ -232,7 +232,7 @@ Partial Public Class NSDFile
 
                             ' Skipped files are counted here. Files that go to the copier are
                             ' counted in CopyFolder_CopyFileEndCallback instead.
-                            IntCls_SkipFileCount += 1
+                            Interlocked.Increment(IntCls_SkipFileCount)
 
                             Cls_SkipInfo = New NSDFile.NSDCopyFolder.NSD_CopyFolderInfo
                             Cls_SkipInfo.Int_FileCount = IntCls_CopyFileCount
@@ -244,7 +244,7 @@ Partial Public Class NSDFile
 
                             ' Incremented before CopyFile so the wait loops see this copy.
                             ' CopyFolder_CopyFileEndCallback is the only place that decrements it.
-                            IntCls_CopyFolder_CopyFileCounter += 1
+                            Interlocked.Increment(IntCls_CopyFolder_CopyFileCounter)
 
                             Cls_CopyFile = New NSDFile.NSDCopyFile
 
@@ -476,12 +476,12 @@ Partial Public Class NSDFile
                 ' Counting and the decrement run even after a stop. Skipping them would leave
                 ' CopyFolder_EndCallBack waiting forever.
                 If e.SkipData Then
-                    IntCls_SkipFileCount += 1
+                    Interlocked.Increment(IntCls_SkipFileCount)
                 Else
-                    IntCls_CopyFileCount += 1
+                    Interlocked.Increment(IntCls_CopyFileCount)
                 End If
 
-                IntCls_CopyFolder_CopyFileCounter -= 1
+                Interlocked.Decrement(IntCls_CopyFolder_CopyFileCounter)
 
                 If Not BlnCls_StopCopyFolder Then
 
