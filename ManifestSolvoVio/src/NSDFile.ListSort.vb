@@ -298,13 +298,13 @@ Partial Public Class NSDFile : Implements IDisposable
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).Name, FileInfoMid.Name, Me.IntCls_ComparisonType)
                                     Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).FullName, FileInfoMid.FullName, Me.IntCls_ComparisonType)
-                                    ' A lower name only counts as lower when the size is also
-                                    ' smaller. Otherwise the item is treated as higher and the
-                                    ' scan stops. For example, "a.txt" of 10 bytes against a pivot
-                                    ' "b.txt" of 5 bytes stops the scan.
+                                    ' The name decides. Between equal names a smaller size
+                                    ' counts as lower, and any other size as higher, so the scan
+                                    ' stops. For example, "a.txt" of 10 bytes against a pivot
+                                    ' "a.txt" of 5 bytes in another folder stops the scan.
                                     Case NSD_FILE_SEARCH_SORT_STYLE.FileName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).Name, FileInfoMid.Name, Me.IntCls_ComparisonType)
-                                        If Int_Compare < 0 Then
+                                        If Int_Compare = 0 Then
                                             If Cls_FileInfo(IntLoc_List_I).Length < FileInfoMid.Length Then
                                                 Int_Compare = -1
                                             Else
@@ -313,7 +313,7 @@ Partial Public Class NSDFile : Implements IDisposable
                                         End If
                                     Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_I).FullName, FileInfoMid.FullName, Me.IntCls_ComparisonType)
-                                        If Int_Compare < 0 Then
+                                        If Int_Compare = 0 Then
                                             If Cls_FileInfo(IntLoc_List_I).Length < FileInfoMid.Length Then
                                                 Int_Compare = -1
                                             Else
@@ -355,9 +355,9 @@ Partial Public Class NSDFile : Implements IDisposable
 
                                     Case NSD_FILE_SEARCH_SORT_STYLE.FileName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_J).Name, FileInfoMid.Name, Me.IntCls_ComparisonType)
-                                        ' Mirror of the left scan: a higher name only stays higher
-                                        ' when the size is also larger.
-                                        If Int_Compare > 0 Then
+                                        ' Mirror of the left scan: between equal names a larger
+                                        ' size counts as higher.
+                                        If Int_Compare = 0 Then
                                             If Cls_FileInfo(IntLoc_List_J).Length > FileInfoMid.Length Then
                                                 Int_Compare = 1
                                             Else
@@ -366,7 +366,7 @@ Partial Public Class NSDFile : Implements IDisposable
                                         End If
                                     Case NSD_FILE_SEARCH_SORT_STYLE.FullPathName_FileSize
                                         Int_Compare = String.Compare(Cls_FileInfo(IntLoc_List_J).FullName, FileInfoMid.FullName, Me.IntCls_ComparisonType)
-                                        If Int_Compare > 0 Then
+                                        If Int_Compare = 0 Then
                                             If Cls_FileInfo(IntLoc_List_J).Length > FileInfoMid.Length Then
                                                 Int_Compare = 1
                                             Else

@@ -261,6 +261,10 @@ Public Class NSDFileTests
             WaitFor(EvtEnd)
         End Using
         Assert.Equal("src,m,z", StrFolders)
+
+        ' Name first, size only between equal names: sizes falling as names rise stay in name order.
+        MakeFile("src/0.txt", "4444")
+        Assert.Equal("0.txt,C.txt,a.txt,b.txt", ListFileNames(NSDFile.NSD_FileList_Sort_Style.LastSort, NSDFile.NSD_FILE_SEARCH_DATA_INFO.NSD_FILE_SEARCH_SORT_STYLE.FileName_FileSize))
     End Sub
 
     <Fact>
