@@ -478,11 +478,13 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
                             ' Scans backwards. DeleteEndPosition is always the file offset just
                             ' past the byte at Idx_Buff, with carried bytes counted at their real
                             ' offsets.
+                            ' A break that ends the file belongs to the last line, so a match there,
+                            ' where DeleteEndPosition still equals FileWritePosition, is not counted.
                             Dim Idx_Buff As Integer = Read_Buffer.Length() - 1
                             Select Case FileEncode.Length
                                 Case 1
                                     Do While Idx_Buff >= 0
-                                        If Read_Buffer(Idx_Buff) = FileEncode(0) Then
+                                        If DeleteEndPosition < FileWritePosition AndAlso Read_Buffer(Idx_Buff) = FileEncode(0) Then
                                             CutLineCount = CutLineCount - 1
                                             Index += 1
                                             ' FileWritePosition is set just past the break, so the
@@ -513,7 +515,7 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
                                             End If
                                             Exit Do
                                         End If
-                                        If Read_Buffer(Idx_Buff - 1) = FileEncode(0) AndAlso _
+                                        If DeleteEndPosition < FileWritePosition AndAlso Read_Buffer(Idx_Buff - 1) = FileEncode(0) AndAlso _
                                             Read_Buffer(Idx_Buff) = FileEncode(1) Then
                                             CutLineCount = CutLineCount - 1
                                             Index += 1
@@ -541,7 +543,7 @@ Read_Buffer(ReferenceByte - 1) = FileEncode(1) Then
                                             End If
                                             Exit Do
                                         End If
-                                        If Read_Buffer(Idx_Buff - 3) = FileEncode(0) AndAlso _
+                                        If DeleteEndPosition < FileWritePosition AndAlso Read_Buffer(Idx_Buff - 3) = FileEncode(0) AndAlso _
                                             Read_Buffer(Idx_Buff - 2) = FileEncode(1) AndAlso _
                                             Read_Buffer(Idx_Buff - 1) = FileEncode(2) AndAlso _
                                             Read_Buffer(Idx_Buff) = FileEncode(3) Then

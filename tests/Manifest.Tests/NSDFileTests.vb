@@ -302,6 +302,10 @@ Public Class NSDFileTests
             Assert.Equal("c" & vbCrLf & "d", File.ReadAllText(StrFile))
             Assert.Equal(1L, Cls.DeleteEndLineCount(StrFile, 1, ClsUtf8, vbCrLf))
             Assert.Equal("c" & vbCrLf, File.ReadAllText(StrFile))
+            ' A break that ends the file belongs to the last line.
+            File.WriteAllText(StrFile, "c" & vbCrLf & "d" & vbCrLf, ClsUtf8)
+            Assert.Equal(1L, Cls.DeleteEndLineCount(StrFile, 1, ClsUtf8, vbCrLf))
+            Assert.Equal("c" & vbCrLf, File.ReadAllText(StrFile))
 
             ' A read size of 6 splits CR LF across reads; the break is still counted once.
             File.WriteAllText(StrFile, "abcde" & vbCrLf & "fgh" & vbCrLf & "ij", ClsUtf8)
