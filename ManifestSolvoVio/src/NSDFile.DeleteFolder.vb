@@ -18,8 +18,8 @@ Partial Public Class NSDFile
 
         Private Cls_FileAndFolder_GetList As NSDFile
         ''' <summary>
-        ''' Set to Running when DeleteFolder starts, and set back to NotRunning only on the failure
-        ''' path.
+        ''' Set to Running when DeleteFolder starts, and set back to NotRunning on the failure path
+        ''' or when the walk ends.
         ''' </summary>
         Private IntCls_DeleteFolderRun As NSD_File_Run_Style
         ''' <summary>
@@ -86,7 +86,7 @@ Partial Public Class NSDFile
                 IntCls_EndStyle = NSDDeleteFolder_EndStyle.ErrStop
             Finally
                 ' The cleanup below runs only when GetFileList failed or was never called. On
-                ' success the handlers stay attached and the run state stays Running.
+                ' success DeleteFolder_EndCallBack does it when the walk ends.
                 If BlnR = False Then
                     ' A failure with no more specific end state is reported as ErrStop.
                     If IntCls_EndStyle = NSDDeleteFolder_EndStyle.NoErr Then
@@ -326,10 +326,15 @@ Partial Public Class NSDFile
             Catch ex As Exception
 
             Finally
-                ' The list's collections are released even when the end handler throws.
+                ' The list's collections are released and the run's handlers detached even
+                ' when the end handler throws.
                 If Cls_FileAndFolder_GetList Is Nothing = False Then
                     Call Cls_FileAndFolder_GetList.Dispose_GetFileList_Collections()
                 End If
+                Call RemoveHandler_Event_DeleteFolderOneFile()
+                Call RemoveHandler_Event_DeleteFolderOneFolder()
+                Call RemoveHandler_Event_DeleteFolderEnd()
+                IntCls_DeleteFolderRun = NSD_File_Run_Style.NotRunning
             End Try
         End Sub
 

@@ -185,6 +185,23 @@ Public Class NSDFileTests
         End Using
         Assert.Equal(NSDFile.NSDDeleteFolder.NSDDeleteFolder_EndStyle.UserStop, IntEnd)
         Assert.True(File.Exists(P("keep", "x.txt")))
+
+        ' When a run ends, its handlers are let go, so a second run on the same object reaches
+        ' only its own.
+        MakeFile("twice/x.txt", "x")
+        Dim IntEndCount As Integer = 0
+        Using Cls As New NSDFile.NSDDeleteFolder
+            EvtEnd.Reset()
+            Assert.True(Cls.DeleteFolder(P("keep"), Nothing, Nothing,
+                                         Sub(s, e)
+                                             IntEndCount += 1
+                                             EvtEnd.Set()
+                                         End Sub))
+            WaitFor(EvtEnd)
+            Assert.True(SpinWait.SpinUntil(Function() Cls.IsDeleteFolderRunning = NSDFile.NSD_File_Run_Style.NotRunning, 20000))
+            Assert.True(Cls.DeleteFolder(P("twice")))
+            Assert.Equal(1, IntEndCount)
+        End Using
     End Sub
 
     <Fact>
