@@ -27,8 +27,8 @@ Partial Public Class NSDFile
         ''' </summary>
         Private BlnCls_StopDeleteFolder As Boolean
         ''' <summary>
-        ''' This is the final state sent with the end event. The callbacks change it only to
-        ''' UserStop.
+        ''' This is the final state sent with the end event. The callbacks change it to UserStop,
+        ''' or to ErrStop when a file or folder cannot be deleted.
         ''' </summary>
         Private IntCls_EndStyle As NSDDeleteFolder_EndStyle
 
@@ -230,8 +230,8 @@ Partial Public Class NSDFile
         ''' コールバック関数 ファイル単位で行う場合
         ''' </summary>
         Private Sub DeleteFolder_OneFileCallBack(sender As Object, e As NSDFileFolderListEventArgs)
-            ' Any error, including a failed delete, is swallowed here. The walk goes on and the
-            ' end state is not changed.
+            ' A failed delete is recorded as ErrStop and the walk goes on. Any other error is
+            ' swallowed here.
             Try
                 ' After a stop, each later callback only asks the walk to stop again and keeps
                 ' UserStop.
@@ -251,7 +251,9 @@ Partial Public Class NSDFile
                         IntCls_EndStyle = NSDDeleteFolder_EndStyle.UserStop
                     Else
                         'ファイルを削除する
-                        Call Cls_File.DeleteFile(e.AddPath)
+                        If Cls_File.DeleteFile(e.AddPath) = False Then
+                            IntCls_EndStyle = NSDDeleteFolder_EndStyle.ErrStop
+                        End If
                     End If
 
                     EventClass = Nothing
@@ -271,7 +273,8 @@ Partial Public Class NSDFile
         ''' コールバック関数 すべてのフォルダ単位で行う場合
         ''' </summary>
         Private Sub DeleteFolder_OneAllFolderCallBack(sender As Object, e As NSDFileFolderListEventArgs)
-            ' Any error, including a failed folder delete, is swallowed here and the walk goes on.
+            ' A failed folder delete, or any other error here, is recorded as ErrStop and the
+            ' walk goes on.
             Try
                 If BlnCls_StopDeleteFolder = False Then
                     '中止を行っていない場合
@@ -294,8 +297,8 @@ Partial Public Class NSDFile
                             DirInfo.Attributes = DirInfo.Attributes Xor IO.FileAttributes.ReadOnly
                         End If
                         ' DirectoryInfo.Delete without arguments removes only an empty folder. A
-                        ' folder that still holds entries throws, and the error is swallowed
-                        ' below.
+                        ' folder that still holds entries throws, and the Catch below records
+                        ' ErrStop.
                         DirInfo.Delete()
                     End If
 
@@ -306,7 +309,7 @@ Partial Public Class NSDFile
                     IntCls_EndStyle = NSDDeleteFolder_EndStyle.UserStop
                 End If
             Catch ex As Exception
-
+                IntCls_EndStyle = NSDDeleteFolder_EndStyle.ErrStop
             Finally
 
             End Try

@@ -202,6 +202,21 @@ Public Class NSDFileTests
             Assert.True(Cls.DeleteFolder(P("twice")))
             Assert.Equal(1, IntEndCount)
         End Using
+
+        ' A folder that cannot be removed, here because a file lands in it just before, is
+        ' reported as an error too.
+        MakeFile("late/x.txt", "x")
+        EvtEnd.Reset()
+        Using Cls As New NSDFile.NSDDeleteFolder
+            Assert.True(Cls.DeleteFolder(P("late"), Nothing, Sub(s, e) File.WriteAllText(Path.Combine(e.DeleteName, "new.txt"), "n"),
+                                         Sub(s, e)
+                                             IntEnd = e.EndStyle
+                                             EvtEnd.Set()
+                                         End Sub))
+            WaitFor(EvtEnd)
+        End Using
+        Assert.Equal(NSDFile.NSDDeleteFolder.NSDDeleteFolder_EndStyle.ErrStop, IntEnd)
+        Assert.True(File.Exists(P("late", "new.txt")))
     End Sub
 
     <Fact>
