@@ -446,6 +446,9 @@ Partial Public Class SFrm_Main
                     ' set up with it.
                     ClsLoc_OF.Cls_Button.Tag = ClsLoc_WriteNo
                     'イベント定義
+                    ' Removed first, so a button shared by several text boxes runs the handler
+                    ' once per click.
+                    RemoveHandler ClsLoc_OF.Cls_Button.Click, AddressOf FromShow_Button_Click
                     AddHandler ClsLoc_OF.Cls_Button.Click, AddressOf FromShow_Button_Click
                 End If
             End With
