@@ -418,10 +418,16 @@ Partial Public Class NSDFile
             Finally
 
                 ' Runs on every path, including exceptions, so the list collections are always
-                ' released.
+                ' released and the run's handlers detached.
                 If Cls_FileAndFolder_GetList IsNot Nothing Then
                     Cls_FileAndFolder_GetList.Dispose_GetFileList_Collections()
                 End If
+                Call RemoveHandler_Event_CopyFolderOneAdd()
+                Call RemoveHandler_Event_CopyFolder_FileDataWrite()
+                Call RemoveHandler_Event_CopyFolder_FileCopyEnd()
+                Call RemoveHandler_Event_CopyFolderOneFolderEnd()
+                Call RemoveHandler_Event_CopyFolderEnd()
+                IntCls_CopyFolderRun = NSD_File_Run_Style.NotRunning
 
             End Try
 

@@ -273,7 +273,7 @@ Partial Public Class NSDFile
 
         ''' <summary>
         ''' Returns the run style, not a Boolean. It is Running from the start of CopyFolder and
-        ''' NotRunning after a failed start.
+        ''' NotRunning after a failed start or the end of the run.
         ''' </summary>
         Public ReadOnly Property IsCopyFolderRunning() As NSD_File_Run_Style
             Get
@@ -499,8 +499,7 @@ Partial Public Class NSDFile
 
             Finally
                 ' This cleanup runs only when the listing did not start. When GetFileList returns
-                ' True, the handlers stay attached and IsCopyFolderRunning stays Running after
-                ' this function returns, because nothing on that path resets them.
+                ' True, CopyFolder_EndCallBack does it when the run ends.
                 If BlnLoc_Return = False Then
                     ' The end event is raised here only when Cls_FileAndFolder_GetList is Nothing.
                     ' That means the failure came before a list object was created in this call or

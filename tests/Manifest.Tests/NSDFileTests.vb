@@ -93,6 +93,11 @@ Public Class NSDFileTests
             Assert.Equal(0, Cls.IntCls_SkipFileCount)
             Assert.Equal(3, LstAdded.Count)
             Assert.Equal(4, LstFolderEnd.Count)
+
+            ' When the run ends, its handlers are let go: a second run does not reach them.
+            Assert.True(SpinWait.SpinUntil(Function() Cls.IsCopyFolderRunning = NSDFile.NSD_File_Run_Style.NotRunning, 20000))
+            RunCopyFolder(Cls)
+            Assert.Equal(3, LstAdded.Count)
         End Using
 
         ' A handler that throws loses only its own file; the run still ends.
